@@ -1,0 +1,53 @@
+Partial Class CalculatorForm
+	Inherits System.Windows.Forms.Form
+
+	Friend WithEvents FirstKeyInputBox As System.Windows.Forms.TextBox
+	Friend WithEvents SecondKeyInputBox As System.Windows.Forms.TextBox
+	Friend WithEvents SecondEmptyFieldTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents FirstEmptyFieldTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents ThirdFocusInputBox As System.Windows.Forms.TextBox
+	Friend WithEvents SurchargeTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents DiscountTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents FirstOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents SecondOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents ThirdOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents FourthOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents FifthOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents SixthOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents SeventhOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents EighthOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents NinthOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents OptionsGroupBox As System.Windows.Forms.GroupBox
+	Friend WithEvents FirstCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents SecondCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents ThirdCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents FirstValueTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents SecondValueTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents ThirdValueTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents SelectorComboBox As System.Windows.Forms.ComboBox
+	Friend WithEvents FourthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents FifthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents SixthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents SeventhCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents DetailsGroupBox As System.Windows.Forms.GroupBox
+	Friend WithEvents SixthFocusInputBox As System.Windows.Forms.TextBox
+	Friend WithEvents EighthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents NinthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents ActionButton As System.Windows.Forms.Button
+	Friend WithEvents TenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents EleventhCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents TwelfthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents ThirteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents RateTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents FourteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents LogoPictureBox As System.Windows.Forms.PictureBox
+	Friend WithEvents MainToolTip As System.Windows.Forms.ToolTip
+	Friend WithEvents FifteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents SixteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents SeventeenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents EighteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents NineteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents TwentiethCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents TwentyFirstCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents TwentySecondCaptionLabel As System.Windows.Forms.Label
+End Class

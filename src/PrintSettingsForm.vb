@@ -1,0 +1,1133 @@
+Imports System.Drawing.Printing
+
+Public Class PrintSettingsForm
+
+    ''' <summary>
+    ''' Handle spacing in millimetres as parsed from SpacingTextBox. It is 0 until a number is
+    ''' typed.
+    ''' </summary>
+    Dim x As Integer
+    Dim y As Integer
+    Dim i As Integer
+    ''' <summary>
+    ''' The brand printed under the hinge caption. It starts as "BLUM", matching the combo box's
+    ''' initial text, because SelectedIndexChanged does not fire for that initial text.
+    ''' </summary>
+    Dim z As String = "BLUM"
+    Dim tabW As Integer = 910
+    ''' <summary>
+    ''' Counts CheckedChanged events from the four hinge radio buttons and is reset to 0 in Load.
+    ''' While it is 0, the default dimension block at the milling branch draws the sketch
+    ''' dimensions. After any hinge radio has changed, that block is skipped and the chosen hinge
+    ''' block draws them instead.
+    ''' </summary>
+    Dim reczne As Decimal = 0
+    ''' <summary>
+    ''' Every table row is 19 units high, and its top is tabW plus 19 times the row index: header,
+    ''' frame, glass, bars, services. The nine cell widths are 78, 59, 59, 59, 78, 115, 59, 78 and
+    ''' 115, so the columns start at x = 52, 130, 189, 248, 307, 385, 500, 559 and 637. The field
+    ''' initializers read tabW once, so changing tabW later does not move the rectangles, but it
+    ''' does move the text drawn at tabW offsets.
+    ''' </summary>
+    Dim tabFrame() As Rectangle = {New Rectangle(52, tabW, 78, 19), New Rectangle(130, tabW, 59, 19), New Rectangle(189, tabW, 59, 19), New Rectangle(248, tabW, 59, 19), New Rectangle(307, tabW, 78, 19), New Rectangle(385, tabW, 115, 19), New Rectangle(500, tabW, 59, 19), New Rectangle(559, tabW, 78, 19), New Rectangle(637, tabW, 115, 19)}
+    Dim tabGlass() As Rectangle = {New Rectangle(52, tabW + 19, 78, 19), New Rectangle(130, tabW + 19, 59, 19), New Rectangle(189, tabW + 19, 59, 19), New Rectangle(248, tabW + 19, 59, 19), New Rectangle(307, tabW + 19, 78, 19), New Rectangle(385, tabW + 19, 115, 19), New Rectangle(500, tabW + 19, 59, 19), New Rectangle(559, tabW + 19, 78, 19), New Rectangle(637, tabW + 19, 115, 19)}
+    Dim tabBar() As Rectangle = {New Rectangle(52, tabW + 38, 78, 19), New Rectangle(130, tabW + 38, 59, 19), New Rectangle(189, tabW + 38, 59, 19), New Rectangle(248, tabW + 38, 59, 19), New Rectangle(307, tabW + 38, 78, 19), New Rectangle(385, tabW + 38, 115, 19), New Rectangle(500, tabW + 38, 59, 19), New Rectangle(559, tabW + 38, 78, 19), New Rectangle(637, tabW + 38, 115, 19)}
+    Dim tabServe1() As Rectangle = {New Rectangle(52, tabW + 57, 78, 19), New Rectangle(130, tabW + 57, 59, 19), New Rectangle(189, tabW + 57, 59, 19), New Rectangle(248, tabW + 57, 59, 19), New Rectangle(307, tabW + 57, 78, 19), New Rectangle(385, tabW + 57, 115, 19), New Rectangle(500, tabW + 57, 59, 19), New Rectangle(559, tabW + 57, 78, 19), New Rectangle(637, tabW + 57, 115, 19)}
+    Dim tabServe2() As Rectangle = {New Rectangle(52, tabW + 76, 78, 19), New Rectangle(130, tabW + 76, 59, 19), New Rectangle(189, tabW + 76, 59, 19), New Rectangle(248, tabW + 76, 59, 19), New Rectangle(307, tabW + 76, 78, 19), New Rectangle(385, tabW + 76, 115, 19), New Rectangle(500, tabW + 76, 59, 19), New Rectangle(559, tabW + 76, 78, 19), New Rectangle(637, tabW + 76, 115, 19)}
+    ''' <summary>
+    ''' The totals row has only three cells: element, net value and gross value. It uses the same x
+    ''' and width as columns 1, 6 and 9 above it.
+    ''' </summary>
+    Dim tabCovers() As Rectangle = {New Rectangle(52, tabW + 95, 78, 19), New Rectangle(385, tabW + 95, 115, 19), New Rectangle(637, tabW + 95, 115, 19)}
+    ''' <summary>
+    ''' Evaluated once, when the form is constructed. It is the number of glazing bars in one frame:
+    ''' vertical count plus horizontal count. Later edits to those two boxes on the quote form are
+    ''' not seen by this window. Convert.ToDecimal throws if either text is empty or not a number,
+    ''' so constructing the form throws in that case.
+    ''' </summary>
+    Dim hardware As Decimal = Convert.ToDecimal(F_03WYCENA.sp.Text) + Convert.ToDecimal(F_03WYCENA.th.Text)
+
+
+    Sub New()
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    '&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&
+    '
+    '                                               RYSOWANIE STOŁÓW
+    '
+    '&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&
+
+    Private Sub Drukuj(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles DocumentToPrint.PrintPage
+
+        Dim f As New Font("Tahoma", 9)
+        Dim podpis As String = "Selberio Spółka z o.o."
+        Dim numer As String = "ul. Przykładowa 1, 00-000 Miasto"
+        Dim telefony As String = "tel. +48 00 000 00-00, fax. +48 00 000 00-01"
+
+        Dim margins As Margins = DocumentToPrint.DefaultPageSettings.Margins
+        Dim xMargin As Integer = margins.Left
+        Dim yMargin As Integer = margins.Top
+        Dim rightMargin As Integer = margins.Right
+        Dim bottomMargin As Integer = margins.Bottom
+        Dim paper As PaperSize = DocumentToPrint.DefaultPageSettings.PaperSize
+        Dim printAreaWidth As Integer = paper.Width - xMargin - rightMargin
+        Dim printAreaHeight As Integer = paper.Height - yMargin - bottomMargin
+        Dim physicalWidth As Integer = paper.Width
+        Dim physicalHeight As Integer = paper.Height
+
+        ' Values computed here are not used. The layout below uses fixed coordinates, in
+        ' hundredths of an inch for a printer page, regardless of margins or orientation.
+        If DocumentToPrint.DefaultPageSettings.Landscape Then
+
+            Dim paperLD As PaperSize = DocumentToPrint.DefaultPageSettings.PaperSize
+            Dim printAreaLDHeight As Integer = paperLD.Height - yMargin - bottomMargin
+            Dim printAreaLDWidth As Integer = paperLD.Width - rightMargin - xMargin
+            Dim physicalLDWidth As Integer = paperLD.Height
+            Dim physicalLDHeight As Integer = paperLD.Width
+
+        End If
+
+        '&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&
+        '
+        '                                   RYSOWANIE RYSUNKU POGLĄDOWEGO
+        '
+        '&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&
+
+        'Rysowanie obrysu:
+
+        e.Graphics.DrawRectangle(Pens.Black, New Rectangle(304, 239, 220, 220))
+
+        ' The same driver values gate the frame section: 1, 2 and 4 print frame details. Glass
+        ' details print for 1, 3 and 4. The inner rectangle is the outline inset by 19 on each
+        ' side: 304 + 19 = 323 and 220 - 38 = 182.
+        If F_03WYCENA.driver = 1 Or F_03WYCENA.driver = 2 Or F_03WYCENA.driver = 4 Then
+
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(323, 258, 182, 182))
+
+        End If
+
+        ' For driver 3 the sketch is dimensioned with the glass size (dh and glassWidth) instead
+        ' of the frame size (dd and dc).
+        If F_03WYCENA.driver = 3 Then
+
+            '--------------------------
+            'GÓRA
+            '--------------------------
+
+            e.Graphics.DrawLine(Pens.Black, 304, 188, 304, 225)
+            e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
+
+            e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
+            ' Centres the width label on x = 414, the midpoint of the outline's 304 to 524 span.
+            e.Graphics.DrawString(F_03WYCENA.dh, f, Brushes.Black, 414 - e.Graphics.MeasureString(F_03WYCENA.dh, f).Width / 2, 180)
+            '--------------------------
+            'BOK
+            '--------------------------
+
+            e.Graphics.DrawLine(Pens.Black, 253, 239, 290, 239)
+            e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
+            e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
+            e.Graphics.ResetTransform()
+            ' Rotating by 270 makes text run upward from the origin. Adding half the string width
+            ' to y therefore centres the label on y = 347, next to the 239 to 459 side.
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(F_03WYCENA.glassWidth, f).Width / 2))
+            e.Graphics.RotateTransform(270)
+            e.Graphics.DrawString(F_03WYCENA.glassWidth, f, Brushes.Black, 0, 0)
+            ' The transform is reset after each rotated label so that later drawing is not
+            ' rotated.
+            e.Graphics.ResetTransform()
+
+        End If
+
+        If Not F_03WYCENA.se.Checked And F_03WYCENA.driver <> 3 Then
+
+            '--------------------------
+            'GÓRA
+            '--------------------------
+
+            e.Graphics.DrawLine(Pens.Black, 304, 188, 304, 225)
+            e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
+
+            e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
+            e.Graphics.DrawString(F_03WYCENA.dd, f, Brushes.Black, 414 - e.Graphics.MeasureString(F_03WYCENA.dd, f).Width / 2, 180)
+            '--------------------------
+            'BOK
+            '--------------------------
+
+            e.Graphics.DrawLine(Pens.Black, 253, 239, 290, 239)
+            e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
+            e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
+            e.Graphics.ResetTransform()
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(F_03WYCENA.dc, f).Width / 2))
+            e.Graphics.RotateTransform(270)
+            e.Graphics.DrawString(F_03WYCENA.dc, f, Brushes.Black, 0, 0)
+            e.Graphics.ResetTransform()
+
+
+        End If
+
+        ' Runs only until a hinge radio has been touched. Once reczne is above 0, a hinge block
+        ' draws the dimensions. Dropping the reczne test would draw them twice, and the left-side
+        ' height dimension would also appear when the left hinge moves it to the right.
+        If F_03WYCENA.se.Checked And F_03WYCENA.driver <> 3 And reczne = 0 Then
+
+            '--------------------------
+            'GÓRA
+            '--------------------------
+
+            e.Graphics.DrawLine(Pens.Black, 304, 188, 304, 225)
+            e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
+
+            e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
+            e.Graphics.DrawString(F_03WYCENA.dd, f, Brushes.Black, 414 - e.Graphics.MeasureString(F_03WYCENA.dd, f).Width / 2, 180)
+            '--------------------------
+            'BOK
+            '--------------------------
+
+            e.Graphics.DrawLine(Pens.Black, 253, 239, 290, 239)
+            e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
+            e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
+            e.Graphics.ResetTransform()
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(F_03WYCENA.dc, f).Width / 2))
+            e.Graphics.RotateTransform(270)
+            e.Graphics.DrawString(F_03WYCENA.dc, f, Brushes.Black, 0, 0)
+            e.Graphics.ResetTransform()
+
+
+        End If
+
+        If RadioHingeZl.Checked = True Then
+
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(307, 278, 12, 12))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(298, 282, 17, 5))
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(307, 407, 12, 12))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(298, 411, 17, 5))
+
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(267, 199, 30, 300))
+            e.Graphics.DrawString("nawierty pod zawias", f, Brushes.Black, 600, 339)
+            ' The brand name is centred under the caption: x = 600 + caption width / 2 - brand
+            ' width / 2.
+            e.Graphics.DrawString(z, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(z, f).Width / 2), 355)
+
+            '-------------------------
+            'GORA
+            '-------------------------
+
+            e.Graphics.DrawLine(Pens.Black, 304, 188, 304, 225)
+            e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
+
+            e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
+            e.Graphics.DrawString(F_03WYCENA.dd, f, Brushes.Black, 414 - e.Graphics.MeasureString(F_03WYCENA.dd, f).Width / 2, 180)
+
+            '---------------------
+            'BOK
+            '---------------------
+
+            e.Graphics.DrawLine(Pens.Black, 538, 239, 575, 239)
+            e.Graphics.DrawLine(Pens.Black, 538, 459, 575, 459)
+            e.Graphics.DrawLine(Pens.Black, 565, 241, 565, 457)
+            e.Graphics.ResetTransform()
+            ' Rotating by 90 makes text run downward, so half the width is subtracted to centre it
+            ' on y = 347.
+            e.Graphics.TranslateTransform(582, 347 - (e.Graphics.MeasureString(F_03WYCENA.dc, f).Width / 2))
+            e.Graphics.RotateTransform(90)
+            e.Graphics.DrawString(F_03WYCENA.dc, f, Brushes.Black, 0, 0)
+            e.Graphics.ResetTransform()
+
+        End If
+
+        If Radio_zp.Checked = True Then
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(508, 278, 12, 12))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(513, 282, 17, 5))
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(508, 407, 12, 12))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(513, 411, 17, 5))
+
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(531, 199, 30, 300))
+            e.Graphics.DrawString("nawierty pod zawias", f, Brushes.Black, 600, 339)
+            e.Graphics.DrawString(z, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(z, f).Width / 2), 355)
+
+            '-------------------------
+            'GORA
+            '-------------------------
+
+            e.Graphics.DrawLine(Pens.Black, 304, 188, 304, 225)
+            e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
+
+            e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
+            e.Graphics.DrawString(F_03WYCENA.dd, f, Brushes.Black, 414 - e.Graphics.MeasureString(F_03WYCENA.dd, f).Width / 2, 180)
+
+            '---------------------
+            'BOK
+            '---------------------
+
+            e.Graphics.DrawLine(Pens.Black, 253, 239, 290, 239)
+            e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
+            e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
+            e.Graphics.ResetTransform()
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(F_03WYCENA.dc, f).Width / 2))
+            e.Graphics.RotateTransform(270)
+            e.Graphics.DrawString(F_03WYCENA.dc, f, Brushes.Black, 0, 0)
+            e.Graphics.ResetTransform()
+
+        End If
+
+        If RadioHingeZg2.Checked = True Then
+
+            ' The top hinge strip (202 to 232) occupies the band above the outline. That is why
+            ' this block moves the width dimension below it (473 to 510).
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(356, 242, 12, 12))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(360, 233, 5, 17))
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(458, 242, 12, 12))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(462, 233, 5, 17))
+
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(264, 202, 294, 30))
+            e.Graphics.DrawString("nawierty pod zawias", f, Brushes.Black, 600, 339)
+            e.Graphics.DrawString(z, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(z, f).Width / 2), 355)
+
+            e.Graphics.DrawLine(Pens.Black, 304, 473, 304, 510)
+            e.Graphics.DrawLine(Pens.Black, 524, 473, 524, 510)
+
+            e.Graphics.DrawLine(Pens.Black, 306, 500, 522, 500)
+            e.Graphics.DrawString(F_03WYCENA.dd, f, Brushes.Black, 413 - (e.Graphics.MeasureString(F_03WYCENA.dd, f).Width / 2), 502)
+
+
+            '---------------------
+            'BOK
+            '---------------------
+
+            e.Graphics.DrawLine(Pens.Black, 253, 239, 290, 239)
+            e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
+            e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
+            e.Graphics.ResetTransform()
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(F_03WYCENA.dc, f).Width / 2))
+            e.Graphics.RotateTransform(270)
+            e.Graphics.DrawString(F_03WYCENA.dc, f, Brushes.Black, 0, 0)
+            e.Graphics.ResetTransform()
+
+        End If
+
+        If Radio_zd.Checked = True Then
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(356, 444, 12, 12))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(360, 448, 5, 17))
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(458, 444, 12, 12))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(462, 448, 5, 17))
+
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(264, 466, 294, 30))
+            e.Graphics.DrawString("nawierty pod zawias", f, Brushes.Black, 600, 339)
+            e.Graphics.DrawString(z, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(z, f).Width / 2), 355)
+
+            '-------------------------
+            'GORA
+            '-------------------------
+
+            e.Graphics.DrawLine(Pens.Black, 304, 188, 304, 225)
+            e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
+
+            e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
+            e.Graphics.DrawString(F_03WYCENA.dd, f, Brushes.Black, 414 - e.Graphics.MeasureString(F_03WYCENA.dd, f).Width / 2, 180)
+
+
+            '---------------------
+            'BOK
+            '---------------------
+
+            e.Graphics.DrawLine(Pens.Black, 253, 239, 290, 239)
+            e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
+            e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
+            e.Graphics.ResetTransform()
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(F_03WYCENA.dc, f).Width / 2))
+            e.Graphics.RotateTransform(270)
+            e.Graphics.DrawString(F_03WYCENA.dc, f, Brushes.Black, 0, 0)
+            e.Graphics.ResetTransform()
+
+        End If
+
+        If Radio_ul.Checked = True Then
+
+            ' The handle holes are two 8-unit circles 55 units apart with a slot between them. The
+            ' label shows the entered spacing x, not the drawn distance.
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(309, 315, 8, 8))
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(309, 370, 8, 8))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(309, 315, 8, 63))
+            e.Graphics.DrawLine(Pens.Black, 275, 319, 295, 319)
+            e.Graphics.DrawLine(Pens.Black, 275, 374, 295, 374)
+            e.Graphics.DrawLine(Pens.Black, 285, 321, 285, 372)
+            e.Graphics.ResetTransform()
+            ' Same centring rule as the other 270 degree labels, applied to the spacing value.
+            e.Graphics.TranslateTransform(268, 347 + (e.Graphics.MeasureString(x, f).Width / 2))
+            e.Graphics.RotateTransform(270)
+            e.Graphics.DrawString(x, f, Brushes.Black, 0, 0)
+            e.Graphics.ResetTransform()
+
+
+        End If
+
+        If Radio_up.Checked = True Then
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(510, 315, 8, 8))
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(510, 370, 8, 8))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(510, 315, 8, 63))
+            e.Graphics.DrawLine(Pens.Black, 533, 319, 553, 319)
+            e.Graphics.DrawLine(Pens.Black, 533, 374, 553, 374)
+            e.Graphics.DrawLine(Pens.Black, 543, 321, 543, 372)
+
+            e.Graphics.ResetTransform()
+            ' Same 90 degree centring as the right-hand height label.
+            e.Graphics.TranslateTransform(560, 347 - (e.Graphics.MeasureString(x, f).Width / 2))
+            e.Graphics.RotateTransform(90)
+            e.Graphics.DrawString(x, f, Brushes.Black, 0, 0)
+            e.Graphics.ResetTransform()
+
+        End If
+
+        If Radio_ug.Checked = True Then
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(382, 244, 8, 8))
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(437, 244, 8, 8))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(382, 244, 63, 8))
+            e.Graphics.DrawLine(Pens.Black, 386, 210, 386, 230)
+            e.Graphics.DrawLine(Pens.Black, 441, 210, 441, 230)
+            e.Graphics.DrawLine(Pens.Black, 388, 220, 439, 220)
+            ' Centres the spacing on x = 413, between the two hole centres at 386 and 441.
+            e.Graphics.DrawString(x, f, Brushes.Black, 413 - (e.Graphics.MeasureString(x, f).Width / 2), 203)
+
+        End If
+
+        If RadioDown2.Checked = True Then
+
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(382, 446, 8, 8))
+            e.Graphics.DrawEllipse(Pens.Black, New Rectangle(437, 446, 8, 8))
+            e.Graphics.DrawRectangle(Pens.Black, New Rectangle(382, 446, 63, 8))
+            e.Graphics.DrawLine(Pens.Black, 386, 468, 386, 488)
+            e.Graphics.DrawLine(Pens.Black, 441, 468, 441, 488)
+            e.Graphics.DrawLine(Pens.Black, 388, 478, 439, 478)
+            e.Graphics.DrawString(x, f, Brushes.Black, 413 - (e.Graphics.MeasureString(x, f).Width / 2), 480)
+
+        End If
+
+        '&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&
+        '
+        '                                   ZAPISYWANIE DANYCH ZESTAWIENIA
+        '
+        '&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&
+
+        f = New Font("Tahoma", 12)
+        ' Section titles use size 12 and details use size 9. The font is switched back after every
+        ' title.
+        e.Graphics.DrawString("RYSUNEK POGLĄDOWY", f, Brushes.Black, 111, 140)
+        e.Graphics.DrawString("RAMKA", f, Brushes.Black, 111, 545)
+        f = New Font("Tahoma", 9)
+
+        '//// ramka
+
+        e.Graphics.DrawString("Profil:", f, Brushes.Black, 220, 548)
+        e.Graphics.DrawString("Wymiary: ", f, Brushes.Black, 220, 562)
+        e.Graphics.DrawString("Ilość: ", f, Brushes.Black, 220, 576)
+
+        If F_03WYCENA.driver = 1 Or F_03WYCENA.driver = 2 Or F_03WYCENA.driver = 4 Then
+
+            e.Graphics.DrawString(F_03WYCENA.db, f, Brushes.Black, 310, 548)
+            e.Graphics.DrawString(F_03WYCENA.dc & " x " & F_03WYCENA.dd, f, Brushes.Black, 310, 562)
+            e.Graphics.DrawString(F_03WYCENA.de & " szt.", f, Brushes.Black, 310, 576)
+
+        Else
+
+            ' When the frame is not part of the order, short blank lines are drawn where the three
+            ' values would go.
+            e.Graphics.DrawLine(Pens.Black, 310, 557, 350, 557)
+            e.Graphics.DrawLine(Pens.Black, 310, 571, 350, 571)
+            e.Graphics.DrawLine(Pens.Black, 310, 585, 350, 585)
+
+        End If
+
+        '\\\\\\ RAMKA
+
+        '////// szklo
+
+        f = New Font("Tahoma", 12)
+        e.Graphics.DrawString("SZKŁO", f, Brushes.Black, 111, 590)
+        f = New Font("Tahoma", 9)
+
+        e.Graphics.DrawString("Rodzaj:", f, Brushes.Black, 220, 593)
+        e.Graphics.DrawString("Wymiary: ", f, Brushes.Black, 220, 607)
+        e.Graphics.DrawString("Ilość: ", f, Brushes.Black, 220, 621)
+
+
+        If F_03WYCENA.driver = 1 Or F_03WYCENA.driver = 3 Or F_03WYCENA.driver = 4 Then
+
+            e.Graphics.DrawString(F_03WYCENA.lb, f, Brushes.Black, 310, 593)
+            e.Graphics.DrawString(F_03WYCENA.glassWidth & " x " & F_03WYCENA.dh, f, Brushes.Black, 310, 607)
+            e.Graphics.DrawString(F_03WYCENA.di & " szt.", f, Brushes.Black, 310, 621)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 310, 602, 350, 602)
+            e.Graphics.DrawLine(Pens.Black, 310, 616, 350, 616)
+            e.Graphics.DrawLine(Pens.Black, 310, 630, 350, 630)
+
+        End If
+
+        '\\\\\\ szklo
+
+
+        f = New Font("Tahoma", 12)
+        e.Graphics.DrawString("SZPROS", f, Brushes.Black, 111, 635)
+        f = New Font("Tahoma", 9)
+
+        e.Graphics.DrawString("Rodzaj:", f, Brushes.Black, 220, 638)
+        e.Graphics.DrawString("Ilość: ", f, Brushes.Black, 220, 652)
+
+        ' Zero bars per frame prints blank lines instead of the bar type and counts.
+        If hardware > 0 Then
+
+            e.Graphics.DrawString(F_03WYCENA.ti.Text, f, Brushes.Black, 310, 638)
+            e.Graphics.DrawString("Pionowy: " & F_03WYCENA.sp.Text & " szt., Poziomy: " & F_03WYCENA.th.Text & " szt. (w jednej ramce)", f, Brushes.Black, 310, 652)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 310, 647, 350, 647)
+            e.Graphics.DrawLine(Pens.Black, 310, 661, 350, 661)
+
+        End If
+
+        f = New Font("Tahoma", 12)
+        e.Graphics.DrawString("USŁUGI", f, Brushes.Black, 111, 666)
+        f = New Font("Tahoma", 9)
+
+        e.Graphics.DrawString("Wiercenie otworu do Ø20 mm w szkle:", f, Brushes.Black, 220, 669)
+
+        If F_03WYCENA.sg.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.maxx.Text & " szt. (w jednym szkle)", f, Brushes.Black, 500, 669)
+
+        Else
+
+            ' An unselected service is struck through. The line sits 9 units below the label's top
+            ' and spans the label text.
+            e.Graphics.DrawLine(Pens.Black, 219, 678, 460, 678)
+
+        End If
+
+        e.Graphics.DrawString("Wiercenie otworu od Ø20 mm w szkle:", f, Brushes.Black, 220, 683)
+
+        If F_03WYCENA.maxx2.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.maxy.Text & " szt. (w jednym szkle)", f, Brushes.Black, 500, 683)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 692, 460, 692)
+
+        End If
+
+        e.Graphics.DrawString("Wiercenie otworu w profilu:", f, Brushes.Black, 220, 697)
+
+        If F_03WYCENA.sf.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.rz.Text & " szt. (w jednej ramce)", f, Brushes.Black, 500, 697)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 706, 460, 706)
+
+        End If
+
+
+        e.Graphics.DrawString("Frezowanie ramki pod zawiasy:", f, Brushes.Black, 220, 711)
+
+        If F_03WYCENA.se.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.jugi.Text & " szt. (w jednej ramce)", f, Brushes.Black, 500, 711)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 720, 460, 720)
+
+        End If
+
+        e.Graphics.DrawString("Montaż nitonakrętek:", f, Brushes.Black, 220, 725)
+
+        ' Each service row follows the same pattern: the quantity at x = 500 when ticked,
+        ' otherwise a strike-through 9 units below the label.
+        If F_03WYCENA.chk_glass_down1.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.txt_glass_down1.Text & " szt. (w jednej ramce)", f, Brushes.Black, 500, 725)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 734, 460, 734)
+
+        End If
+
+        e.Graphics.DrawString("Szlifowanie krawędzi szkła:", f, Brushes.Black, 220, 739)
+
+        If F_03WYCENA.sd.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.ry.Text & " mb.", f, Brushes.Black, 500, 739)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 748, 460, 748)
+
+        End If
+
+        e.Graphics.DrawString("Podklejanie folią zabezpieczającą mleczną:", f, Brushes.Black, 220, 753)
+
+        If F_03WYCENA.sc.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.rx.Text & " mkw.", f, Brushes.Black, 500, 753)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 762, 460, 762)
+
+        End If
+
+        e.Graphics.DrawString("Hartowanie szkła:", f, Brushes.Black, 220, 767)
+
+        If F_03WYCENA.sb.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.rw.Text & " mkw.", f, Brushes.Black, 500, 767)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 776, 460, 776)
+
+        End If
+
+        e.Graphics.DrawString("Fazowanie:", f, Brushes.Black, 220, 781)
+
+        If F_03WYCENA.sa.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.rv.Text & " mm", f, Brushes.Black, 500, 781)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 790, 460, 790)
+
+        End If
+
+        e.Graphics.DrawString("Malowanie szkła:", f, Brushes.Black, 220, 795)
+
+        If F_03WYCENA.chk_glass_up4.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.txt_glass_mkw.Text & " mkw.", f, Brushes.Black, 500, 795)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 804, 460, 804)
+
+        End If
+
+        e.Graphics.DrawString("Grafika na szkle:", f, Brushes.Black, 220, 809)
+
+        If F_03WYCENA.tf.Checked Then
+
+            e.Graphics.DrawString(F_03WYCENA.te.Text & " mkw.", f, Brushes.Black, 500, 809)
+
+        Else
+
+            e.Graphics.DrawLine(Pens.Black, 219, 818, 460, 818)
+
+        End If
+
+        f = New Font("Tahoma", 12)
+        e.Graphics.DrawString("UWAGI", f, Brushes.Black, 111, 832)
+        f = New Font("Tahoma", 9)
+        ' Notes are drawn from a single point with no wrapping width, so long lines can run past
+        ' the page edge.
+        e.Graphics.DrawString(NotesTextBox2.Text, f, Brushes.Black, 220, 835)
+
+        '////// ELEMENTY WYCENY (TABELA)
+
+
+        f = New Font("Tahoma", 9)
+
+        e.Graphics.DrawRectangles(Pens.Black, tabFrame)
+        ' Header labels are centred on each column's midpoint. Example: the first cell spans 52 to
+        ' 130, so its centre is 91. The other centres are 160, 219, 278, 346, 443, 530, 598 and
+        ' 695.
+        e.Graphics.DrawString("element", f, Brushes.Black, 91 - (e.Graphics.MeasureString("element", f).Width / 2), tabW + 2)
+        e.Graphics.DrawString("ilość", f, Brushes.Black, 160 - (e.Graphics.MeasureString("ilość", f).Width / 2), tabW + 2)
+        e.Graphics.DrawString("j.m.", f, Brushes.Black, 219 - (e.Graphics.MeasureString("j.m.", f).Width / 2), tabW + 2)
+        e.Graphics.DrawString("rabat", f, Brushes.Black, 278 - (e.Graphics.MeasureString("rabat", f).Width / 2), tabW + 2)
+        e.Graphics.DrawString("cena netto", f, Brushes.Black, 346 - (e.Graphics.MeasureString("cena netto", f).Width / 2), tabW + 2)
+        e.Graphics.DrawString("wartość netto", f, Brushes.Black, 443 - (e.Graphics.MeasureString("wartość netto", f).Width / 2), tabW + 2)
+        e.Graphics.DrawString("VAT", f, Brushes.Black, 530 - (e.Graphics.MeasureString("VAT", f).Width / 2), tabW + 2)
+        e.Graphics.DrawString("cena brutto", f, Brushes.Black, 598 - (e.Graphics.MeasureString("cena brutto", f).Width / 2), tabW + 2)
+        e.Graphics.DrawString("wartość brutto", f, Brushes.Black, 695 - (e.Graphics.MeasureString("wartość brutto", f).Width / 2), tabW + 2)
+
+        e.Graphics.DrawRectangles(Pens.Black, tabGlass)
+        e.Graphics.DrawString("RAMKA", f, Brushes.Black, 63, tabW + 21)
+        ' Numbers are right-aligned 10 units inside the right edge of their cell: quantity at 179
+        ' (edge 189), net price at 375 (edge 385), net value at 490, gross price at 627 and gross
+        ' value at 742.
+        e.Graphics.DrawString(F_03WYCENA.de, f, Brushes.Black, 179 - e.Graphics.MeasureString(F_03WYCENA.de, f).Width, tabW + 21)
+        e.Graphics.DrawString("szt.", f, Brushes.Black, 219 - (e.Graphics.MeasureString("j.m.", f).Width / 2), tabW + 21)
+        e.Graphics.DrawString(F_03WYCENA.mm & "%", f, Brushes.Black, 300 - e.Graphics.MeasureString(F_03WYCENA.mm & "%", f).Width, tabW + 21)
+        e.Graphics.DrawString(F_03WYCENA.ct, f, Brushes.Black, 375 - e.Graphics.MeasureString(F_03WYCENA.ct, f).Width, tabW + 21)
+        ' Net value is net unit price times quantity. Example: ct = 100 and de = 3 give 300, and a
+        ' gross value of 369.
+        e.Graphics.DrawString(F_03WYCENA.ct * F_03WYCENA.de, f, Brushes.Black, 490 - e.Graphics.MeasureString(F_03WYCENA.ct * F_03WYCENA.de, f).Width, tabW + 21)
+        e.Graphics.DrawString("23%", f, Brushes.Black, 530 - (e.Graphics.MeasureString("23%", f).Width / 2), tabW + 21)
+        ' Gross unit price is the net price times 1.23 (23% VAT), rounded to two places. Example:
+        ' ct = 100 gives 123.
+        e.Graphics.DrawString(Math.Round((F_03WYCENA.ct) * 1.23, 2), f, Brushes.Black, 627 - e.Graphics.MeasureString(Math.Round((F_03WYCENA.ct) * 1.23, 2), f).Width, tabW + 21)
+        ' The gross value is rounded once, after multiplying by the quantity, not built from the
+        ' rounded unit price. Example: ct = 10.01 and de = 3 give a unit of 12.31 but a value of
+        ' 36.94 (36.9369), not 3 x 12.31 = 36.93.
+        e.Graphics.DrawString(Math.Round((F_03WYCENA.ct) * 1.23 * (F_03WYCENA.de), 2), f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(F_03WYCENA.ct * 1.23 * F_03WYCENA.de, 2), f).Width, tabW + 21)
+
+        e.Graphics.DrawRectangles(Pens.Black, tabBar)
+        e.Graphics.DrawString("SZKŁO", f, Brushes.Black, 63, tabW + 40)
+        e.Graphics.DrawString(F_03WYCENA.di, f, Brushes.Black, 179 - e.Graphics.MeasureString(F_03WYCENA.di, f).Width, tabW + 40)
+        e.Graphics.DrawString("szt.", f, Brushes.Black, 219 - (e.Graphics.MeasureString("j.m.", f).Width / 2), tabW + 40)
+        e.Graphics.DrawString(F_03WYCENA.mm2 & "%", f, Brushes.Black, 300 - e.Graphics.MeasureString(F_03WYCENA.mm2 & "%", f).Width, tabW + 40)
+        e.Graphics.DrawString(F_03WYCENA.cu, f, Brushes.Black, 375 - e.Graphics.MeasureString(F_03WYCENA.cu, f).Width, tabW + 40)
+        e.Graphics.DrawString(F_03WYCENA.cu * F_03WYCENA.di, f, Brushes.Black, 490 - e.Graphics.MeasureString(F_03WYCENA.cu * F_03WYCENA.di, f).Width, tabW + 40)
+        e.Graphics.DrawString("23%", f, Brushes.Black, 530 - (e.Graphics.MeasureString("23%", f).Width / 2), tabW + 40)
+        e.Graphics.DrawString(Math.Round((F_03WYCENA.cu) * 1.23, 2), f, Brushes.Black, 627 - e.Graphics.MeasureString(Math.Round(F_03WYCENA.cu * 1.23, 2), f).Width, tabW + 40)
+        e.Graphics.DrawString(Math.Round((F_03WYCENA.cu) * 1.23 * (F_03WYCENA.di), 2), f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(F_03WYCENA.cu * 1.23 * F_03WYCENA.di, 2), f).Width, tabW + 40)
+
+        e.Graphics.DrawRectangles(Pens.Black, tabServe1)
+        e.Graphics.DrawString("SZPROS", f, Brushes.Black, 63, tabW + 59)
+        ' The bar quantity covers all frames: bars per frame times frame count. Example: 2
+        ' vertical plus 1 horizontal bars with de = 4 give 12.
+        e.Graphics.DrawString(hardware * F_03WYCENA.de, f, Brushes.Black, 179 - e.Graphics.MeasureString(F_03WYCENA.suma_sztuk * F_03WYCENA.de, f).Width, tabW + 59)
+        e.Graphics.DrawString("szt.", f, Brushes.Black, 219 - (e.Graphics.MeasureString("j.m.", f).Width / 2), tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 278 - (e.Graphics.MeasureString("- - -", f).Width / 2), tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 346 - e.Graphics.MeasureString(F_03WYCENA.cv, f).Width, tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 470 - e.Graphics.MeasureString(F_03WYCENA.cv * F_03WYCENA.suma_sztuk, f).Width, tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 530 - (e.Graphics.MeasureString("23%", f).Width / 2), tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 598 - (e.Graphics.MeasureString(Math.Round(F_03WYCENA.cv * 1.23, 2), f).Width), tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 722 - (e.Graphics.MeasureString(Math.Round(F_03WYCENA.cv * 1.23 * F_03WYCENA.suma_sztuk * F_03WYCENA.de, 2), f).Width), tabW + 59)
+
+        e.Graphics.DrawRectangles(Pens.Black, tabServe2)
+        e.Graphics.DrawString("USŁUGI", f, Brushes.Black, 63, tabW + 78)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 160 - (e.Graphics.MeasureString("- - -", f).Width / 2), tabW + 78)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 219 - (e.Graphics.MeasureString("- - -", f).Width / 2), tabW + 78)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 278 - (e.Graphics.MeasureString("- - -", f).Width / 2), tabW + 78)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 346 - (e.Graphics.MeasureString("- - -", f).Width / 2), tabW + 78)
+        e.Graphics.DrawString(F_03WYCENA.usluga, f, Brushes.Black, 490 - e.Graphics.MeasureString(F_03WYCENA.usluga, f).Width, tabW + 78)
+        e.Graphics.DrawString("23%", f, Brushes.Black, 530 - (e.Graphics.MeasureString("23%", f).Width / 2), tabW + 78)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 598 - (e.Graphics.MeasureString("- - -", f).Width / 2), tabW + 78)
+        e.Graphics.DrawString(Math.Round(F_03WYCENA.usluga * 1.23, 2), f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(F_03WYCENA.usluga * 1.23, 2), f).Width, tabW + 78)
+
+        e.Graphics.DrawRectangles(Pens.Black, tabCovers)
+        e.Graphics.DrawString("RAZEM", f, Brushes.Black, 63, tabW + 97)
+        e.Graphics.DrawString(F_03WYCENA.cs & " zł", f, Brushes.Black, 490 - e.Graphics.MeasureString(F_03WYCENA.cs & " zł", f).Width, tabW + 97)
+        ' Math.Round with two digits rounds halves to even: 0.125 gives 0.12. Only this cell is
+        ' forced to two decimals with "0.00". The other cells use default number formatting, so
+        ' they may show fewer decimals.
+        e.Graphics.DrawString(Math.Round(F_03WYCENA.cs * 1.23, 2).ToString("0.00") & " zł", f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(F_03WYCENA.cs * 1.23, 2).ToString("0.00") & " zł", f).Width, tabW + 97)
+
+        ' This caption sits 25 units above the table, so it moves together with tabW.
+        e.Graphics.DrawString("Wynik kalkulacji wstępnej przy założonych warunkach:", f, Brushes.Black, 60, tabW - 25)
+        e.Graphics.DrawString(F_03WYCENA.st.Text, f, Brushes.Black, 60, tabW + 120)
+
+        '////// STOPKA
+
+        e.Graphics.DrawString("Niniejsza oferta ma charakter informacyjny i nie stanowi oferty handlowej w rozumieniu Kodeksu Cywilnego.", f, Brushes.Black, 60, tabW + 160)
+
+        e.Graphics.DrawLine(Pens.Black, 60, tabW + 175, 666, tabW + 175)
+
+        ' Date.Now is formatted with the current culture's date and time pattern.
+        e.Graphics.DrawString("Data sporządzenia: " & Date.Now & ".   " & F_03WYCENA.preparedBy, f, Brushes.Black, 60, tabW + 200)
+
+        'nagłowek
+
+        f = New Font("Tahoma", 14)
+
+        ' Header and footer positions are fixed, so drawing the header last does not change where
+        ' it appears.
+        e.Graphics.DrawString(podpis, f, Brushes.Black, 317, 40)
+
+        f = New Font("Tahoma", 12)
+
+        e.Graphics.DrawString(numer, f, Brushes.Black, 288, 65)
+        e.Graphics.DrawString(telefony, f, Brushes.Black, 227, 85)
+
+        e.Graphics.DrawLine(Pens.Black, 133, 110, 668, 110)
+
+    End Sub
+
+    Private Sub PrintButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton2.Click
+
+        ' The dialog edits the document's own settings. Copying them back before Print keeps the
+        ' chosen printer and copies.
+        PrintSetupDialog.PrinterSettings = DocumentToPrint.PrinterSettings
+        If PrintSetupDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            DocumentToPrint.PrinterSettings = PrintSetupDialog.PrinterSettings
+            ' Print raises PrintPage once. Drukuj never sets HasMorePages, so the quote is always
+            ' a single page.
+            DocumentToPrint.Print()
+        End If
+
+        ' Runs whether the dialog was confirmed or cancelled, so the window closes either way.
+        F_03WYCENA.Enabled = True
+        Me.Close()
+
+    End Sub
+
+    Private Sub BTN_ANULUJ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_ANULUJ.Click
+
+        F_03WYCENA.Enabled = True
+        Me.Close()
+
+    End Sub
+
+    Private Sub Radio_zd_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_zd.CheckedChanged
+
+        reczne = reczne + 1
+
+        ' The hinge radios sit in one group box and the handle radios in another, so each group is
+        ' mutually exclusive on its own. This handler adds the cross rule: the handle cannot be on
+        ' the same edge as the hinges. It unchecks and locks the handle radio on that edge, then
+        ' unlocks it when the hinge moves away.
+        If Radio_zd.Checked = True Then
+            RadioDown2.Checked = False
+            RadioDown2.Enabled = False
+        Else
+            RadioDown2.Enabled = True
+        End If
+    End Sub
+
+    Private Sub RadioHingeZl_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioHingeZl.CheckedChanged
+
+        reczne = reczne + 1
+
+        If RadioHingeZl.Checked = True Then
+            Radio_ul.Checked = False
+            Radio_ul.Enabled = False
+        Else
+            Radio_ul.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Radio_zp_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_zp.CheckedChanged
+
+        reczne = reczne + 1
+
+        If Radio_zp.Checked = True Then
+            Radio_up.Checked = False
+            Radio_up.Enabled = False
+        Else
+            Radio_up.Enabled = True
+        End If
+    End Sub
+
+    Private Sub RadioHingeZg2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioHingeZg2.CheckedChanged
+
+        reczne = reczne + 1
+
+        If RadioHingeZg2.Checked = True Then
+            Radio_ug.Checked = False
+            Radio_ug.Enabled = False
+        Else
+            Radio_ug.Enabled = True
+        End If
+    End Sub
+
+    Private Sub SpacingTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SpacingTextBox.KeyPress
+
+        ' Only Enter (13), Backspace (8) and characters that IsNumeric accepts get through. Text
+        ' pasted in does not raise KeyPress, so the TextChanged parse is what decides the value.
+        If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not IsNumeric(e.KeyChar) Then
+
+            MessageBox.Show("Proszę podać rozstaw uchwytu w milimetrach.", "ROZSTAW")
+            e.Handled = True
+
+        End If
+
+    End Sub
+
+    Private Sub SpacingTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpacingTextBox.TextChanged
+
+        ' TryParse leaves x at 0 when the text is empty or not an Integer, so a cleared box prints
+        ' a spacing of 0 on the sketch.
+        Integer.TryParse(Me.SpacingTextBox.Text, x)
+
+    End Sub
+
+    Private Sub HingeComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HingeComboBox2.SelectedIndexChanged
+
+        ' SelectedIndex is -1 when typed text matches no item. In that case no Case matches and z
+        ' keeps the last brand chosen.
+        Select Case HingeComboBox2.SelectedIndex
+
+            Case 0
+
+                z = "BLUM"
+
+            Case 1
+
+                z = "FGV"
+
+            Case 2
+
+                z = "GRASS"
+
+        End Select
+
+    End Sub
+
+    Private Sub PrintSettingsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        reczne = 0
+        ' The quote form stays disabled while this window is open. The designer sets ControlBox to
+        ' False, so the only ways out are the two buttons, and both re-enable it. Any new exit
+        ' path must do the same.
+        F_03WYCENA.Enabled = False
+
+        ' The handle side radios stay hidden until SpacingCheckBox2 is ticked. The support check
+        ' boxes stay hidden until chkpodnos is ticked.
+        RadioDown2.Visible = False
+        Radio_up.Visible = False
+        Radio_ug.Visible = False
+        Radio_ul.Visible = False
+
+        CheckUg12.Visible = False
+        CheckUp12.Visible = False
+        CheckDown1.Visible = False
+        CheckUl1.Visible = False
+        CheckUg2.Visible = False
+        CheckUp2.Visible = False
+        CheckDown22.Visible = False
+        CheckUl22.Visible = False
+
+        ' sf (drilling in the profile) enables the handle controls, and se (frame milling for
+        ' hinges) enables the hinge controls. The four branches cover every combination of the
+        ' two. The spacing box always starts disabled until the handle checkbox is ticked.
+        If Not F_03WYCENA.sf.Checked And Not F_03WYCENA.se.Checked Then
+            '(frez i wierc-off)
+            Radio_zp.Enabled = False
+            RadioHingeZl.Enabled = False
+            RadioHingeZg2.Enabled = False
+            Radio_zd.Enabled = False
+            HingeComboBox2.Enabled = False
+            Radio_up.Enabled = False
+            Radio_ul.Enabled = False
+            Radio_ug.Enabled = False
+            RadioDown2.Enabled = False
+            lblrozstaw.Enabled = False
+            Me.SpacingTextBox.Enabled = False
+            SupportTextBox2.Enabled = False
+            SupportLabel2.Enabled = False
+            chkpodnos.Enabled = False
+            SpacingCheckBox2.Enabled = False
+
+        ElseIf F_03WYCENA.sf.Checked And Not F_03WYCENA.se.Checked Then '(frez-off wierc-on)
+            Radio_zp.Enabled = False
+            RadioHingeZl.Enabled = False
+            RadioHingeZg2.Enabled = False
+            Radio_zd.Enabled = False
+            HingeComboBox2.Enabled = False
+            Radio_up.Enabled = True
+            Radio_ul.Enabled = True
+            Radio_ug.Enabled = True
+            RadioDown2.Enabled = True
+            lblrozstaw.Enabled = False
+            Me.SpacingTextBox.Enabled = False
+            SupportTextBox2.Enabled = False
+            SupportLabel2.Enabled = False
+            chkpodnos.Enabled = True
+            SpacingCheckBox2.Enabled = True
+
+        ElseIf Not F_03WYCENA.sf.Checked And F_03WYCENA.se.Checked Then '(frez-on wierc-off)
+
+            Radio_zp.Enabled = True
+            RadioHingeZl.Enabled = True
+            RadioHingeZg2.Enabled = True
+            Radio_zd.Enabled = True
+            HingeComboBox2.Enabled = True
+            Radio_up.Enabled = False
+            Radio_ul.Enabled = False
+            Radio_ug.Enabled = False
+            RadioDown2.Enabled = False
+            lblrozstaw.Enabled = False
+            Me.SpacingTextBox.Enabled = False
+            SupportTextBox2.Enabled = False
+            SupportLabel2.Enabled = False
+            chkpodnos.Enabled = False
+            SpacingCheckBox2.Enabled = False
+
+        ElseIf F_03WYCENA.sf.Checked And F_03WYCENA.se.Checked Then '(frez-on wierc-on)
+
+            Radio_zp.Enabled = True
+            RadioHingeZl.Enabled = True
+            RadioHingeZg2.Enabled = True
+            Radio_zd.Enabled = True
+            Radio_up.Enabled = True
+            Radio_ul.Enabled = True
+            Radio_ug.Enabled = True
+            RadioDown2.Enabled = True
+            lblrozstaw.Enabled = False
+            Me.SpacingTextBox.Enabled = False
+            SupportTextBox2.Enabled = False
+            SupportLabel2.Enabled = False
+            SupportTextBox2.Enabled = False
+            chkpodnos.Enabled = True
+            SpacingCheckBox2.Enabled = True
+
+            F_03WYCENA.Enabled = False
+
+        End If
+
+    End Sub
+
+    Private Sub SpacingCheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpacingCheckBox2.CheckedChanged
+
+        If SpacingCheckBox2.Checked Then
+
+            SpacingTextBox.Enabled = True
+            Me.lblrozstaw.Enabled = True
+            Radio_ug.Visible = True
+            RadioDown2.Visible = True
+            Radio_ul.Visible = True
+            Radio_up.Visible = True
+
+        Else
+
+            SpacingTextBox.Enabled = False
+            Me.lblrozstaw.Enabled = False
+            Radio_ug.Visible = False
+            RadioDown2.Visible = False
+            Radio_ul.Visible = False
+            Radio_up.Visible = False
+
+        End If
+
+    End Sub
+
+    Private Sub chkpodnos_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkpodnos.CheckedChanged
+
+        If chkpodnos.Checked Then
+
+            Me.SupportTextBox2.Enabled = True
+            Me.SupportLabel2.Enabled = True
+            CheckUg12.Visible = True
+            CheckDown1.Visible = True
+            CheckDown22.Visible = True
+            CheckUg2.Visible = True
+            CheckUl1.Visible = True
+            CheckUl22.Visible = True
+            CheckUp12.Visible = True
+            CheckUp2.Visible = True
+
+        Else
+
+            Me.SupportTextBox2.Enabled = False
+            Me.SupportLabel2.Enabled = False
+            CheckUg12.Visible = False
+            CheckDown1.Visible = False
+            CheckDown22.Visible = False
+            CheckUg2.Visible = False
+            CheckUl1.Visible = False
+            CheckUl22.Visible = False
+            CheckUp12.Visible = False
+            CheckUp2.Visible = False
+
+        End If
+
+    End Sub
+
+    Private Sub CheckDown1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckDown1.CheckedChanged
+
+        ' Top and bottom are linked. Checking either one checks the other and locks the left and
+        ' right pair. Setting the partner to a value it already has raises no new CheckedChanged,
+        ' so the two handlers do not loop.
+        If CheckDown1.Checked Then
+
+            CheckUg12.Checked = True
+            CheckUp12.Enabled = False
+            CheckUl1.Enabled = False
+
+        Else
+
+            CheckUg12.Checked = False
+            CheckUp12.Enabled = True
+            CheckUl1.Enabled = True
+
+        End If
+
+    End Sub
+
+    Private Sub CheckUg12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUg12.CheckedChanged
+
+        If CheckUg12.Checked Then
+
+            CheckDown1.Checked = True
+            CheckUp12.Enabled = False
+            CheckUl1.Enabled = False
+
+        Else
+
+            CheckDown1.Checked = False
+            CheckUp12.Enabled = True
+            CheckUl1.Enabled = True
+
+        End If
+
+    End Sub
+
+    Private Sub CheckUl1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUl1.CheckedChanged
+
+        ' Left and right follow the same linked rule as top and bottom. This keeps one opposing
+        ' pair in use at a time.
+        If CheckUl1.Checked Then
+
+            CheckUp12.Checked = True
+            CheckUg12.Enabled = False
+            CheckDown1.Enabled = False
+
+        Else
+
+            CheckUp12.Checked = False
+            CheckUg12.Enabled = True
+            CheckDown1.Enabled = True
+
+        End If
+
+    End Sub
+
+    Private Sub CheckUp12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUp12.CheckedChanged
+
+        If CheckUp12.Checked Then
+
+            CheckUl1.Checked = True
+            CheckUg12.Enabled = False
+            CheckDown1.Enabled = False
+
+        Else
+
+            CheckUl1.Checked = False
+            CheckUg12.Enabled = True
+            CheckDown1.Enabled = True
+
+        End If
+
+    End Sub
+
+    Private Sub SupportTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SupportTextBox2.KeyPress
+
+        ' Same key rule as the spacing box: Enter, Backspace and digits only.
+        If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not IsNumeric(e.KeyChar) Then
+
+            MessageBox.Show("Tylko cyfry", "N")
+            e.Handled = True
+
+        End If
+
+    End Sub
+End Class
