@@ -10,7 +10,7 @@ Partial Public Class CalculatorForm
 
     Dim ProfileType As Byte = 0
 
-    Dim SeriesCode As String = "A"
+    Dim ProfileCode As String = "A"
     Public MaterialName As String = "R1 aluminium anodowane", GlassName As String = "[4mm] Antisol",
      ExtraDescription As String = "",
      ItemName As String = "Ramka + szkło"
@@ -20,16 +20,16 @@ Partial Public Class CalculatorForm
     AmountTwelve As Decimal = 1,
     OptionIndex As Byte = 0, ColorCode As String = "AA",
     UnitPrice As Decimal = 52.51,
-    InnerWidth As Decimal = 570,
+    OpeningWidth As Decimal = 570,
     AmountSixteen As Decimal = 270,
     Quantity As Decimal = 1,
     SquareMeterRate As Decimal = 7.43,
     TotalArea As Decimal = 0
     Dim GlassWidth As Decimal = 2, MarginRatio As Decimal = 1, MarkupRatio As Decimal = 1
     Public NetPrice As Decimal = 0, GrossPrice As Decimal = 0
-    Dim ThicknessFactor As Decimal = 3, Numerator As Decimal = 0.7725, Divisor As Decimal = 4,
+    Dim ThicknessFactor As Decimal = 3, Numerator As Decimal = 0.7725, Denominator As Decimal = 4,
     BaseRate As Decimal = 0.873862555
-    Public DisplayMode As Byte = 1, PriceText As String = "0,00 zł"
+    Public CalculationMode As Byte = 1, PriceText As String = "0,00 zł"
     Dim PanelCount As Decimal = 0, LeafCount As Decimal = 0
 
     Public Sub New()

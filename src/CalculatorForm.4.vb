@@ -16,10 +16,10 @@ Partial Public Class CalculatorForm
     Friend WithEvents TypeComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents ErrorLabel As System.Windows.Forms.Label
 
-    Private Sub OnBackClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton.Click
+    Private Sub OnBackClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         ' Close raises FormClosing, which already shows the main menu before the next line runs.
         Me.Close()
-        My.Forms.MainMenuForm.Show()
+        My.Forms.れう.Show()
     End Sub
 
     ''' <summary>
@@ -27,7 +27,7 @@ Partial Public Class CalculatorForm
     ''' however this form is closed.
     ''' </summary>
     Private Sub ShowMenuOnClose(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Forms.MainMenuForm.Show()
+        My.Forms.れう.Show()
     End Sub
 
 
@@ -36,51 +36,38 @@ Partial Public Class CalculatorForm
     ''' ThirteenthCaptionLabel read 30. Writing Text raises this handler again, and that second run
     ''' passes the check. Empty text is ignored, and text CDbl cannot parse throws.
     ''' </summary>
-    Private Sub OnLimitChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitTextBox.TextChanged
+    Private Sub OnLimitChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscountPercentBox.TextChanged
         Dim enteredValue As Double
 
 
-        If LimitTextBox.Text <> "" Then
+        If DiscountPercentBox.Text <> "" Then
 
-            enteredValue = CDbl(LimitTextBox.Text)
+            enteredValue = CDbl(DiscountPercentBox.Text)
 
             If enteredValue > 30 Then
 
-                LimitTextBox.Text = 30
+                DiscountPercentBox.Text = 30
 
             End If
 
-            ThirteenthCaptionLabel.Text = Convert.ToDecimal(LimitTextBox.Text)
+            ThirteenthCaptionLabel.Text = Convert.ToDecimal(DiscountPercentBox.Text)
 
         End If
 
     End Sub
 
 
-    Private Sub OnCategoryChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CategoryComboBox.SelectedIndexChanged
+    Private Sub OnCategoryChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboProfil.SelectedIndexChanged
 
 
         Dim hasProfiles As Byte = 0
 
 
-        If (CategoryComboBox.SelectedIndex >= 0) And (CategoryComboBox.SelectedIndex <= 6) Then
+        If (ComboProfil.SelectedIndex >= 0) And (ComboProfil.SelectedIndex <= 6) Then
 
-            CategoryCode = "A"
+            ProfileCode = "A"
 
-            If (TypeComboBox.SelectedIndex = 0) Then
-
-                FourthOptionCheckBox.Checked = False
-                FourthOptionCheckBox.Enabled = True
-
-            End If
-
-        End If
-
-        If (CategoryComboBox.SelectedIndex >= 7) And (CategoryComboBox.SelectedIndex <= 11) Then
-
-            CategoryCode = "D"
-
-            If (TypeComboBox.SelectedIndex = 0) Then
+            If (combowycena1.SelectedIndex = 0) Then
 
                 FourthOptionCheckBox.Checked = False
                 FourthOptionCheckBox.Enabled = True
@@ -89,24 +76,11 @@ Partial Public Class CalculatorForm
 
         End If
 
-        If (CategoryComboBox.SelectedIndex >= 12) And (CategoryComboBox.SelectedIndex <= 13) Then
+        If (ComboProfil.SelectedIndex >= 7) And (ComboProfil.SelectedIndex <= 11) Then
 
-            CategoryCode = "F"
+            ProfileCode = "D"
 
-            If (TypeComboBox.SelectedIndex = 0) Then
-
-                FourthOptionCheckBox.Checked = False
-                FourthOptionCheckBox.Enabled = True
-
-            End If
-
-        End If
-
-        If (CategoryComboBox.SelectedIndex >= 14) And (CategoryComboBox.SelectedIndex <= 14) Then
-
-            CategoryCode = "G"
-
-            If (TypeComboBox.SelectedIndex = 0) Then
+            If (combowycena1.SelectedIndex = 0) Then
 
                 FourthOptionCheckBox.Checked = False
                 FourthOptionCheckBox.Enabled = True
@@ -115,11 +89,11 @@ Partial Public Class CalculatorForm
 
         End If
 
-        If (CategoryComboBox.SelectedIndex >= 15) And (CategoryComboBox.SelectedIndex <= 17) Then
+        If (ComboProfil.SelectedIndex >= 12) And (ComboProfil.SelectedIndex <= 13) Then
 
-            CategoryCode = "H"
+            ProfileCode = "F"
 
-            If (TypeComboBox.SelectedIndex = 0) Then
+            If (combowycena1.SelectedIndex = 0) Then
 
                 FourthOptionCheckBox.Checked = False
                 FourthOptionCheckBox.Enabled = True
@@ -128,11 +102,37 @@ Partial Public Class CalculatorForm
 
         End If
 
-        If (CategoryComboBox.SelectedIndex >= 18) And (CategoryComboBox.SelectedIndex <= 24) Then
+        If (ComboProfil.SelectedIndex >= 14) And (ComboProfil.SelectedIndex <= 14) Then
 
-            CategoryCode = "I"
+            ProfileCode = "G"
 
-            If (TypeComboBox.SelectedIndex = 0) Then
+            If (combowycena1.SelectedIndex = 0) Then
+
+                FourthOptionCheckBox.Checked = False
+                FourthOptionCheckBox.Enabled = True
+
+            End If
+
+        End If
+
+        If (ComboProfil.SelectedIndex >= 15) And (ComboProfil.SelectedIndex <= 17) Then
+
+            ProfileCode = "H"
+
+            If (combowycena1.SelectedIndex = 0) Then
+
+                FourthOptionCheckBox.Checked = False
+                FourthOptionCheckBox.Enabled = True
+
+            End If
+
+        End If
+
+        If (ComboProfil.SelectedIndex >= 18) And (ComboProfil.SelectedIndex <= 24) Then
+
+            ProfileCode = "I"
+
+            If (combowycena1.SelectedIndex = 0) Then
 
                 FourthOptionCheckBox.Checked = True
                 FourthOptionCheckBox.Enabled = False
@@ -141,11 +141,11 @@ Partial Public Class CalculatorForm
 
         End If
 
-        If (CategoryComboBox.SelectedIndex >= 25) And (CategoryComboBox.SelectedIndex <= 25) Then
+        If (ComboProfil.SelectedIndex >= 25) And (ComboProfil.SelectedIndex <= 25) Then
 
-            CategoryCode = "J"
+            ProfileCode = "J"
 
-            If (TypeComboBox.SelectedIndex = 0) Then
+            If (combowycena1.SelectedIndex = 0) Then
 
                 FourthOptionCheckBox.Checked = True
                 FourthOptionCheckBox.Enabled = False
@@ -157,7 +157,7 @@ Partial Public Class CalculatorForm
 
         ' Only positions 0, 2, 7, 9 and 6, 11, 12, 18, 20, 22, 25 set hasProfiles. Every other
         ' position, whether it has an empty Case or none, falls through with hasProfiles 0.
-        Select Case CategoryComboBox.SelectedIndex
+        Select Case ComboProfil.SelectedIndex
 
 
             ' These four positions offer the construction bar plus one anodised aluminium bar, R1
@@ -165,7 +165,7 @@ Partial Public Class CalculatorForm
             Case 0, 2, 7, 9
 
 
-                Select Case CategoryComboBox.SelectedIndex
+                Select Case ComboProfil.SelectedIndex
 
                     Case 0
 
@@ -254,8 +254,8 @@ Partial Public Class CalculatorForm
         End If
 
         ' With no category selected, the position stored is -1.
-        ProfileType = Math.Round(Convert.ToDecimal(CategoryComboBox.SelectedIndex), 0)
-        MaterialName = CategoryComboBox.Text
+        ProfileType = Math.Round(Convert.ToDecimal(ComboProfil.SelectedIndex), 0)
+        MaterialName = ComboProfil.Text
 
         ' Focus is moved before recalculating, so the user can type the amount straight away.
         AmountTextBox.Select()
@@ -272,15 +272,15 @@ Partial Public Class CalculatorForm
     ''' Quantity is set and clamped before AmountTwelve is stored. For example, entering 0 in mode 2
     ''' leaves FirstValueTextBox at 1 and Quantity at 1, while AmountTwelve becomes 0.
     ''' </summary>
-    Private Sub OnAmountTwelveChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmountTwelveTextBox.TextChanged
+    Private Sub OnAmountTwelveChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtprofil3.TextChanged
 
-        If AmountTwelveTextBox.Text <> "" Then
+        If txtprofil3.Text <> "" Then
 
             If (CalculationMode = 2) Or (CalculationMode = 3) Then
-                FirstValueTextBox.Text = AmountTwelveTextBox.Text
+                FirstValueTextBox.Text = txtprofil3.Text
             End If
 
-            AmountTwelve = Convert.ToDecimal(AmountTwelveTextBox.Text)
+            AmountTwelve = Convert.ToDecimal(txtprofil3.Text)
 
         End If
 
@@ -767,12 +767,12 @@ Partial Public Class CalculatorForm
         End Select
 
         ' SeriesName is taken from the displayed text even when the position matched no Case.
-        SeriesName = SelectorComboBox.Text
+        GlassName = SelectorComboBox.Text
 
         ' Focus goes to the height box only when it accepts input, and otherwise to the amount
         ' box.
-        If HeightTextBox.Enabled = True Then
-            HeightTextBox.Select()
+        If txtszklo1.Enabled = True Then
+            txtszklo1.Select()
         Else
             AmountTextBox.Select()
         End If
@@ -784,10 +784,10 @@ Partial Public Class CalculatorForm
     ''' Empty text keeps the previous HeightValue. Convert.ToDecimal parses with the current
     ''' culture's decimal separator and throws on text it cannot parse.
     ''' </summary>
-    Private Sub OnHeightChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeightTextBox.TextChanged
+    Private Sub OnHeightChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtszklo1.TextChanged
 
-        If HeightTextBox.Text <> "" Then
-            HeightValue = Convert.ToDecimal(HeightTextBox.Text)
+        If txtszklo1.Text <> "" Then
+            OpeningWidth = Convert.ToDecimal(txtszklo1.Text)
         End If
 
     End Sub

@@ -15,7 +15,7 @@ Partial Public Class CalculatorForm
     Public Function CalculateCharge(ByVal code As String, ByVal amount As Decimal) As Decimal
         Dim charge As Decimal
         ' While the lock control is enabled, this returns 0, not the amount.
-        If CalculationLockControl.Enabled = True Then Return charge
+        If txtszklo1.Enabled = True Then Return charge
         Select Case code
             Case "A"
                 charge = amount - 25
@@ -49,7 +49,7 @@ Partial Public Class CalculatorForm
     ''' </summary>
     Public Function CalculateDiscount(ByVal code As String, ByVal amount As Decimal) As Decimal
         Dim discount As Decimal
-        If CalculationLockControl.Enabled = True Then Return discount
+        If txtszklo1.Enabled = True Then Return discount
         Select Case code
             Case "A"
                 discount = amount - 25

@@ -1,9 +1,7 @@
 Partial Public Class CalculatorForm
     Inherits System.Windows.Forms.Form
 
-    Dim ProfileCode As String
     Public ChargeRate As Decimal
-    Dim Denominator As Decimal
     Dim Multiplier As Decimal
 
     ''' <summary>
@@ -16,16 +14,16 @@ Partial Public Class CalculatorForm
         ' A Denominator of 0 throws DivideByZeroException here, before any case runs. For example,
         ' Numerator 2, Multiplier 3, Denominator 4 and BaseRate 1.5 give Ratio (6 / 4) * 1.5 =
         ' 2.25.
-        Ratio = ((Numerator * Multiplier) / Denominator) * BaseRate
+        Ratio = ((Numerator * ThicknessFactor) / Denominator) * BaseRate
         ' This is the perimeter of a firstSize by secondSize rectangle, divided by 1000. For
         ' example, 600 and 400 give (1200 + 800) / 1000 = 2.
         AmountThirteen = (firstSize * 2 + secondSize * 2) / 1000
         ' Setting Text from code does not raise LostFocus, so the minimum of 50 enforced in
         ' OnMaxSizeChanged is not applied to this value. Convert.ToDecimal throws FormatException
         ' on empty or non-numeric text.
-        ChargeRateTextBox.Text = CalculateCharge(ProfileCode, Convert.ToDecimal(AmountTextBox.Text))
+        txtszklo1.Text = CalculateCharge(ProfileCode, Convert.ToDecimal(AmountTextBox.Text))
         SecondValueTextBox.Text = CalculateDiscount(ProfileCode, Convert.ToDecimal(HeightInputTextBox.Text))
-        FirstValueTextBox.Text = CountTextBox.Text
+        FirstValueTextBox.Text = txtprofil3.Text
         ' Every case uses the form a * (selector + 1) + b * Denominator * AmountThirteen, scaled
         ' by Ratio. Byte plus the Integer literal 1 is an Integer, so selector + 1 cannot
         ' overflow.
@@ -202,7 +200,7 @@ Partial Public Class CalculatorForm
 
 
     Private Sub OnRecalcClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        RecalcButton.PerformClick()
+        CalculateButton.PerformClick()
     End Sub
 
     Private Sub OnSixthInputLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SixthFocusInputBox.LostFocus
@@ -217,7 +215,7 @@ Partial Public Class CalculatorForm
         End If
         ' The length check keeps a lone "0" from being trimmed to an empty string.
         If SixthFocusInputBox.TextLength <> 1 Then SixthFocusInputBox.Text = SixthFocusInputBox.Text.TrimStart("0"c)
-        RecalcButton.PerformClick()
+        CalculateButton.PerformClick()
     End Sub
 
     Private Sub OnAmountLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles AmountTextBox.LostFocus
@@ -229,37 +227,37 @@ Partial Public Class CalculatorForm
         AmountTextBox.Text = AmountTextBox.Text.TrimStart("0"c)
         WidthMm = Convert.ToDecimal(AmountTextBox.Text)
         ' PerformClick raises Click only while RecalcButton is enabled and visible.
-        RecalcButton.PerformClick()
+        CalculateButton.PerformClick()
     End Sub
 
-    Private Sub OnLimitChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HeightInputTextBox.LostFocus
+    Private Sub OnHeightInputLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles HeightInputTextBox.LostFocus
         ' Same rules as the amount field: empty or below 100 becomes "100", then leading zeros are
         ' stripped.
         If HeightInputTextBox.Text = "" Then HeightInputTextBox.Text = "100"
         If Convert.ToDecimal(HeightInputTextBox.Text) < 100 Then HeightInputTextBox.Text = "100"
         HeightInputTextBox.Text = HeightInputTextBox.Text.TrimStart("0"c)
         HeightMm = Convert.ToDecimal(HeightInputTextBox.Text)
-        RecalcButton.PerformClick()
+        CalculateButton.PerformClick()
     End Sub
 
-    Private Sub OnCountLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CountTextBox.LostFocus
+    Private Sub OnCountLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtprofil3.LostFocus
         ' This field has no minimum, only a default of 1 when empty.
-        If CountTextBox.Text = "" Then CountTextBox.Text = "1"
+        If txtprofil3.Text = "" Then txtprofil3.Text = "1"
         ' The value is read before trimming, which does not change it because Convert.ToDecimal
         ' ignores leading zeros.
-        AmountTwelve = Convert.ToDecimal(CountTextBox.Text)
-        CountTextBox.Text = CountTextBox.Text.TrimStart("0"c)
-        RecalcButton.PerformClick()
-        RecalcButton.PerformClick()
+        AmountTwelve = Convert.ToDecimal(txtprofil3.Text)
+        txtprofil3.Text = txtprofil3.Text.TrimStart("0"c)
+        CalculateButton.PerformClick()
+        CalculateButton.PerformClick()
     End Sub
 
-    Private Sub OnMaxSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChargeRateTextBox.LostFocus
+    Private Sub OnMaxSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtszklo1.LostFocus
         ' The minimum here is 50, not 100 as for the size fields.
-        If ChargeRateTextBox.Text = "" Then ChargeRateTextBox.Text = "50"
-        If Convert.ToDecimal(ChargeRateTextBox.Text) < 50 Then ChargeRateTextBox.Text = "50"
-        ChargeRateTextBox.Text = ChargeRateTextBox.Text.TrimStart("0"c)
-        ChargeRate = Convert.ToDecimal(ChargeRateTextBox.Text)
-        RecalcButton.PerformClick()
+        If txtszklo1.Text = "" Then txtszklo1.Text = "50"
+        If Convert.ToDecimal(txtszklo1.Text) < 50 Then txtszklo1.Text = "50"
+        txtszklo1.Text = txtszklo1.Text.TrimStart("0"c)
+        OpeningWidth = Convert.ToDecimal(txtszklo1.Text)
+        CalculateButton.PerformClick()
     End Sub
 
     Private Sub OnSecondValueLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondValueTextBox.LostFocus
@@ -267,32 +265,32 @@ Partial Public Class CalculatorForm
         If Convert.ToDecimal(SecondValueTextBox.Text) < 50 Then SecondValueTextBox.Text = "50"
         SecondValueTextBox.Text = SecondValueTextBox.Text.TrimStart("0"c)
         AmountSixteen = Convert.ToDecimal(SecondValueTextBox.Text)
-        RecalcButton.PerformClick()
+        CalculateButton.PerformClick()
     End Sub
 
     Private Sub OnQuantityChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstValueTextBox.LostFocus
         If FirstValueTextBox.Text = "" Then FirstValueTextBox.Text = "1"
         Quantity = Convert.ToDecimal(FirstValueTextBox.Text)
-        CountTextBox.Text = CountTextBox.Text.TrimStart("0"c)
-        RecalcButton.PerformClick()
+        txtprofil3.Text = txtprofil3.Text.TrimStart("0"c)
+        CalculateButton.PerformClick()
     End Sub
 
-    Private Sub OnDiscountCleared(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountValueTextBox.LostFocus
+    Private Sub OnDiscountCleared(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtusluga1.LostFocus
         ' Both "" and "0" are treated as no discount and untick the matching option, so the option
         ' is never left ticked with an empty value.
-        If DiscountValueTextBox.Text = "" Or DiscountValueTextBox.Text = "0" Then
-            DiscountValueTextBox.Text = "0"
+        If txtusluga1.Text = "" Or txtusluga1.Text = "0" Then
+            txtusluga1.Text = "0"
             NinthOptionCheckBox.Checked = False
         End If
-        RecalcButton.PerformClick()
+        CalculateButton.PerformClick()
     End Sub
 
-    Private Sub OnSurchargeCleared(ByVal sender As Object, ByVal e As System.EventArgs) Handles SurchargeValueTextBox.LostFocus
-        If SurchargeValueTextBox.Text = "" Or SurchargeValueTextBox.Text = "0" Then
-            SurchargeValueTextBox.Text = "0"
-            SurchargeCheckBox.Checked = False
+    Private Sub OnSurchargeCleared(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtusluga2.LostFocus
+        If txtusluga2.Text = "" Or txtusluga2.Text = "0" Then
+            txtusluga2.Text = "0"
+            chkusluga2.Checked = False
         End If
-        RecalcButton.PerformClick()
+        CalculateButton.PerformClick()
     End Sub
 
     Private Sub OnInsuranceCleared(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThirdFocusInputBox.LostFocus
@@ -300,7 +298,7 @@ Partial Public Class CalculatorForm
             ThirdFocusInputBox.Text = "0"
             SeventhOptionCheckBox.Checked = False
         End If
-        RecalcButton.PerformClick()
+        CalculateButton.PerformClick()
     End Sub
 
 End Class

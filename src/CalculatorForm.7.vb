@@ -2,11 +2,11 @@ Partial Class CalculatorForm
     Inherits System.Windows.Forms.Form
 
     Public DiscountPercent As Decimal
-    Private Sub ResetEmptyFieldAndUncheck(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuantityBoxE.LostFocus
+    Private Sub ResetEmptyFieldAndUncheck(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtusluga4.LostFocus
         ' Only the exact texts "" and "0" count as empty. Both are normalised to "0", and the
         ' option is unchecked.
-        If QuantityBoxE.Text = "" Or QuantityBoxE.Text = "0" Then
-            QuantityBoxE.Text = "0"
+        If txtusluga4.Text = "" Or txtusluga4.Text = "0" Then
+            txtusluga4.Text = "0"
             ' If the option was checked, unchecking it raises CheckedChanged.
             ' ToggleSixthOptionGroup then disables this box and recalculates, so the quote can be
             ' recalculated twice on one focus loss.
@@ -16,12 +16,12 @@ Partial Class CalculatorForm
         ' happens while it is disabled or hidden.
         CalculateButton.PerformClick()
     End Sub
-    Private Sub ResetSecondEmptyField(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuantityBoxF.LostFocus
-        If QuantityBoxF.Text = "" Or QuantityBoxF.Text = "0" Then
-            QuantityBoxF.Text = "0"
+    Private Sub ResetSecondEmptyField(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtusluga5.LostFocus
+        If txtusluga5.Text = "" Or txtusluga5.Text = "0" Then
+            txtusluga5.Text = "0"
             ' Unchecking runs ToggleSeventhOptionGroup, which disables QuantityBoxF and
             ' recalculates before the click below.
-            FifthOptionCheckBox.Checked = False
+            chkusluga5.Checked = False
         End If
         CalculateButton.PerformClick()
     End Sub
@@ -51,7 +51,7 @@ Partial Class CalculatorForm
         MarginRatio = (100 - Convert.ToDecimal(DiscountPercentBox.Text)) / 100
         ' DiscountPercent keeps the whole percentage (15), while MarginRatio keeps the fraction
         ' (0.85). Both are read from the same text after clamping.
-        DiscountPercent = Convert.ToDecimal(DiscountPercentBox.Text)
+        MarginPercent = Convert.ToDecimal(DiscountPercentBox.Text)
         CalculateButton.PerformClick()
     End Sub
     Private Sub TriggerRecalc(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -66,7 +66,7 @@ Partial Class CalculatorForm
     Private Sub TriggerRecalcExtra(ByVal sender As Object, ByVal e As System.EventArgs)
         CalculateButton.PerformClick()
     End Sub
-    Private Sub ValidateFrameHeightKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FrameHeightBox.KeyPress
+    Private Sub ValidateFrameHeightKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles AmountTextBox.KeyPress
         ' Character 13 is Enter and 8 is Backspace. They pass through so the user can confirm and
         ' delete; any other non-digit key is dropped by setting Handled.
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
@@ -75,50 +75,50 @@ Partial Class CalculatorForm
         End If
     End Sub
 
-    Private Sub ValidateFrameWidthKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FrameWidthBox.KeyPress
+    Private Sub ValidateFrameWidthKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HeightInputTextBox.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać szerokość ramki w milimetrach.", "SZEROKOŚĆ")
             e.Handled = True
         End If
     End Sub
-    Private Sub ValidateFrameQuantityKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FrameQuantityBox.KeyPress
+    Private Sub ValidateFrameQuantityKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtprofil3.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać ilość w sztukach.", "ILOŚĆ")
             e.Handled = True
         End If
 
     End Sub
-    Private Sub ValidateGlassHeightKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GlassHeightBox.KeyPress
+    Private Sub ValidateGlassHeightKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtszklo1.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać wysokość szkła w milimetrach.")
             e.Handled = True
         End If
     End Sub
-    Private Sub ValidateGlassWidthKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GlassWidthBox.KeyPress
+    Private Sub ValidateGlassWidthKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondValueTextBox.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać szerokość szkła w milimetrach.")
             e.Handled = True
         End If
     End Sub
-    Private Sub ValidateQuantityKeyA(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QuantityBoxA.KeyPress
+    Private Sub ValidateQuantityKeyA(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FirstValueTextBox.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać ilość w sztukach.")
             e.Handled = True
         End If
     End Sub
-    Private Sub ValidateMullionCountKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MullionCountBox.KeyPress
+    Private Sub ValidateMullionCountKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthFocusInputBox.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać ilość szprosów pionowych w jednej ramce.")
             e.Handled = True
         End If
     End Sub
-    Private Sub ValidateQuantityKeyB(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QuantityBoxB.KeyPress
+    Private Sub ValidateQuantityKeyB(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtusluga1.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać ilość w sztukach.")
             e.Handled = True
         End If
     End Sub
-    Private Sub ValidateQuantityKeyC(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QuantityBoxC.KeyPress
+    Private Sub ValidateQuantityKeyC(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtusluga2.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać ilość w sztukach.")
             e.Handled = True
@@ -130,13 +130,13 @@ Partial Class CalculatorForm
             e.Handled = True
         End If
     End Sub
-    Private Sub ValidateQuantityKeyE(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QuantityBoxE.KeyPress
+    Private Sub ValidateQuantityKeyE(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtusluga4.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać ilość w sztukach.")
             e.Handled = True
         End If
     End Sub
-    Private Sub ValidateQuantityKeyF(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QuantityBoxF.KeyPress
+    Private Sub ValidateQuantityKeyF(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtusluga5.KeyPress
         If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Proszę podać ilość w sztukach.")
             e.Handled = True
@@ -169,21 +169,21 @@ Partial Class CalculatorForm
             e.Handled = True
         End If
     End Sub
-    Private Sub SuppressKeyPressD(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ReadOnlyBoxD.KeyPress
+    Private Sub SuppressKeyPressD(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtusluga10.KeyPress
         e.Handled = True
     End Sub
-    Private Sub ClampLimitValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitBox.TextChanged
+    Private Sub ClampLimitValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarkupPercentTextBox.TextChanged
         ' An empty box is skipped, so LimitCopyLabel keeps its previous value while the field is
         ' cleared.
-        If LimitBox.Text <> "" Then
+        If MarkupPercentTextBox.Text <> "" Then
             ' The text is compared as a number, so values above 30 are capped. Writing 30 back
             ' raises TextChanged again, and that pass finds 30, which is not above 30, so it stops
             ' there.
-            If LimitBox.Text > 30 Then LimitBox.Text = 30
-            LimitCopyLabel.Text = Convert.ToDecimal(LimitBox.Text)
+            If MarkupPercentTextBox.Text > 30 Then MarkupPercentTextBox.Text = 30
+            lblrabat2.Text = Convert.ToDecimal(MarkupPercentTextBox.Text)
         End If
     End Sub
-    Private Sub SuppressKeyPressE(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ReadOnlyBoxE.KeyPress
+    Private Sub SuppressKeyPressE(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QuantityTextBox.KeyPress
         e.Handled = True
     End Sub
     ''' <summary>
@@ -192,26 +192,26 @@ Partial Class CalculatorForm
     ''' </summary>
     Private Sub ToggleFirstOptionGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles NinthOptionCheckBox.CheckedChanged
         If NinthOptionCheckBox.Checked = True Then
-            QuantityBoxB.Enabled = True
+            txtusluga1.Enabled = True
             LedgerLabel.Enabled = True
             UnitLabel.Enabled = True
         Else
-            QuantityBoxB.Enabled = False
+            txtusluga1.Enabled = False
             LedgerLabel.Enabled = False
             UnitLabel.Enabled = False
         End If
         CalculateButton.PerformClick()
     End Sub
 
-    Private Sub ToggleSecondOptionGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles EighthOptionCheckBox.CheckedChanged
-        If EighthOptionCheckBox.Checked = True Then
-            QuantityBoxC.Enabled = True
-            EighthGroupLabelA.Enabled = True
-            EighthGroupLabelB.Enabled = True
+    Private Sub ToggleSecondOptionGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkusluga2.CheckedChanged
+        If chkusluga2.Checked = True Then
+            txtusluga2.Enabled = True
+            lblusluga2.Enabled = True
+            lblusluga2a.Enabled = True
         Else
-            QuantityBoxC.Enabled = False
-            EighthGroupLabelA.Enabled = False
-            EighthGroupLabelB.Enabled = False
+            txtusluga2.Enabled = False
+            lblusluga2.Enabled = False
+            lblusluga2a.Enabled = False
         End If
         CalculateButton.PerformClick()
 
@@ -221,15 +221,15 @@ Partial Class CalculatorForm
     ''' CustomCheckBox and StandardCheckBox lock each other out. While one is checked, the other is
     ''' disabled, so both cannot be checked through the form.
     ''' </summary>
-    Private Sub ToggleThirdOptionGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles CustomCheckBox.CheckedChanged
-        If CustomCheckBox.Checked = True Then
-            CustomValueBox.Enabled = True
+    Private Sub ToggleThirdOptionGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkusluga10.CheckedChanged
+        If chkusluga10.Checked = True Then
+            txtusluga10.Enabled = True
             TotalLabel2.Enabled = True
             NoteLabel.Enabled = True
             CodeLabel.Enabled = True
             StandardCheckBox.Enabled = False
         Else
-            CustomValueBox.Enabled = False
+            txtusluga10.Enabled = False
             TotalLabel2.Enabled = False
             NoteLabel.Enabled = False
             CodeLabel.Enabled = False
@@ -246,15 +246,15 @@ Partial Class CalculatorForm
         If StandardCheckBox.Checked = True Then
             QuantityTextBox.Enabled = True
             InfoLabel.Enabled = True
-            StandardLabel.Enabled = True
+            lblusluga11a.Enabled = True
             UnitLabel2.Enabled = True
-            CustomCheckBox.Enabled = False
+            chkusluga10.Enabled = False
         Else
             QuantityTextBox.Enabled = False
             InfoLabel.Enabled = False
-            StandardLabel.Enabled = False
+            lblusluga11a.Enabled = False
             UnitLabel2.Enabled = False
-            CustomCheckBox.Enabled = True
+            chkusluga10.Enabled = True
         End If
         CalculateButton.PerformClick()
     End Sub
@@ -262,36 +262,36 @@ Partial Class CalculatorForm
     Private Sub ToggleFifthOptionGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeventhOptionCheckBox.CheckedChanged
         If SeventhOptionCheckBox.Checked = True Then
             ThirdFocusInputBox.Enabled = True
-            SeventhGroupLabelA.Enabled = True
-            SeventhGroupLabelB.Enabled = True
+            lblusluga3.Enabled = True
+            lblusluga3a.Enabled = True
         Else
             ThirdFocusInputBox.Enabled = False
-            SeventhGroupLabelA.Enabled = False
-            SeventhGroupLabelB.Enabled = False
+            lblusluga3.Enabled = False
+            lblusluga3a.Enabled = False
         End If
         CalculateButton.PerformClick()
     End Sub
 
     Private Sub ToggleSixthOptionGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixthOptionCheckBox.CheckedChanged
         If SixthOptionCheckBox.Checked = True Then
-            QuantityBoxE.Enabled = True
+            txtusluga4.Enabled = True
             RefundLabel.Enabled = True
             SubtotalLabel.Enabled = True
         Else
-            QuantityBoxE.Enabled = False
+            txtusluga4.Enabled = False
             RefundLabel.Enabled = False
             SubtotalLabel.Enabled = False
         End If
         CalculateButton.PerformClick()
     End Sub
-    Private Sub ToggleSeventhOptionGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthOptionCheckBox.CheckedChanged
-        If FifthOptionCheckBox.Checked = True Then
-            QuantityBoxF.Enabled = True
-            FifthGroupLabel.Enabled = True
+    Private Sub ToggleSeventhOptionGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkusluga5.CheckedChanged
+        If chkusluga5.Checked = True Then
+            txtusluga5.Enabled = True
+            lblusluga5.Enabled = True
             DiscountLabel.Enabled = True
         Else
-            QuantityBoxF.Enabled = False
-            FifthGroupLabel.Enabled = False
+            txtusluga5.Enabled = False
+            lblusluga5.Enabled = False
             DiscountLabel.Enabled = False
         End If
         CalculateButton.PerformClick()
@@ -318,14 +318,14 @@ Partial Class CalculatorForm
         If ThirdOptionCheckBox.Checked = True Then
             ' Enabled here, but SuppressKeyPressB still drops every key typed into it.
             FirstKeyInputBox.Enabled = True
-            ThirdGroupLabelA.Enabled = True
+            lblusluga7.Enabled = True
             FeeLabel.Enabled = True
-            ThirdGroupLabelB.Enabled = True
+            lblusluga7b.Enabled = True
         Else
             FirstKeyInputBox.Enabled = False
-            ThirdGroupLabelA.Enabled = False
+            lblusluga7.Enabled = False
             FeeLabel.Enabled = False
-            ThirdGroupLabelB.Enabled = False
+            lblusluga7b.Enabled = False
         End If
         CalculateButton.PerformClick()
 
@@ -337,12 +337,12 @@ Partial Class CalculatorForm
             ' Enabled here, but SuppressKeyPressC still drops every key typed into it.
             SearchTextBox.Enabled = True
             TrackingLabel.Enabled = True
-            SecondGroupLabel.Enabled = True
+            lblusluga8a.Enabled = True
             BalanceLabel.Enabled = True
         Else
             SearchTextBox.Enabled = False
             TrackingLabel.Enabled = False
-            SecondGroupLabel.Enabled = False
+            lblusluga8a.Enabled = False
             BalanceLabel.Enabled = False
         End If
         CalculateButton.PerformClick()
@@ -353,11 +353,11 @@ Partial Class CalculatorForm
         If FirstOptionCheckBox.Checked = True Then
             CodeTextBox.Enabled = True
             CarrierLabel.Enabled = True
-            FirstGroupLabel.Enabled = True
+            lblusluga9b.Enabled = True
         Else
             CodeTextBox.Enabled = False
             CarrierLabel.Enabled = False
-            FirstGroupLabel.Enabled = False
+            lblusluga9b.Enabled = False
         End If
         CalculateButton.PerformClick()
 

@@ -4,12 +4,10 @@ Partial Public Class CalculatorForm
     Public VersionText As String
     Public ExtrasTotal As Decimal
     Public GlassRate As Decimal
-    Public OpeningWidth As Decimal
     Private Perimeter As Decimal
     Public SmallHolesCost As Decimal
     Public FirstDiscountCode As Decimal
     Public SecondDiscountCode As Decimal
-    Public CalculationMode As Byte
 
     Private Sub OnCalculateClick(ByVal sender As Object, ByVal e As EventArgs) Handles CalculateButton.Click
         ' This is the door perimeter in metres, rounded to 2 places; 900 x 2100 mm gives (1800 +
@@ -23,7 +21,7 @@ Partial Public Class CalculatorForm
         SecondKeyInputBox.Text = Perimeter * Quantity
         FirstKeyInputBox.Text = SurfaceWeight * Quantity
         SearchTextBox.Text = SurfaceWeight * Quantity
-        SurfaceAreaTextBox.Text = SurfaceWeight * Quantity
+        txtusluga10.Text = SurfaceWeight * Quantity
         QuantityTextBox.Text = SurfaceWeight * Quantity
 
         ' If either box fails to parse, both counts drop to 0, and the glazing price falls back to
@@ -39,45 +37,45 @@ Partial Public Class CalculatorForm
         If NinthOptionCheckBox.Checked Then
             ' The value is rounded, formatted and reparsed so that it keeps exactly 2 decimals.
             ' The box must hold a number whenever the option is ticked.
-            SmallHolesCost = CDec(Math.Round(Convert.ToDecimal(SmallHolesTextBox.Text) * 1.05 * Quantity, 2).ToString("0.00"))
+            SmallHolesCost = CDec(Math.Round(Convert.ToDecimal(txtusluga1.Text) * 1.05 * Quantity, 2).ToString("0.00"))
             LedgerLabel.Text = SmallHolesCost
         Else
             SmallHolesCost = 0
             LedgerLabel.Text = SmallHolesCost
         End If
 
-        If LargeHolesCheckBox.Checked Then
-            AmountTwentyOne = CDec(Math.Round(Convert.ToDecimal(LargeHolesTextBox.Text) * 2.24 * Quantity, 2).ToString("0.00"))
-            LargeHolesCostLabel.Text = AmountTwentyOne
+        If chkusluga2.Checked Then
+            AmountTwentyOne = CDec(Math.Round(Convert.ToDecimal(txtusluga2.Text) * 2.24 * Quantity, 2).ToString("0.00"))
+            lblusluga2.Text = AmountTwentyOne
         Else
             AmountTwentyOne = 0
-            LargeHolesCostLabel.Text = AmountTwentyOne
+            lblusluga2.Text = AmountTwentyOne
         End If
 
         If SeventhOptionCheckBox.Checked Then
             ' The hole, hinge and rivet-nut options scale with AmountTwelve, the frame quantity,
             ' while the glass-hole options scale with Quantity.
             AmountTwentyTwo = CDec(Math.Round(Convert.ToDecimal(ThirdFocusInputBox.Text) * 2.27 * AmountTwelve, 2).ToString("0.00"))
-            ProfileHolesCostLabel.Text = AmountTwentyTwo
+            lblusluga3.Text = AmountTwentyTwo
         Else
             AmountTwentyTwo = 0
-            ProfileHolesCostLabel.Text = AmountTwentyTwo
+            lblusluga3.Text = AmountTwentyTwo
         End If
 
         If SixthOptionCheckBox.Checked Then
-            AmountTwentyThree = CDec(Math.Round(Convert.ToDecimal(HingeHolesTextBox.Text) * 3.75 * AmountTwelve, 2).ToString("0.00"))
+            AmountTwentyThree = CDec(Math.Round(Convert.ToDecimal(txtusluga4.Text) * 3.75 * AmountTwelve, 2).ToString("0.00"))
             RefundLabel.Text = AmountTwentyThree
         Else
             AmountTwentyThree = 0
             RefundLabel.Text = AmountTwentyThree
         End If
 
-        If RivetNutsCheckBox.Checked Then
-            AmountTwentyFour = CDec(Math.Round(Convert.ToDecimal(RivetNutsTextBox.Text) * 0.29 * AmountTwelve, 2).ToString("0.00"))
-            RivetNutsCostLabel.Text = AmountTwentyFour
+        If chkusluga5.Checked Then
+            AmountTwentyFour = CDec(Math.Round(Convert.ToDecimal(txtusluga5.Text) * 0.29 * AmountTwelve, 2).ToString("0.00"))
+            lblusluga5.Text = AmountTwentyFour
         Else
             AmountTwentyFour = 0
-            RivetNutsCostLabel.Text = AmountTwentyFour
+            lblusluga5.Text = AmountTwentyFour
         End If
 
         If FourthOptionCheckBox.Checked Then
@@ -92,10 +90,10 @@ Partial Public Class CalculatorForm
         If ThirdOptionCheckBox.Checked Then
             ' This cost is charged per square metre of total area.
             AmountTwentySix = CDec(Math.Round(Convert.ToDecimal(FirstKeyInputBox.Text) * 17.45, 2).ToString("0.00"))
-            ThirdOptionCostLabel.Text = AmountTwentySix
+            lblusluga7.Text = AmountTwentySix
         Else
             AmountTwentySix = 0
-            ThirdOptionCostLabel.Text = AmountTwentySix
+            lblusluga7.Text = AmountTwentySix
         End If
 
         If SecondOptionCheckBox.Checked Then
@@ -116,8 +114,8 @@ Partial Public Class CalculatorForm
             CarrierLabel.Text = AmountTwentyEight
         End If
 
-        If AreaOptionCheckBox.Checked Then
-            AmountTwentyNine = CDec(Math.Round(Convert.ToDecimal(SurfaceAreaTextBox.Text) * 272.0, 2).ToString("0.00"))
+        If chkusluga10.Checked Then
+            AmountTwentyNine = CDec(Math.Round(Convert.ToDecimal(txtusluga10.Text) * 272.0, 2).ToString("0.00"))
             TotalLabel2.Text = AmountTwentyNine
         Else
             AmountTwentyNine = 0
@@ -134,30 +132,30 @@ Partial Public Class CalculatorForm
 
         ' This is the sum of all eleven extras; an unticked option adds 0.
         AmountThirtyOne = SmallHolesCost + AmountTwentyOne + AmountTwentyTwo + AmountTwentyThree + AmountTwentyFour + AmountTwentyFive + AmountTwentySix + AmountTwentySeven + AmountTwentyEight + AmountTwentyNine + AmountThirty
-        TotalLabel.Text = AmountThirtyOne
+        lbluslugiw.Text = AmountThirtyOne
         ExtrasTotal = AmountThirtyOne
-        If TotalLabel.Text = "" Then
+        If lbluslugiw.Text = "" Then
             AmountThirtyOne = 0
         End If
         ExtrasTotal = AmountThirtyOne
 
         If CalculationMode = 1 Then
             AmountOne = 0
-            Quantity = Convert.ToDecimal(FrameQuantityTextBox.Text)
-            AmountTwelve = Convert.ToDecimal(FrameQuantityTextBox.Text)
+            Quantity = Convert.ToDecimal(txtprofil3.Text)
+            AmountTwelve = Convert.ToDecimal(txtprofil3.Text)
             ' BaseRate must be non-zero, because the frame cost is divided by it.
-            TimeLabel.Text = Math.Round(CalculateFrameCost(ProfileType, WidthMm, HeightMm, AmountTwelve, PanelCount, LeafCount) * MarginRatio / BaseRate, 2).ToString("0.00")
-            FrameQuantityLabel.Text = FrameQuantityTextBox.Text
+            TimeLabel.Text = Math.Round(CalculateCycleTime(ProfileType, WidthMm, HeightMm, AmountTwelve, PanelCount, LeafCount) * MarginRatio / BaseRate, 2).ToString("0.00")
+            lblprofili.Text = txtprofil3.Text
             ' The unit price is parsed back from its rounded text, so the line total uses the
             ' displayed price; 123.46 x 3 = 370.38.
-            BaseCostLabel.Text = Math.Round((Convert.ToDecimal(TimeLabel.Text) * Convert.ToDecimal(FrameQuantityLabel.Text)), 2).ToString("0.00")
+            lblprofilw.Text = Math.Round((Convert.ToDecimal(TimeLabel.Text) * Convert.ToDecimal(lblprofili.Text)), 2).ToString("0.00")
             AmountTwo = Convert.ToDecimal(TimeLabel.Text)
             If ProfileCode = "I" Then
                 '1SZT.
-                GlazingPriceLabel.Text = Math.Round(BaseRate * (SurfaceWeight * 1.3 * GlassRate + Perimeter * 1.69 + 2.2 + Perimeter * 1) * 1.629009 * MarkupRatio, 2)
+                lblszkloc.Text = Math.Round(BaseRate * (SurfaceWeight * 1.3 * UnitPrice + Perimeter * 1.69 + 2.2 + Perimeter * 1) * 1.629009 * MarkupRatio, 2)
             ElseIf ProfileCode = "J" Then
                 '2SZT.
-                GlazingPriceLabel.Text = Math.Round(BaseRate * (SurfaceWeight * 1.3 * GlassRate + Perimeter * 1.69 + 1.1 + Perimeter * 1) * 1.629009 * MarkupRatio, 2)
+                lblszkloc.Text = Math.Round(BaseRate * (SurfaceWeight * 1.3 * UnitPrice + Perimeter * 1.69 + 1.1 + Perimeter * 1) * 1.629009 * MarkupRatio, 2)
             Else
                 ' The segmented formula adds up the perimeters of all (LeafCount+1) x
                 ' (PanelCount+1) panes; 900 x 2100 mm with LeafCount 1 and PanelCount 0 gives
@@ -165,23 +163,23 @@ Partial Public Class CalculatorForm
                 ' first profile entry is not selected, and it does not use BaseRate.
                 If (PanelCount + LeafCount > 0) And ProfileComboBox.SelectedIndex <> 0 Then
                     'CIEŚNIOPOŁ.
-                    GlazingPriceLabel.Text = Math.Round((((AmountSixteen / 1000 / (LeafCount + 1) + OpeningWidth / 1000 / (PanelCount + 1)) * 2 * ((LeafCount + 1) * (PanelCount + 1))) * 3.0 + SurfaceWeight * 1.3 * GlassRate / 1.514) * 1.21 / 0.8 / 0.75 / 0.8 * MarkupRatio, 2)
+                    lblszkloc.Text = Math.Round((((AmountSixteen / 1000 / (LeafCount + 1) + OpeningWidth / 1000 / (PanelCount + 1)) * 2 * ((LeafCount + 1) * (PanelCount + 1))) * 3.0 + SurfaceWeight * 1.3 * UnitPrice / 1.514) * 1.21 / 0.8 / 0.75 / 0.8 * MarkupRatio, 2)
                 Else
                     'ZWYKŁY.
-                    GlazingPriceLabel.Text = Math.Round(BaseRate * (SurfaceWeight * 1.3 * GlassRate + Perimeter * 1.69 + 1.22) * 1.629009 * MarkupRatio, 2)
+                    lblszkloc.Text = Math.Round(BaseRate * (SurfaceWeight * 1.3 * UnitPrice + Perimeter * 1.69 + 1.22) * 1.629009 * MarkupRatio, 2)
                 End If
             End If
-            GlazingQuantityLabel.Text = FirstValueTextBox.Text
-            EmailLabel.Text = Math.Round((Convert.ToDecimal(GlazingPriceLabel.Text) * Convert.ToDecimal(GlazingQuantityLabel.Text)), 2).ToString("0.00")
-            AmountThree = Convert.ToDecimal(GlazingPriceLabel.Text)
+            lblszkloi.Text = FirstValueTextBox.Text
+            EmailLabel.Text = Math.Round((Convert.ToDecimal(lblszkloc.Text) * Convert.ToDecimal(lblszkloi.Text)), 2).ToString("0.00")
+            AmountThree = Convert.ToDecimal(lblszkloc.Text)
             ' If the sum fails, AmountOne keeps the 0 set above, and 0.00 is shown.
             Try
-                AmountOne = Math.Round(Convert.ToDecimal(BaseCostLabel.Text) + Convert.ToDecimal(EmailLabel.Text) + AmountThirtyOne, 2)
+                AmountOne = Math.Round(Convert.ToDecimal(lblprofilw.Text) + Convert.ToDecimal(EmailLabel.Text) + AmountThirtyOne, 2)
             Catch ex As Exception
             End Try
             HintLabel.Text = AmountOne.ToString("0.00") + " zł"
             ' The gross total is the net total times 1.23; 1000.00 becomes 1230.00.
-            GrossTotalLabel.Text = Math.Round(AmountOne * 1.23, 2).ToString("0.00") + " zł"
+            lblbrutto.Text = Math.Round(AmountOne * 1.23, 2).ToString("0.00") + " zł"
         End If
 
         ' This mode prices the frame only. Quantity is set to 0, so on the next click the extras
@@ -189,15 +187,15 @@ Partial Public Class CalculatorForm
         If CalculationMode = 2 Then
             AmountOne = 0
             Quantity = 0
-            AmountTwelve = Convert.ToDecimal(FrameQuantityTextBox.Text)
-            TimeLabel.Text = Math.Round(CalculateFrameCost(ProfileType, WidthMm, HeightMm, AmountTwelve, PanelCount, LeafCount) * MarginRatio / BaseRate, 2).ToString("0.00")
-            FrameQuantityLabel.Text = FrameQuantityTextBox.Text
-            BaseCostLabel.Text = Math.Round((Convert.ToDecimal(TimeLabel.Text) * Convert.ToDecimal(FrameQuantityLabel.Text)), 2).ToString("0.00")
+            AmountTwelve = Convert.ToDecimal(txtprofil3.Text)
+            TimeLabel.Text = Math.Round(CalculateCycleTime(ProfileType, WidthMm, HeightMm, AmountTwelve, PanelCount, LeafCount) * MarginRatio / BaseRate, 2).ToString("0.00")
+            lblprofili.Text = txtprofil3.Text
+            lblprofilw.Text = Math.Round((Convert.ToDecimal(TimeLabel.Text) * Convert.ToDecimal(lblprofili.Text)), 2).ToString("0.00")
             AmountTwo = Convert.ToDecimal(TimeLabel.Text)
             AmountThree = 0
-            AmountOne = Math.Round(Convert.ToDecimal(BaseCostLabel.Text) + AmountThirtyOne, 2)
+            AmountOne = Math.Round(Convert.ToDecimal(lblprofilw.Text) + AmountThirtyOne, 2)
             HintLabel.Text = AmountOne.ToString("0.00") + " zł"
-            GrossTotalLabel.Text = Math.Round(AmountOne * 1.23, 2).ToString("0.00") + " zł"
+            lblbrutto.Text = Math.Round(AmountOne * 1.23, 2).ToString("0.00") + " zł"
         End If
 
         ' This mode prices glazing only. AmountTwelve is set to 0, so on the next click the extras
@@ -208,32 +206,32 @@ Partial Public Class CalculatorForm
             AmountTwelve = 0
             Quantity = Convert.ToDecimal(FirstValueTextBox.Text)
             'WSPORNIK (1 SZT.)
-            GlazingPriceLabel.Text = Math.Round(BaseRate * (SurfaceWeight * 1.3 * GlassRate + Perimeter * 0.59 + 1.62) * 1.7933 / 1 * MarkupRatio, 2)
-            GlazingQuantityLabel.Text = FirstValueTextBox.Text
-            EmailLabel.Text = Math.Round((Convert.ToDecimal(GlazingPriceLabel.Text) * Convert.ToDecimal(GlazingQuantityLabel.Text)), 2).ToString("0.00")
-            AmountThree = Convert.ToDecimal(GlazingPriceLabel.Text)
+            lblszkloc.Text = Math.Round(BaseRate * (SurfaceWeight * 1.3 * UnitPrice + Perimeter * 0.59 + 1.62) * 1.7933 / 1 * MarkupRatio, 2)
+            lblszkloi.Text = FirstValueTextBox.Text
+            EmailLabel.Text = Math.Round((Convert.ToDecimal(lblszkloc.Text) * Convert.ToDecimal(lblszkloi.Text)), 2).ToString("0.00")
+            AmountThree = Convert.ToDecimal(lblszkloc.Text)
             AmountFour = 0
             AmountOne = Math.Round(Convert.ToDecimal(EmailLabel.Text) + AmountThirtyOne, 2)
             HintLabel.Text = AmountOne.ToString("0.00") + " zł"
-            GrossTotalLabel.Text = Math.Round(AmountOne * 1.23, 2).ToString("0.00") + " zł"
+            lblbrutto.Text = Math.Round(AmountOne * 1.23, 2).ToString("0.00") + " zł"
         End If
 
         Dim firstDiscount, secondDiscount As Decimal
 
         ' When both codes are zero, neither discount is computed and fixed no-discount text is
         ' shown.
-        If FirstDiscountCode <> 0 Or SecondDiscountCode <> 0 Then
+        If MarginPercent <> 0 Or MarkupPercent <> 0 Then
 
-            If FirstDiscountCode <> 0 Then
+            If MarginPercent <> 0 Then
                 ' MarginRatio is overwritten here, which changes the frame unit price on the next
                 ' calculation. The discount is recovered from the discounted line total: at 10%
                 ' the ratio is 0.9, so 900.00 / 0.9 - 900.00 = 100.00. The percent must stay below
                 ' 100, or the ratio becomes zero.
                 MarginRatio = (100 - Convert.ToDecimal(DiscountPercentBox.Text)) / 100
-                firstDiscount = Math.Round(CDec(BaseCostLabel.Text / MarginRatio - Convert.ToDecimal(BaseCostLabel.Text)), 2)
+                firstDiscount = Math.Round(CDec(lblprofilw.Text / MarginRatio - Convert.ToDecimal(lblprofilw.Text)), 2)
             End If
 
-            If SecondDiscountCode <> 0 Then
+            If MarkupPercent <> 0 Then
                 MarkupRatio = (100 - Convert.ToDecimal(MarkupPercentTextBox.Text)) / 100
                 ' This is the same back-calculation for the glazing total, using MarkupRatio; the
                 ' glazing price uses that ratio on the next click.
@@ -242,12 +240,12 @@ Partial Public Class CalculatorForm
 
             ' Index 1 reports only the frame discount and index 2 only the glazing discount; any
             ' other index reports their sum.
-            If DiscountModeComboBox.SelectedIndex = 1 Then
-                PriceText = "(Wycena zawiera rabat w kwocie: " & firstDiscount.ToString("0.00") & " zł netto. Kod: " & FirstDiscountCode & ":" & SecondDiscountCode & ")"
-            ElseIf DiscountModeComboBox.SelectedIndex = 2 Then
-                PriceText = "(Wycena zawiera rabat w kwocie: " & secondDiscount.ToString("0.00") & " zł netto. Kod: " & FirstDiscountCode & ":" & SecondDiscountCode & ")"
+            If combowycena1.SelectedIndex = 1 Then
+                PriceText = "(Wycena zawiera rabat w kwocie: " & firstDiscount.ToString("0.00") & " zł netto. Kod: " & MarginPercent & ":" & MarkupPercent & ")"
+            ElseIf combowycena1.SelectedIndex = 2 Then
+                PriceText = "(Wycena zawiera rabat w kwocie: " & secondDiscount.ToString("0.00") & " zł netto. Kod: " & MarginPercent & ":" & MarkupPercent & ")"
             Else
-                PriceText = "(Wycena zawiera rabat w kwocie: " & (firstDiscount + secondDiscount).ToString("0.00") & " zł netto. Kod: " & FirstDiscountCode & ":" & SecondDiscountCode & ")"
+                PriceText = "(Wycena zawiera rabat w kwocie: " & (firstDiscount + secondDiscount).ToString("0.00") & " zł netto. Kod: " & MarginPercent & ":" & MarkupPercent & ")"
             End If
 
         Else : PriceText = "(Wycena bez rabatu. Kod: 00:00.)"
@@ -263,13 +261,13 @@ Partial Public Class CalculatorForm
         ' The counts are seeded with "0" so that they parse on the first calculation.
         SixthFocusInputBox.Text = "0"
         PriceTextBox.Text = "0"
-        Me.Text = "Firma Przykładowa Sp. z o.o., ul. Przykładowa 1, 00-000 Miasto  //  Kalkulator wyceny drzwi aluminiowych " & VersionText
-        VariantComboBox.SelectedIndex = 0
+        Me.Text = "Firma Przykładowa Sp. z o.o., ul. Przykładowa 1, 00-000 Miasto  //  Kalkulator wyceny drzwi aluminiowych " & VersionSuffix
+        ComboProfil.SelectedIndex = 0
         SelectorComboBox.SelectedIndex = 0
         ' Changing the profile index from its initial value raises its SelectedIndexChanged
         ' handler, which resets the counts and calculates twice.
         ProfileComboBox.SelectedIndex = 0
-        DiscountModeComboBox.SelectedIndex = 0
+        combowycena1.SelectedIndex = 0
         ' This fills every label before the first user input.
         CalculateButton.PerformClick()
     End Sub
@@ -278,20 +276,20 @@ Partial Public Class CalculatorForm
         If AmountTextBox.Text <> "" Then
             ' An empty box is skipped, so clearing it keeps the previous width. The charge uses
             ' the ProfileCode current at the time of typing.
-            ChargeLabel.Text = CalculateCharge(ProfileCode, Convert.ToDecimal(AmountTextBox.Text))
+            txtszklo1.Text = CalculateCharge(ProfileCode, Convert.ToDecimal(AmountTextBox.Text))
             WidthMm = Convert.ToDecimal(AmountTextBox.Text)
         End If
     End Sub
-    Private Sub OnHeightChanged2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeightTextBox.TextChanged
-        If HeightTextBox.Text <> "" Then
-            SecondValueTextBox.Text = CalculateDiscount(ProfileCode, Convert.ToDecimal(HeightTextBox.Text))
-            HeightMm = Convert.ToDecimal(HeightTextBox.Text)
+    Private Sub OnHeightChanged2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeightInputTextBox.TextChanged
+        If HeightInputTextBox.Text <> "" Then
+            SecondValueTextBox.Text = CalculateDiscount(ProfileCode, Convert.ToDecimal(HeightInputTextBox.Text))
+            HeightMm = Convert.ToDecimal(HeightInputTextBox.Text)
         End If
     End Sub
     Private Sub OnEmptyEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchTextBox.TextChanged
     End Sub
 
-    Private Sub OnShowSummaryClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowSummaryButton.Click
+    Private Sub OnShowSummaryClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfirmButton.Click
         Dim message As String = ""
         Dim smallHoles As String = ""
         Dim largeHoles As String = ""
@@ -305,11 +303,11 @@ Partial Public Class CalculatorForm
         message = "Brak informacji o:" & vbLf
 
         ' A quantity of 0 with its option ticked counts as missing information.
-        If SmallHolesTextBox.Text = 0 And NinthOptionCheckBox.Checked = True Then
+        If txtusluga1.Text = 0 And NinthOptionCheckBox.Checked = True Then
             smallHoles = " - ilości otworów do Ø20 mm w szkle"
             hasErrors = 1
         End If
-        If LargeHolesTextBox.Text = 0 And LargeHolesCheckBox.Checked = True Then
+        If txtusluga2.Text = 0 And chkusluga2.Checked = True Then
             largeHoles = vbLf & " - ilości otworów od Ø20 mm w szkle"
             hasErrors = 1
         End If
@@ -317,11 +315,11 @@ Partial Public Class CalculatorForm
             profileHoles = vbLf & " - ilości otworów w profilu"
             hasErrors = 1
         End If
-        If HingeHolesTextBox.Text = 0 And SixthOptionCheckBox.Checked = True Then
+        If txtusluga4.Text = 0 And SixthOptionCheckBox.Checked = True Then
             hingeHoles = vbLf & " - ilości otworów pod zawiasy"
             hasErrors = 1
         End If
-        If RivetNutsTextBox.Text = 0 And RivetNutsCheckBox.Checked Then
+        If txtusluga5.Text = 0 And chkusluga5.Checked Then
             rivetNuts = vbLf & " - ilości nitonakrętek"
             hasErrors = 1
         End If
@@ -335,28 +333,28 @@ Partial Public Class CalculatorForm
             ' When the user confirms with OK, the options with zero quantity are unticked before
             ' the summary opens. Cancel leaves the summary closed.
             If MsgBox(message, MsgBoxStyle.OkCancel, "UWAGA! BŁĘDY") = MsgBoxResult.Ok Then
-                If SmallHolesTextBox.Text = 0 And NinthOptionCheckBox.Checked = True Then
+                If txtusluga1.Text = 0 And NinthOptionCheckBox.Checked = True Then
                     NinthOptionCheckBox.Checked = False
                 End If
-                If LargeHolesTextBox.Text = 0 And LargeHolesCheckBox.Checked = True Then
-                    LargeHolesCheckBox.Checked = False
+                If txtusluga2.Text = 0 And chkusluga2.Checked = True Then
+                    chkusluga2.Checked = False
                 End If
                 If ThirdFocusInputBox.Text = 0 And SeventhOptionCheckBox.Checked = True Then
                     SeventhOptionCheckBox.Checked = False
                 End If
-                If HingeHolesTextBox.Text = 0 And SixthOptionCheckBox.Checked = True Then
+                If txtusluga4.Text = 0 And SixthOptionCheckBox.Checked = True Then
                     SixthOptionCheckBox.Checked = False
                 End If
-                If RivetNutsTextBox.Text = 0 And RivetNutsCheckBox.Checked = True Then
-                    RivetNutsCheckBox.Checked = False
+                If txtusluga5.Text = 0 And chkusluga5.Checked = True Then
+                    chkusluga5.Checked = False
                 End If
                 If CodeTextBox.Text = 0 And FirstOptionCheckBox.Checked = True Then
                     FirstOptionCheckBox.Checked = False
                 End If
-                My.Forms.SummaryForm.Show()
+                My.Forms.PrintSettingsForm.Show()
             End If
         Else
-            My.Forms.SummaryForm.Show()
+            My.Forms.PrintSettingsForm.Show()
         End If
     End Sub
     Private Sub OnResetClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfileComboBox.SelectedIndexChanged

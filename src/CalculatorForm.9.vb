@@ -12,25 +12,25 @@ Partial Public Class CalculatorForm
     ''' "0" or unchecked, so hidden options cannot feed into the price. Any other index skips all
     ''' branches but still runs the shared reset and recalculation at the end.
     ''' </summary>
-    Private Sub ApplyTypeSelection(ByVal sender As Object, ByVal e As System.EventArgs) Handles TypeComboBox.SelectedIndexChanged
-        If TypeComboBox.SelectedIndex = 0 Then 'Ramka szyby
-            ProductTypeCode = 1
-            ProductDescription = "Ramka + szkło"
-            FrameModelComboBox.Enabled = True
+    Private Sub ApplyTypeSelection(ByVal sender As Object, ByVal e As System.EventArgs) Handles combowycena1.SelectedIndexChanged
+        If combowycena1.SelectedIndex = 0 Then 'Ramka szyby
+            CalculationMode = 1
+            ItemName = "Ramka + szkło"
+            ComboProfil.Enabled = True
             AmountTextBox.Enabled = True
-            FrameSizeControl.Enabled = True
-            FrameColorControl.Enabled = True
+            HeightInputTextBox.Enabled = True
+            txtprofil3.Enabled = True
             SelectorComboBox.Enabled = True
-            GlassTypeControl.Enabled = False
+            txtszklo1.Enabled = False
             SecondValueTextBox.Enabled = False
             FirstValueTextBox.Enabled = False
-            FrameOptionsGroup.Enabled = True
-            GlassOptionsGroup.Enabled = True
+            lblramka.Enabled = True
+            lblszklo.Enabled = True
             NinthOptionCheckBox.Enabled = True
-            EighthOptionCheckBox.Enabled = True
+            chkusluga2.Enabled = True
             SeventhOptionCheckBox.Enabled = True
             SixthOptionCheckBox.Enabled = True
-            FifthOptionCheckBox.Enabled = True
+            chkusluga5.Enabled = True
             FourthOptionCheckBox.Enabled = True
             ThirdOptionCheckBox.Enabled = True
             SecondOptionCheckBox.Enabled = True
@@ -40,23 +40,23 @@ Partial Public Class CalculatorForm
             CodeTextBox.Text = "0"
             CarrierLabel.Enabled = False
             CarrierLabel.Text = "0"
-            TenthOptionCheckBox.Enabled = True
-            TenthOptionCheckBox.Checked = 0
+            chkusluga10.Enabled = True
+            chkusluga10.Checked = 0
 
-            LengthTextBox.Enabled = False
+            txtusluga10.Enabled = False
             TotalLabel2.Enabled = False
             StandardCheckBox.Enabled = True
             StandardCheckBox.Checked = 0
             QuantityTextBox.Enabled = False
             InfoLabel.Enabled = False
             ThirteenthCaptionLabel.Enabled = True
-            OptionsPanel.Enabled = True
+            lblrabat2.Enabled = True
             DiscountPercentBox.Enabled = True
             MarkupPercentTextBox.Enabled = True
 
             ' DetailsGroupBox is only switched on here, and only for the first frame model; for
             ' other models it keeps its current state.
-            If FrameModelComboBox.SelectedIndex = 0 Then
+            If ComboProfil.SelectedIndex = 0 Then
                 DetailsGroupBox.Enabled = True
             End If
             ' The integer 0 is converted implicitly, so the box shows "0".
@@ -66,36 +66,36 @@ Partial Public Class CalculatorForm
             MarkupPercent = 0
             ExtraAmount = 0
         End If
-        If TypeComboBox.SelectedIndex = 1 Then 'Plastik
-            ProductTypeCode = 2
-            FrameModelComboBox.Enabled = True
+        If combowycena1.SelectedIndex = 1 Then 'Plastik
+            CalculationMode = 2
+            ComboProfil.Enabled = True
             AmountTextBox.Enabled = True
-            FrameSizeControl.Enabled = True
-            FrameColorControl.Enabled = True
+            HeightInputTextBox.Enabled = True
+            txtprofil3.Enabled = True
             SelectorComboBox.Enabled = False
-            GlassTypeControl.Enabled = False
+            txtszklo1.Enabled = False
             SecondValueTextBox.Enabled = False
             FirstValueTextBox.Enabled = False
-            FrameOptionsGroup.Enabled = True
-            GlassOptionsGroup.Enabled = False
-            GlassInfoLabel1.Text = "- - -"
-            GlassInfoLabel2.Text = "- - -"
+            lblramka.Enabled = True
+            lblszklo.Enabled = False
+            lblszkloc.Text = "- - -"
+            lblszkloi.Text = "- - -"
             EmailLabel.Text = "- - -"
             NinthOptionCheckBox.Enabled = False
             NinthOptionCheckBox.Checked = 0
-            GlassValueBox1.Enabled = False
-            GlassValueBox1.Text = "0"
+            txtusluga1.Enabled = False
+            txtusluga1.Text = "0"
             LedgerLabel.Enabled = False
             LedgerLabel.Text = "0"
-            EighthOptionCheckBox.Enabled = False
-            EighthOptionCheckBox.Checked = 0
-            GlassValueBox2.Enabled = False
-            GlassValueBox2.Text = "0"
-            GlassValueBox3.Enabled = False
-            GlassValueBox3.Text = "0"
+            chkusluga2.Enabled = False
+            chkusluga2.Checked = 0
+            txtusluga2.Enabled = False
+            txtusluga2.Text = "0"
+            lblusluga2.Enabled = False
+            lblusluga2.Text = "0"
             SeventhOptionCheckBox.Enabled = True
             SixthOptionCheckBox.Enabled = True
-            FifthOptionCheckBox.Enabled = True
+            chkusluga5.Enabled = True
             FourthOptionCheckBox.Enabled = False
             FourthOptionCheckBox.Checked = 0
             SecondKeyInputBox.Enabled = False
@@ -106,8 +106,8 @@ Partial Public Class CalculatorForm
             ThirdOptionCheckBox.Checked = 0
             FirstKeyInputBox.Enabled = False
             FirstKeyInputBox.Text = "0"
-            OptionValueBox.Enabled = False
-            OptionValueBox.Text = "0"
+            lblusluga7.Enabled = False
+            lblusluga7.Text = "0"
             SecondOptionCheckBox.Enabled = False
             SecondOptionCheckBox.Checked = 0
             SearchTextBox.Enabled = False
@@ -120,11 +120,11 @@ Partial Public Class CalculatorForm
             CodeTextBox.Text = "0"
             CarrierLabel.Enabled = False
             CarrierLabel.Text = "0"
-            TenthOptionCheckBox.Enabled = False
-            TenthOptionCheckBox.Checked = 0
+            chkusluga10.Enabled = False
+            chkusluga10.Checked = 0
 
-            LengthTextBox.Enabled = False
-            LengthTextBox.Text = "0"
+            txtusluga10.Enabled = False
+            txtusluga10.Text = "0"
             TotalLabel2.Enabled = False
             TotalLabel2.Text = "0"
             StandardCheckBox.Enabled = False
@@ -134,11 +134,11 @@ Partial Public Class CalculatorForm
             InfoLabel.Enabled = False
             InfoLabel.Text = "0"
             ThirteenthCaptionLabel.Enabled = True
-            OptionsPanel.Enabled = False
+            lblrabat2.Enabled = False
             DiscountPercentBox.Enabled = True
             MarkupPercentTextBox.Enabled = False
 
-            If FrameModelComboBox.SelectedIndex = 0 Then
+            If ComboProfil.SelectedIndex = 0 Then
                 DetailsGroupBox.Enabled = True
             End If
             DiscountPercentBox.Text = 0
@@ -149,57 +149,57 @@ Partial Public Class CalculatorForm
             MarkupPercent = 0
             MarkupRatio = 1
         End If
-        If TypeComboBox.SelectedIndex = 2 Then 'szyba
-            ProductTypeCode = 3
-            ProductDescription = "Szkło"
-            FrameModelComboBox.Enabled = False
+        If combowycena1.SelectedIndex = 2 Then 'szyba
+            CalculationMode = 3
+            ItemName = "Szkło"
+            ComboProfil.Enabled = False
             AmountTextBox.Enabled = False
-            FrameSizeControl.Enabled = False
-            FrameColorControl.Enabled = False
+            HeightInputTextBox.Enabled = False
+            txtprofil3.Enabled = False
             SelectorComboBox.Enabled = True
-            GlassTypeControl.Enabled = True
+            txtszklo1.Enabled = True
             SecondValueTextBox.Enabled = True
             FirstValueTextBox.Enabled = True
-            FrameOptionsGroup.Enabled = False
+            lblramka.Enabled = False
             TimeLabel.Text = "- - -"
-            FrameInfoLabel1.Text = "- - -"
-            FrameInfoLabel2.Text = "- - -"
-            GlassOptionsGroup.Enabled = True
+            lblprofili.Text = "- - -"
+            lblprofilw.Text = "- - -"
+            lblszklo.Enabled = True
             NinthOptionCheckBox.Enabled = True
-            EighthOptionCheckBox.Enabled = True
+            chkusluga2.Enabled = True
             SeventhOptionCheckBox.Enabled = False
             SeventhOptionCheckBox.Checked = 0
             ThirdFocusInputBox.Enabled = False
             ThirdFocusInputBox.Text = "0"
-            FrameValueBox1.Enabled = False
-            FrameValueBox1.Text = "0"
+            lblusluga3.Enabled = False
+            lblusluga3.Text = "0"
             SixthOptionCheckBox.Enabled = False
             SixthOptionCheckBox.Checked = 0
-            FrameValueBox2.Enabled = False
-            FrameValueBox2.Text = "0"
+            txtusluga4.Enabled = False
+            txtusluga4.Text = "0"
             RefundLabel.Enabled = False
             RefundLabel.Text = "0"
-            FifthOptionCheckBox.Enabled = False
-            FifthOptionCheckBox.Checked = 0
-            FrameValueBox3.Enabled = False
-            FrameValueBox3.Text = "0"
-            FrameValueBox4.Enabled = False
-            FrameValueBox4.Text = "0"
+            chkusluga5.Enabled = False
+            chkusluga5.Checked = 0
+            txtusluga5.Enabled = False
+            txtusluga5.Text = "0"
+            lblusluga5.Enabled = False
+            lblusluga5.Text = "0"
             FourthOptionCheckBox.Enabled = True
             ThirdOptionCheckBox.Enabled = True
             SecondOptionCheckBox.Enabled = True
             FirstOptionCheckBox.Enabled = True
-            TenthOptionCheckBox.Enabled = True
-            TenthOptionCheckBox.Checked = 0
+            chkusluga10.Enabled = True
+            chkusluga10.Checked = 0
 
-            LengthTextBox.Enabled = False
+            txtusluga10.Enabled = False
             TotalLabel2.Enabled = False
             StandardCheckBox.Enabled = True
             StandardCheckBox.Checked = 0
             QuantityTextBox.Enabled = False
             InfoLabel.Enabled = False
             ThirteenthCaptionLabel.Enabled = False
-            OptionsPanel.Enabled = True
+            lblrabat2.Enabled = True
             DiscountPercentBox.Enabled = False
             MarkupPercentTextBox.Enabled = True
             ' Glass has no frame details, so the group is always disabled here, whatever the model
@@ -215,7 +215,7 @@ Partial Public Class CalculatorForm
         ' These two fields are reset for every type, including an index that matched no branch.
         SixthFocusInputBox.Text = "0"
         PriceTextBox.Text = "0"
-        FrameModelComboBox.Select()
+        ComboProfil.Select()
         ' Any exception from the recalculation is discarded, so a type switch always keeps the
         ' control states set above.
         Try
@@ -264,7 +264,7 @@ Partial Public Class CalculatorForm
     ''' Every typed character is rejected here. Together with the KeyDown handler that blocks
     ''' Backspace and Delete, this text cannot be changed from the keyboard.
     ''' </summary>
-    Private Sub IgnoreLengthKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LengthTextBox.KeyPress
+    Private Sub IgnoreLengthKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtusluga10.KeyPress
         e.Handled = True
     End Sub
     Private Sub IgnoreQuantityKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QuantityTextBox.KeyPress
@@ -312,7 +312,7 @@ Partial Public Class CalculatorForm
             e.SuppressKeyPress = True
         End If
     End Sub
-    Private Sub BlockLengthDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LengthTextBox.KeyDown
+    Private Sub BlockLengthDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtusluga10.KeyDown
         If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
             e.SuppressKeyPress = True
         End If
@@ -350,7 +350,7 @@ Partial Public Class CalculatorForm
     ''' KeyData must equal Keys.Delete exactly, so Delete combined with a modifier key is not
     ''' matched.
     ''' </summary>
-    Private Sub BlockDeleteKeyData(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FrameModelComboBox.KeyDown
+    Private Sub BlockDeleteKeyData(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboProfil.KeyDown
         If e.KeyData = Keys.Delete Then
             e.Handled = True
         End If

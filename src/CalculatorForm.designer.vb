@@ -17,7 +17,7 @@ Partial Class CalculatorForm
         Me.HintLabel = New System.Windows.Forms.Label()
         Me.Label45 = New System.Windows.Forms.Label()
         Me.Label35 = New System.Windows.Forms.Label()
-        Me.txtprofil2 = New System.Windows.Forms.TextBox()
+        Me.HeightInputTextBox = New System.Windows.Forms.TextBox()
         Me.AmountTextBox = New System.Windows.Forms.TextBox()
         Me.lbluslugii = New System.Windows.Forms.Label()
         Me.lblszkloi = New System.Windows.Forms.Label()
@@ -26,7 +26,7 @@ Partial Class CalculatorForm
         Me.DetailsGroup = New System.Windows.Forms.GroupBox()
         Me.FourteenthCaptionLabel = New System.Windows.Forms.Label()
         Me.lblszkloc = New System.Windows.Forms.Label()
-        Me.txtrabat1 = New System.Windows.Forms.TextBox()
+        Me.DiscountPercentBox = New System.Windows.Forms.TextBox()
         Me.ContactGroup = New System.Windows.Forms.GroupBox()
         Me.combowycena1 = New System.Windows.Forms.ComboBox()
         Me.ErrorLabel = New System.Windows.Forms.Label()
@@ -45,7 +45,7 @@ Partial Class CalculatorForm
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.NineteenthCaptionLabel = New System.Windows.Forms.Label()
         Me.EighteenthCaptionLabel = New System.Windows.Forms.Label()
-        Me.txtrabat2 = New System.Windows.Forms.TextBox()
+        Me.MarkupPercentTextBox = New System.Windows.Forms.TextBox()
         Me.EleventhCaptionLabel = New System.Windows.Forms.Label()
         Me.lblrabat2 = New System.Windows.Forms.Label()
         Me.ThirteenthCaptionLabel = New System.Windows.Forms.Label()
@@ -128,9 +128,9 @@ Partial Class CalculatorForm
         Me.SixthFocusInputBox = New System.Windows.Forms.TextBox()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
-        Me.BTN_ZERO = New System.Windows.Forms.Button()
+        Me.CalculateButton = New System.Windows.Forms.Button()
         Me.LogoPictureBox = New System.Windows.Forms.PictureBox()
-        Me.ToolTip = New System.Windows.Forms.ToolTip(Me._components)
+        Me.MainToolTip = New System.Windows.Forms.ToolTip(Me._components)
         Me.Label28 = New System.Windows.Forms.Label()
         Me.TwentyFirstCaptionLabel = New System.Windows.Forms.Label()
         Me.Label31 = New System.Windows.Forms.Label()
@@ -241,13 +241,13 @@ Partial Class CalculatorForm
         '
         'txtprofil2
         '
-        Me.txtprofil2.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.txtprofil2.Location = New System.Drawing.Point(170, 53)
-        Me.txtprofil2.Name = "txtprofil2"
-        Me.txtprofil2.Size = New System.Drawing.Size(135, 19)
-        Me.txtprofil2.TabIndex = 12
-        Me.txtprofil2.Text = "300"
-        Me.txtprofil2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.HeightInputTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.HeightInputTextBox.Location = New System.Drawing.Point(170, 53)
+        Me.HeightInputTextBox.Name = "txtprofil2"
+        Me.HeightInputTextBox.Size = New System.Drawing.Size(135, 19)
+        Me.HeightInputTextBox.TabIndex = 12
+        Me.HeightInputTextBox.Text = "300"
+        Me.HeightInputTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'AmountTextBox
         '
@@ -335,13 +335,13 @@ Partial Class CalculatorForm
         '
         'txtrabat1
         '
-        Me.txtrabat1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.txtrabat1.Location = New System.Drawing.Point(100, 44)
-        Me.txtrabat1.Name = "txtrabat1"
-        Me.txtrabat1.Size = New System.Drawing.Size(59, 21)
-        Me.txtrabat1.TabIndex = 6
-        Me.txtrabat1.Text = "0"
-        Me.txtrabat1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.DiscountPercentBox.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.DiscountPercentBox.Location = New System.Drawing.Point(100, 44)
+        Me.DiscountPercentBox.Name = "txtrabat1"
+        Me.DiscountPercentBox.Size = New System.Drawing.Size(59, 21)
+        Me.DiscountPercentBox.TabIndex = 6
+        Me.DiscountPercentBox.Text = "0"
+        Me.DiscountPercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ContactGroup
         '
@@ -398,7 +398,7 @@ Partial Class CalculatorForm
         '
         'GroupBox6
         '
-        Me.GroupBox6.Controls.Add(Me.txtprofil2)
+        Me.GroupBox6.Controls.Add(Me.HeightInputTextBox)
         Me.GroupBox6.Controls.Add(Me.StreetLabel)
         Me.GroupBox6.Controls.Add(Me.Label6)
         Me.GroupBox6.Controls.Add(Me.PostcodeLabel)
@@ -512,10 +512,10 @@ Partial Class CalculatorForm
         Me.GroupBox2.Controls.Add(Me.FourteenthCaptionLabel)
         Me.GroupBox2.Controls.Add(Me.NineteenthCaptionLabel)
         Me.GroupBox2.Controls.Add(Me.EighteenthCaptionLabel)
-        Me.GroupBox2.Controls.Add(Me.txtrabat2)
+        Me.GroupBox2.Controls.Add(Me.MarkupPercentTextBox)
         Me.GroupBox2.Controls.Add(Me.EleventhCaptionLabel)
         Me.GroupBox2.Controls.Add(Me.lblrabat2)
-        Me.GroupBox2.Controls.Add(Me.txtrabat1)
+        Me.GroupBox2.Controls.Add(Me.DiscountPercentBox)
         Me.GroupBox2.Controls.Add(Me.ThirteenthCaptionLabel)
         Me.GroupBox2.Controls.Add(Me.TenthCaptionLabel)
         Me.GroupBox2.Controls.Add(Me.lbluslugiw)
@@ -562,13 +562,13 @@ Partial Class CalculatorForm
         '
         'txtrabat2
         '
-        Me.txtrabat2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.txtrabat2.Location = New System.Drawing.Point(100, 64)
-        Me.txtrabat2.Name = "txtrabat2"
-        Me.txtrabat2.Size = New System.Drawing.Size(59, 21)
-        Me.txtrabat2.TabIndex = 22
-        Me.txtrabat2.Text = "0"
-        Me.txtrabat2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.MarkupPercentTextBox.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MarkupPercentTextBox.Location = New System.Drawing.Point(100, 64)
+        Me.MarkupPercentTextBox.Name = "txtrabat2"
+        Me.MarkupPercentTextBox.Size = New System.Drawing.Size(59, 21)
+        Me.MarkupPercentTextBox.TabIndex = 22
+        Me.MarkupPercentTextBox.Text = "0"
+        Me.MarkupPercentTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'EleventhCaptionLabel
         '
@@ -1524,13 +1524,13 @@ Partial Class CalculatorForm
         '
         'BTN_ZERO
         '
-        Me.BTN_ZERO.Font = New System.Drawing.Font("Tahoma", 11.0!, System.Drawing.FontStyle.Bold)
-        Me.BTN_ZERO.Location = New System.Drawing.Point(435, 513)
-        Me.BTN_ZERO.Name = "BTN_ZERO"
-        Me.BTN_ZERO.Size = New System.Drawing.Size(294, 51)
-        Me.BTN_ZERO.TabIndex = 106
-        Me.BTN_ZERO.Text = "PRZELICZ"
-        Me.BTN_ZERO.UseVisualStyleBackColor = True
+        Me.CalculateButton.Font = New System.Drawing.Font("Tahoma", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.CalculateButton.Location = New System.Drawing.Point(435, 513)
+        Me.CalculateButton.Name = "BTN_ZERO"
+        Me.CalculateButton.Size = New System.Drawing.Size(294, 51)
+        Me.CalculateButton.TabIndex = 106
+        Me.CalculateButton.Text = "PRZELICZ"
+        Me.CalculateButton.UseVisualStyleBackColor = True
         '
         'LogoPictureBox
         '
@@ -1587,7 +1587,7 @@ Partial Class CalculatorForm
         Me.Controls.Add(Me.TwentyFirstCaptionLabel)
         Me.Controls.Add(Me.Label31)
         Me.Controls.Add(Me.LogoPictureBox)
-        Me.Controls.Add(Me.BTN_ZERO)
+        Me.Controls.Add(Me.CalculateButton)
         Me.Controls.Add(Me.ContactGroup)
         Me.Controls.Add(Me.CancelButton)
         Me.Controls.Add(Me.ConfirmButton)

@@ -20,8 +20,6 @@ Partial Public Class CalculatorForm
 
     Friend WithEvents _seventhLabel As Label
 
-    Friend WithEvents _firstTextBox As TextBox
-
     Friend WithEvents _secondTextBox As TextBox
 
     Friend WithEvents _eighthLabel As Label
@@ -31,8 +29,6 @@ Partial Public Class CalculatorForm
     Friend WithEvents _tenthLabel As Label
 
     Friend WithEvents _eleventhLabel As Label
-
-    Friend WithEvents _detailsGroupBox As GroupBox
 
     Friend WithEvents _twelfthLabel As Label
 
@@ -264,7 +260,6 @@ Partial Public Class CalculatorForm
     ''' NullReferenceException.
     ''' </summary>
     Public TextOne As String
-    Public BuildInfo As String
     ''' <summary>
     ''' Decimal fields start at 0 and use base-10 arithmetic, so sums such as 0.1 + 0.2 come out
     ''' exact. Results beyond the Decimal range throw OverflowException.
@@ -282,19 +277,10 @@ Partial Public Class CalculatorForm
     Public TextThree As String
     Public TextFour As String
     Public TextFive As String
-    Public HeightMm As Decimal
-    Public AmountTwelve As Decimal
     Public AmountThirteen As Decimal
     Public FlagOne As Byte
-    Public ColorCode As String
     Public AmountFourteen As Decimal
     Public AmountFifteen As Decimal
-    Public AmountSixteen As Decimal
-    ''' <summary>
-    ''' Quantity is Decimal, so fractional quantities can be stored. The type does not round
-    ''' anything multiplied by it to whole units.
-    ''' </summary>
-    Public Quantity As Decimal
     Public AmountEighteen As Decimal
     Public AmountNineteen As Decimal
     Private _extraAmountOne As Decimal
@@ -313,20 +299,12 @@ Partial Public Class CalculatorForm
     Public AmountTwentyNine As Decimal
     Public AmountThirty As Decimal
     Public AmountThirtyOne As Decimal
-    Private MarginRatio As Decimal
-    Private MarkupRatio As Decimal
     Public AmountThirtyTwo As Decimal
     Public AmountThirtyThree As Decimal
     Private _extraAmountThree As Decimal
     Private _flagThree As Byte
-    ''' <summary>
-    ''' Numerator and Ratio also start at 0. The same divide-by-zero exception applies if they reach
-    ''' a division before being assigned.
-    ''' </summary>
-    Private Numerator As Decimal
     Private _extraAmountFour As Decimal
     Private Ratio As Decimal
-    Private BaseRate As Decimal
     Public FlagTwo As Byte
     Private _flagFour As Byte
     Private _flagFive As Byte
@@ -337,6 +315,4 @@ Partial Public Class CalculatorForm
     Private _flagTen As Byte
     Private _flagEleven As Byte
     Private _flagTwelve As Byte
-    Public PriceText As String
-    Private LeafCount As Decimal
 End Class

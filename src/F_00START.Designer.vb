@@ -84,7 +84,7 @@ Partial Class れう
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.BackgroundImage = くか.られこにくなか日ゝ事日
+        Me.LogoPictureBox.BackgroundImage = My.Resources.Bitmap01
         Me.LogoPictureBox.Location = New System.Drawing.Point(83, 12)
         Me.LogoPictureBox.Name = "PictureBox1"
         Me.LogoPictureBox.Size = New System.Drawing.Size(273, 195)

@@ -3,12 +3,12 @@ Partial Public Class れう
     Private Sub F_00START_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the designer title, whose version text is fixed, so the caption shows the value
         ' appended here instead.
-        Me.Text = "Nordmar Spółka z o.o.          SWR " & こ日なる.る心れる暮.心を.くくににはなるりつやにればくの
+        Me.Text = "Nordmar Spółka z o.o.          SWR " & My.Forms.CalculatorForm.VersionSuffix
     End Sub
 
     Private Sub CalculationButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculationButton.Click
         Me.Hide()
-        こ日なる.る心れる暮.心を.Show()
+        My.Forms.CalculatorForm.Show()
     End Sub
 
     Private Sub WebsiteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebsiteButton.Click
@@ -19,7 +19,7 @@ Partial Public Class れう
         ' Show does not block, so this form is disabled to stop clicks while the licence window is
         ' open.
         Me.Enabled = False
-        こ日なる.る心れる暮.事りなゆ.Show()
+        My.Forms.LicenseForm.Show()
     End Sub
 
     Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click

@@ -13,14 +13,14 @@ Public Class LicenseForm
     ''' the form or the title bar.
     ''' </summary>
     Private Sub F_02INFO_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Forms.MainForm.Enabled = True
+        My.Forms.れう.Enabled = True
     End Sub
 
     ''' <summary>
     ''' Appends the version text to the title text set in the designer.
     ''' </summary>
     Private Sub F_02INFO_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        TitleLabel.Text = TitleLabel.Text + My.Forms.SplashForm.VersionText
+        TitleLabel.Text = TitleLabel.Text + My.Forms.CalculatorForm.VersionSuffix
     End Sub
 
 End Class

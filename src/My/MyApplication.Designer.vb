@@ -13,7 +13,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.MainForm
+            Me.MainForm = My.Forms.れう
         End Sub
     End Class
 End Namespace
