@@ -15,6 +15,12 @@ Partial Public Class CalculatorForm
     Private Sub ApplyTypeSelection(ByVal sender As Object, ByVal e As System.EventArgs) Handles combowycena1.SelectedIndexChanged
         If combowycena1.SelectedIndex = 0 Then 'Ramka szyby
             CalculationMode = 1
+            ' The integer 0 is converted implicitly, so the box shows "0".
+            DiscountPercentBox.Text = 0
+            MarginPercent = 0
+            MarkupPercentTextBox.Text = 0
+            MarkupPercent = 0
+            ExtraAmount = 0
             ItemName = "Ramka + szkło"
             ComboProfil.Enabled = True
             AmountTextBox.Enabled = True
@@ -59,15 +65,16 @@ Partial Public Class CalculatorForm
             If ComboProfil.SelectedIndex = 0 Then
                 DetailsGroupBox.Enabled = True
             End If
-            ' The integer 0 is converted implicitly, so the box shows "0".
-            DiscountPercentBox.Text = 0
-            MarginPercent = 0
-            MarkupPercentTextBox.Text = 0
-            MarkupPercent = 0
-            ExtraAmount = 0
         End If
         If combowycena1.SelectedIndex = 1 Then 'Plastik
             CalculationMode = 2
+            DiscountPercentBox.Text = 0
+            MarginPercent = 0
+            ' A ratio of 1 means no reduction, matching a percent of 0: (100 - 0) / 100 = 1.
+            MarginRatio = 1
+            MarkupPercentTextBox.Text = 0
+            MarkupPercent = 0
+            MarkupRatio = 1
             ComboProfil.Enabled = True
             AmountTextBox.Enabled = True
             HeightInputTextBox.Enabled = True
@@ -141,16 +148,15 @@ Partial Public Class CalculatorForm
             If ComboProfil.SelectedIndex = 0 Then
                 DetailsGroupBox.Enabled = True
             End If
+        End If
+        If combowycena1.SelectedIndex = 2 Then 'szyba
+            CalculationMode = 3
             DiscountPercentBox.Text = 0
             MarginPercent = 0
-            ' A ratio of 1 means no reduction, matching a percent of 0: (100 - 0) / 100 = 1.
             MarginRatio = 1
             MarkupPercentTextBox.Text = 0
             MarkupPercent = 0
             MarkupRatio = 1
-        End If
-        If combowycena1.SelectedIndex = 2 Then 'szyba
-            CalculationMode = 3
             ItemName = "Szkło"
             ComboProfil.Enabled = False
             AmountTextBox.Enabled = False
@@ -205,12 +211,6 @@ Partial Public Class CalculatorForm
             ' Glass has no frame details, so the group is always disabled here, whatever the model
             ' selection.
             DetailsGroupBox.Enabled = False
-            DiscountPercentBox.Text = 0
-            MarginPercent = 0
-            MarginRatio = 1
-            MarkupPercentTextBox.Text = 0
-            MarkupPercent = 0
-            MarkupRatio = 1
         End If
         ' These two fields are reset for every type, including an index that matched no branch.
         SixthFocusInputBox.Text = "0"

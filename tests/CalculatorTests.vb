@@ -19,20 +19,28 @@ Public Class CalculatorTests
         Dim calculator = OpenCalculator()
         calculator.NinthOptionCheckBox.Checked = True
         Enter(calculator.txtusluga1, "2")
+        Enter(calculator.MarkupPercentTextBox, "5")
         calculator.combowycena1.SelectedIndex = 1
         Assert.False(calculator.SelectorComboBox.Enabled)
         Assert.False(calculator.NinthOptionCheckBox.Checked Or calculator.NinthOptionCheckBox.Enabled)
         Assert.Equal("0", calculator.txtusluga1.Text)
         Assert.Equal("- - -", calculator.EmailLabel.Text)
         Assert.Equal(50.12D, Amount(calculator.HintLabel))
+        Assert.Equal(61.65D, Amount(calculator.lblbrutto))
+        Assert.Equal("(Wycena bez rabatu. Kod: 00:00.)", calculator.FourteenthCaptionLabel.Text)
     End Sub
 
     <Fact>
     Public Sub SzkloPricesTheTypedGlassOnly()
         Dim calculator = OpenCalculator()
+        calculator.SeventhOptionCheckBox.Checked = True
+        Enter(calculator.ThirdFocusInputBox, "2")
+        Enter(calculator.DiscountPercentBox, "10")
         calculator.combowycena1.SelectedIndex = 2
         Assert.False(calculator.ComboProfil.Enabled Or calculator.AmountTextBox.Enabled Or calculator.DetailsGroupBox.Enabled)
+        Assert.False(calculator.SeventhOptionCheckBox.Checked)
         Assert.Equal("- - -", calculator.lblprofilw.Text)
+        Assert.Equal(23.77D, Amount(calculator.HintLabel))
         Enter(calculator.txtszklo1, "1000")
         Enter(calculator.SecondValueTextBox, "500")
         Enter(calculator.FirstValueTextBox, "2")
