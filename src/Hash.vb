@@ -13,7 +13,8 @@ Friend NotInheritable Class Hash
         If value Is Nothing Then Return hash
         For i As Integer = 0 To value.Length - 1
             ' Each whole UTF-16 code unit is XORed in, not split into bytes.
-            hash = (CUInt(AscW(value(i))) Xor hash) * 16777619UI  'FNV prime for 32 bits (UI4)
+            ' The product is taken in 64 bits and cut to its low 32, so it wraps instead of overflowing.
+            hash = CUInt(((CUInt(AscW(value(i))) Xor hash) * 16777619UL) And &HFFFFFFFFUL)  'FNV prime for 32 bits (UI4)
         Next
         Return hash
     End Function
