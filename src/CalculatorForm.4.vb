@@ -34,13 +34,13 @@ Partial Public Class CalculatorForm
     ''' <summary>
     ''' Values above 30 are capped to 30. Example: typing 45 makes the box and
     ''' ThirteenthCaptionLabel read 30. Writing Text raises this handler again, and that second run
-    ''' passes the check. Empty text is ignored, and text CDbl cannot parse throws.
+    ''' passes the check. Empty text and text that is not a number are ignored.
     ''' </summary>
     Private Sub OnLimitChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscountPercentBox.TextChanged
         Dim enteredValue As Double
 
 
-        If DiscountPercentBox.Text <> "" Then
+        If IsNumeric(DiscountPercentBox.Text) Then
 
             enteredValue = CDbl(DiscountPercentBox.Text)
 
@@ -274,7 +274,7 @@ Partial Public Class CalculatorForm
     ''' </summary>
     Private Sub OnAmountTwelveChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtprofil3.TextChanged
 
-        If txtprofil3.Text <> "" Then
+        If IsNumeric(txtprofil3.Text) Then
 
             If (CalculationMode = 2) Or (CalculationMode = 3) Then
                 FirstValueTextBox.Text = txtprofil3.Text
@@ -781,23 +781,23 @@ Partial Public Class CalculatorForm
 
 
     ''' <summary>
-    ''' Empty text keeps the previous HeightValue. Convert.ToDecimal parses with the current
-    ''' culture's decimal separator and throws on text it cannot parse.
+    ''' Empty or non-numeric text keeps the previous HeightValue. Convert.ToDecimal parses with
+    ''' the current culture's decimal separator.
     ''' </summary>
     Private Sub OnHeightChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtszklo1.TextChanged
 
-        If txtszklo1.Text <> "" Then
+        If IsNumeric(txtszklo1.Text) Then
             OpeningWidth = Convert.ToDecimal(txtszklo1.Text)
         End If
 
     End Sub
 
     ''' <summary>
-    ''' This handler fills AmountSixteen. Empty text keeps the previous value.
+    ''' This handler fills AmountSixteen. Empty or non-numeric text keeps the previous value.
     ''' </summary>
     Private Sub OnThicknessChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondValueTextBox.TextChanged
 
-        If SecondValueTextBox.Text <> "" Then
+        If IsNumeric(SecondValueTextBox.Text) Then
             AmountSixteen = Convert.ToDecimal(SecondValueTextBox.Text)
         End If
 
@@ -806,11 +806,11 @@ Partial Public Class CalculatorForm
 
     ''' <summary>
     ''' Quantity is never below 1. Example: 0.5 or -3 becomes 1. Writing Text re-enters this
-    ''' handler, which then stores 1. Empty text keeps the previous Quantity.
+    ''' handler, which then stores 1. Empty or non-numeric text keeps the previous Quantity.
     ''' </summary>
     Private Sub OnFirstValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstValueTextBox.TextChanged
 
-        If FirstValueTextBox.Text <> "" Then
+        If IsNumeric(FirstValueTextBox.Text) Then
 
             If Convert.ToDecimal(FirstValueTextBox.Text) < 1 Then
                 FirstValueTextBox.Text = 1

@@ -205,23 +205,23 @@ Partial Public Class CalculatorForm
 
     Private Sub OnSixthInputLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SixthFocusInputBox.LostFocus
         ' Filling in "0" keeps the text comparisons below and the later numeric use from seeing an
-        ' empty string.
-        If SixthFocusInputBox.Text = "" Then SixthFocusInputBox.Text = "0"
+        ' empty or non-numeric string.
+        If Not IsNumeric(SixthFocusInputBox.Text) Then SixthFocusInputBox.Text = "0"
         ' For profile index 0, a non-zero value here clears PriceTextBox, so the two fields are
         ' never both non-zero after this handler runs. The test compares text, so "0.0" counts as
         ' non-zero.
         If SixthFocusInputBox.Text <> "0" And PriceTextBox.Text <> "0" And ProfileComboBox.SelectedIndex = 0 Then
             PriceTextBox.Text = "0"
         End If
-        ' The length check keeps a lone "0" from being trimmed to an empty string.
-        If SixthFocusInputBox.TextLength <> 1 Then SixthFocusInputBox.Text = SixthFocusInputBox.Text.TrimStart("0"c)
+        ' The length check leaves a lone "0" alone; longer text of zeros alone is padded back to "0".
+        If SixthFocusInputBox.TextLength <> 1 Then SixthFocusInputBox.Text = SixthFocusInputBox.Text.TrimStart("0"c).PadLeft(1, "0"c)
         CalculateButton.PerformClick()
     End Sub
 
     Private Sub OnAmountLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles AmountTextBox.LostFocus
-        ' The empty check must come before Convert.ToDecimal, which throws FormatException on "".
-        ' Text that is not numeric still throws on the next line.
-        If AmountTextBox.Text = "" Then AmountTextBox.Text = "100"
+        ' The number check must come before Convert.ToDecimal, which throws FormatException on ""
+        ' and on any other text that is not a number.
+        If Not IsNumeric(AmountTextBox.Text) Then AmountTextBox.Text = "100"
         ' Clamping happens before trimming, so "0150" passes as 150 and is then shown as "150".
         If Convert.ToDecimal(AmountTextBox.Text) < 100 Then AmountTextBox.Text = "100"
         AmountTextBox.Text = AmountTextBox.Text.TrimStart("0"c)
@@ -231,9 +231,9 @@ Partial Public Class CalculatorForm
     End Sub
 
     Private Sub OnHeightInputLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles HeightInputTextBox.LostFocus
-        ' Same rules as the amount field: empty or below 100 becomes "100", then leading zeros are
-        ' stripped.
-        If HeightInputTextBox.Text = "" Then HeightInputTextBox.Text = "100"
+        ' Same rules as the amount field: empty, non-numeric or below 100 becomes "100", then
+        ' leading zeros are stripped.
+        If Not IsNumeric(HeightInputTextBox.Text) Then HeightInputTextBox.Text = "100"
         If Convert.ToDecimal(HeightInputTextBox.Text) < 100 Then HeightInputTextBox.Text = "100"
         HeightInputTextBox.Text = HeightInputTextBox.Text.TrimStart("0"c)
         HeightMm = Convert.ToDecimal(HeightInputTextBox.Text)
@@ -241,19 +241,19 @@ Partial Public Class CalculatorForm
     End Sub
 
     Private Sub OnCountLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtprofil3.LostFocus
-        ' This field has no minimum, only a default of 1 when empty.
-        If txtprofil3.Text = "" Then txtprofil3.Text = "1"
+        ' This field has no minimum, only a default of 1 when empty or not a number.
+        If Not IsNumeric(txtprofil3.Text) Then txtprofil3.Text = "1"
         ' The value is read before trimming, which does not change it because Convert.ToDecimal
         ' ignores leading zeros.
         AmountTwelve = Convert.ToDecimal(txtprofil3.Text)
-        txtprofil3.Text = txtprofil3.Text.TrimStart("0"c)
+        txtprofil3.Text = txtprofil3.Text.TrimStart("0"c).PadLeft(1, "0"c)
         CalculateButton.PerformClick()
         CalculateButton.PerformClick()
     End Sub
 
     Private Sub OnMaxSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtszklo1.LostFocus
         ' The minimum here is 50, not 100 as for the size fields.
-        If txtszklo1.Text = "" Then txtszklo1.Text = "50"
+        If Not IsNumeric(txtszklo1.Text) Then txtszklo1.Text = "50"
         If Convert.ToDecimal(txtszklo1.Text) < 50 Then txtszklo1.Text = "50"
         txtszklo1.Text = txtszklo1.Text.TrimStart("0"c)
         OpeningWidth = Convert.ToDecimal(txtszklo1.Text)
@@ -261,7 +261,7 @@ Partial Public Class CalculatorForm
     End Sub
 
     Private Sub OnSecondValueLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondValueTextBox.LostFocus
-        If SecondValueTextBox.Text = "" Then SecondValueTextBox.Text = "50"
+        If Not IsNumeric(SecondValueTextBox.Text) Then SecondValueTextBox.Text = "50"
         If Convert.ToDecimal(SecondValueTextBox.Text) < 50 Then SecondValueTextBox.Text = "50"
         SecondValueTextBox.Text = SecondValueTextBox.Text.TrimStart("0"c)
         AmountSixteen = Convert.ToDecimal(SecondValueTextBox.Text)
@@ -269,16 +269,16 @@ Partial Public Class CalculatorForm
     End Sub
 
     Private Sub OnQuantityChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstValueTextBox.LostFocus
-        If FirstValueTextBox.Text = "" Then FirstValueTextBox.Text = "1"
+        If Not IsNumeric(FirstValueTextBox.Text) Then FirstValueTextBox.Text = "1"
         Quantity = Convert.ToDecimal(FirstValueTextBox.Text)
-        txtprofil3.Text = txtprofil3.Text.TrimStart("0"c)
+        FirstValueTextBox.Text = FirstValueTextBox.Text.TrimStart("0"c)
         CalculateButton.PerformClick()
     End Sub
 
     Private Sub OnDiscountCleared(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtusluga1.LostFocus
-        ' Both "" and "0" are treated as no discount and untick the matching option, so the option
-        ' is never left ticked with an empty value.
-        If txtusluga1.Text = "" Or txtusluga1.Text = "0" Then
+        ' Text that is not a number, "" among it, and "0" are treated as no discount and untick the
+        ' matching option, so the option is never left ticked with an empty value.
+        If Not IsNumeric(txtusluga1.Text) Or txtusluga1.Text = "0" Then
             txtusluga1.Text = "0"
             NinthOptionCheckBox.Checked = False
         End If
@@ -286,7 +286,7 @@ Partial Public Class CalculatorForm
     End Sub
 
     Private Sub OnSurchargeCleared(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtusluga2.LostFocus
-        If txtusluga2.Text = "" Or txtusluga2.Text = "0" Then
+        If Not IsNumeric(txtusluga2.Text) Or txtusluga2.Text = "0" Then
             txtusluga2.Text = "0"
             chkusluga2.Checked = False
         End If
@@ -294,7 +294,7 @@ Partial Public Class CalculatorForm
     End Sub
 
     Private Sub OnInsuranceCleared(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThirdFocusInputBox.LostFocus
-        If ThirdFocusInputBox.Text = "" Or ThirdFocusInputBox.Text = "0" Then
+        If Not IsNumeric(ThirdFocusInputBox.Text) Or ThirdFocusInputBox.Text = "0" Then
             ThirdFocusInputBox.Text = "0"
             SeventhOptionCheckBox.Checked = False
         End If

@@ -3,9 +3,9 @@ Partial Class CalculatorForm
 
     Public DiscountPercent As Decimal
     Private Sub ResetEmptyFieldAndUncheck(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtusluga4.LostFocus
-        ' Only the exact texts "" and "0" count as empty. Both are normalised to "0", and the
-        ' option is unchecked.
-        If txtusluga4.Text = "" Or txtusluga4.Text = "0" Then
+        ' Text that is not a number, "" among it, and the exact text "0" count as empty. They are
+        ' normalised to "0", and the option is unchecked.
+        If Not IsNumeric(txtusluga4.Text) Or txtusluga4.Text = "0" Then
             txtusluga4.Text = "0"
             ' If the option was checked, unchecking it raises CheckedChanged.
             ' ToggleSixthOptionGroup then disables this box and recalculates, so the quote can be
@@ -17,7 +17,7 @@ Partial Class CalculatorForm
         CalculateButton.PerformClick()
     End Sub
     Private Sub ResetSecondEmptyField(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtusluga5.LostFocus
-        If txtusluga5.Text = "" Or txtusluga5.Text = "0" Then
+        If Not IsNumeric(txtusluga5.Text) Or txtusluga5.Text = "0" Then
             txtusluga5.Text = "0"
             ' Unchecking runs ToggleSeventhOptionGroup, which disables QuantityBoxF and
             ' recalculates before the click below.
@@ -26,7 +26,7 @@ Partial Class CalculatorForm
         CalculateButton.PerformClick()
     End Sub
     Private Sub ResetThirdEmptyField(ByVal sender As Object, ByVal e As System.EventArgs)
-        If CodeTextBox.Text = "" Or CodeTextBox.Text = "0" Then
+        If Not IsNumeric(CodeTextBox.Text) Or CodeTextBox.Text = "0" Then
             CodeTextBox.Text = "0"
             ' Unchecking runs ToggleEleventhOptionGroup, which disables CodeTextBox and
             ' recalculates.
@@ -35,11 +35,11 @@ Partial Class CalculatorForm
         CalculateButton.PerformClick()
     End Sub
     ''' <summary>
-    ''' Normalises the percentage on focus loss, derives the ratio, then recalculates. An empty box
-    ''' is set to "0" first so that the conversion below has a number to read.
+    ''' Normalises the percentage on focus loss, derives the ratio, then recalculates. An empty or
+    ''' non-numeric box is set to "0" first so that the conversion below has a number to read.
     ''' </summary>
     Private Sub ValidateTransmittanceInput(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscountPercentBox.LostFocus
-        If DiscountPercentBox.Text = "" Then
+        If Not IsNumeric(DiscountPercentBox.Text) Then
             DiscountPercentBox.Text = "0"
         End If
         ' A value of 100 or more is replaced by 0, so MarginRatio stays above zero and at most 1.
@@ -173,9 +173,9 @@ Partial Class CalculatorForm
         e.Handled = True
     End Sub
     Private Sub ClampLimitValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarkupPercentTextBox.TextChanged
-        ' An empty box is skipped, so LimitCopyLabel keeps its previous value while the field is
-        ' cleared.
-        If MarkupPercentTextBox.Text <> "" Then
+        ' An empty or non-numeric box is skipped, so LimitCopyLabel keeps its previous value while
+        ' the field is cleared.
+        If IsNumeric(MarkupPercentTextBox.Text) Then
             ' The text is compared as a number, so values above 30 are capped. Writing 30 back
             ' raises TextChanged again, and that pass finds 30, which is not above 30, so it stops
             ' there.

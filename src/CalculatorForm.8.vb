@@ -273,15 +273,15 @@ Partial Public Class CalculatorForm
     End Sub
 
     Private Sub OnWidthChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmountTextBox.TextChanged
-        If AmountTextBox.Text <> "" Then
-            ' An empty box is skipped, so clearing it keeps the previous width. The charge uses
+        If IsNumeric(AmountTextBox.Text) Then
+            ' An empty or non-numeric box is skipped, so clearing it keeps the previous width. The charge uses
             ' the ProfileCode current at the time of typing.
             txtszklo1.Text = CalculateCharge(ProfileCode, Convert.ToDecimal(AmountTextBox.Text))
             WidthMm = Convert.ToDecimal(AmountTextBox.Text)
         End If
     End Sub
     Private Sub OnHeightChanged2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeightInputTextBox.TextChanged
-        If HeightInputTextBox.Text <> "" Then
+        If IsNumeric(HeightInputTextBox.Text) Then
             SecondValueTextBox.Text = CalculateDiscount(ProfileCode, Convert.ToDecimal(HeightInputTextBox.Text))
             HeightMm = Convert.ToDecimal(HeightInputTextBox.Text)
         End If
@@ -367,8 +367,8 @@ Partial Public Class CalculatorForm
         CalculateButton.PerformClick()
     End Sub
     Private Sub OnChamferWidthChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CodeTextBox.LostFocus
-        ' A blank or zero chamfer width is normalised to "0", and the chamfer option is unticked.
-        If CodeTextBox.Text = "" Or CodeTextBox.Text = "0" Then
+        ' A blank, non-numeric or zero chamfer width is normalised to "0", and the chamfer option is unticked.
+        If Not IsNumeric(CodeTextBox.Text) Or CodeTextBox.Text = "0" Then
             CodeTextBox.Text = "0"
             FirstOptionCheckBox.Checked = False
         End If

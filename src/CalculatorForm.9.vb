@@ -75,6 +75,7 @@ Partial Public Class CalculatorForm
             MarkupPercentTextBox.Text = 0
             MarkupPercent = 0
             MarkupRatio = 1
+            ItemName = "Ramka"
             ComboProfil.Enabled = True
             AmountTextBox.Enabled = True
             HeightInputTextBox.Enabled = True
@@ -230,9 +231,9 @@ Partial Public Class CalculatorForm
     ''' (100 - 15) / 100 = 0.85.
     ''' </summary>
     Private Sub RecalculateDiscount(ByVal sender As Object, ByVal e As System.EventArgs) Handles MarkupPercentTextBox.LostFocus
-        ' Empty text must become "0" first, because Convert.ToDecimal throws a FormatException on
-        ' an empty string.
-        If MarkupPercentTextBox.Text = "" Then
+        ' Empty or non-numeric text must become "0" first, because Convert.ToDecimal throws a
+        ' FormatException on it.
+        If Not IsNumeric(MarkupPercentTextBox.Text) Then
             MarkupPercentTextBox.Text = "0"
         End If
         ' A value of 100 or more would give a ratio of zero or below, so it falls back to 0, which
@@ -285,7 +286,7 @@ Partial Public Class CalculatorForm
 #End Region
 #Region "LostFocus"
     Private Sub NormalizeCountText(ByVal sender As Object, ByVal e As System.EventArgs) Handles PriceTextBox.LostFocus
-        If PriceTextBox.Text = "" Then
+        If Not IsNumeric(PriceTextBox.Text) Then
             PriceTextBox.Text = "0"
         End If
         ' Under the first profile, only one of these two counts can be non-zero. A non-zero value
@@ -294,9 +295,9 @@ Partial Public Class CalculatorForm
             SixthFocusInputBox.Text = "0"
         End If
         ' A single character is left alone, so "0" stays "0"; longer text loses its leading zeros,
-        ' so "007" becomes "7".
+        ' so "007" becomes "7", and text of zeros alone is padded back to "0".
         If PriceTextBox.TextLength = 1 Then
-        Else : PriceTextBox.Text = PriceTextBox.Text.TrimStart(CChar("0"))
+        Else : PriceTextBox.Text = PriceTextBox.Text.TrimStart(CChar("0")).PadLeft(1, CChar("0"))
 
         End If
         CalculateButton.PerformClick()

@@ -24,6 +24,7 @@ Public Class CalculatorTests
         Assert.False(calculator.SelectorComboBox.Enabled)
         Assert.False(calculator.NinthOptionCheckBox.Checked Or calculator.NinthOptionCheckBox.Enabled)
         Assert.Equal("0", calculator.txtusluga1.Text)
+        Assert.Equal("Ramka", calculator.ItemName)
         Assert.Equal("- - -", calculator.EmailLabel.Text)
         Assert.Equal(50.12D, Amount(calculator.HintLabel))
         Assert.Equal(61.65D, Amount(calculator.lblbrutto))
@@ -83,6 +84,8 @@ Public Class CalculatorTests
         Assert.Equal("0", calculator.PriceTextBox.Text)
         Enter(calculator.PriceTextBox, "1")
         Assert.True(Amount(calculator.lblszkloc) > 23.69D)
+        Enter(calculator.PriceTextBox, "00")
+        Assert.Equal("0", calculator.PriceTextBox.Text)
     End Sub
 
     <Fact>
@@ -106,6 +109,8 @@ Public Class CalculatorTests
         Assert.Equal("(Wycena zawiera rabat w kwocie: 5.01 zł netto. Kod: 10:0)", calculator.FourteenthCaptionLabel.Text.Replace(",", "."))
         calculator.MarkupPercentTextBox.Text = "45"
         Assert.Equal("30", calculator.MarkupPercentTextBox.Text)
+        Enter(calculator.DiscountPercentBox, "x")
+        Assert.Equal("0", calculator.DiscountPercentBox.Text)
     End Sub
 
     <Fact>
@@ -117,10 +122,17 @@ Public Class CalculatorTests
         Assert.False(KeyAccepted(calculator.SecondKeyInputBox, "7"c))
         Enter(calculator.HeightInputTextBox, "50")
         Assert.Equal("100", calculator.HeightInputTextBox.Text)
+        Enter(calculator.AmountTextBox, "x")
+        Assert.Equal("100", calculator.AmountTextBox.Text)
         calculator.combowycena1.SelectedIndex = 2
+        calculator.FirstValueTextBox.Text = "-"
+        Enter(calculator.FirstValueTextBox, "-3")
+        Assert.Equal("1", calculator.FirstValueTextBox.Text)
         calculator.FirstOptionCheckBox.Checked = True
         Answering(Sub() Enter(calculator.CodeTextBox, "40"), DialogResult.OK)
         Assert.Equal("25", calculator.CodeTextBox.Text)
+        Enter(calculator.CodeTextBox, "a")
+        Assert.False(calculator.FirstOptionCheckBox.Checked)
     End Sub
 
     <Fact>
