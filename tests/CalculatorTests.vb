@@ -59,6 +59,9 @@ Public Class CalculatorTests
         Enter(calculator.txtprofil3, "3")
         Assert.Equal(203.49D, Amount(calculator.lblprofilw))
         Assert.Equal("3", calculator.lblszkloi.Text)
+        Enter(calculator.txtprofil3, "0")
+        Assert.Equal("0", calculator.txtprofil3.Text)
+        Enter(calculator.txtprofil3, "3")
         calculator.ComboProfil.SelectedIndex = 12
         Assert.Equal("970", calculator.txtszklo1.Text)
         Assert.NotEqual(67.83D, Amount(calculator.TimeLabel))
