@@ -274,8 +274,8 @@ Partial Public Class CalculatorForm
 
     Private Sub OnWidthChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmountTextBox.TextChanged
         If IsNumeric(AmountTextBox.Text) Then
-            ' An empty or non-numeric box is skipped, so clearing it keeps the previous width. The charge uses
-            ' the ProfileCode current at the time of typing.
+            ' An empty or non-numeric box is skipped, so clearing it keeps the previous width. The
+            ' charge uses the ProfileCode current at the time of typing.
             txtszklo1.Text = CalculateCharge(ProfileCode, Convert.ToDecimal(AmountTextBox.Text))
             WidthMm = Convert.ToDecimal(AmountTextBox.Text)
         End If
@@ -367,7 +367,8 @@ Partial Public Class CalculatorForm
         CalculateButton.PerformClick()
     End Sub
     Private Sub OnChamferWidthChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CodeTextBox.LostFocus
-        ' A blank, non-numeric or zero chamfer width is normalised to "0", and the chamfer option is unticked.
+        ' A blank, non-numeric or zero chamfer width is normalised to "0", and the chamfer option is
+        ' unticked.
         If Not IsNumeric(CodeTextBox.Text) Or CodeTextBox.Text = "0" Then
             CodeTextBox.Text = "0"
             FirstOptionCheckBox.Checked = False
