@@ -19,7 +19,7 @@ Partial Public Class CalculatorForm
     Private Sub OnBackClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         ' Close raises FormClosing, which already shows the main menu before the next line runs.
         Me.Close()
-        My.Forms.れう.Show()
+        My.Forms.StartForm.Show()
     End Sub
 
     ''' <summary>
@@ -27,7 +27,7 @@ Partial Public Class CalculatorForm
     ''' however this form is closed.
     ''' </summary>
     Private Sub ShowMenuOnClose(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Forms.れう.Show()
+        My.Forms.StartForm.Show()
     End Sub
 
 

@@ -13,7 +13,7 @@ Public Class LicenseForm
     ''' the form or the title bar.
     ''' </summary>
     Private Sub F_02INFO_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Forms.れう.Enabled = True
+        My.Forms.StartForm.Enabled = True
     End Sub
 
     ''' <summary>

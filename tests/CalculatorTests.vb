@@ -143,6 +143,6 @@ Public Class CalculatorTests
         Dim calculator = OpenCalculator()
         calculator.CancelButton.PerformClick()
         Assert.True(calculator.IsDisposed)
-        Assert.True(My.MyProject.Forms.れう.Visible)
+        Assert.True(My.MyProject.Forms.StartForm.Visible)
     End Sub
 End Class

@@ -3,20 +3,20 @@ Public Class StartWindowTests
 
     <Fact>
     Public Sub TitleShowsTheCalculatorVersion()
-        My.MyProject.Forms.れう.Show()
-        Assert.Equal("Nordmar Spółka z o.o.          SWR  v. 2.1908.01", My.MyProject.Forms.れう.Text)
+        My.MyProject.Forms.StartForm.Show()
+        Assert.Equal("Nordmar Spółka z o.o.          SWR  v. 2.1908.01", My.MyProject.Forms.StartForm.Text)
     End Sub
 
     <Fact>
     Public Sub KalkulacjaHidesTheStartWindowAndShowsTheCalculator()
         Dim calculator = OpenCalculator()
-        Assert.False(My.MyProject.Forms.れう.Visible)
+        Assert.False(My.MyProject.Forms.StartForm.Visible)
         Assert.True(calculator.Visible)
     End Sub
 
     <Fact>
     Public Sub LicencjaDisablesTheStartWindowUntilTheLicenceWindowCloses()
-        Dim start = My.MyProject.Forms.れう
+        Dim start = My.MyProject.Forms.StartForm
         start.Show()
         start.LicenseButton.PerformClick()
         Assert.False(start.Enabled)
@@ -46,8 +46,8 @@ Public Class StartWindowTests
     End Sub
 
     Private Shared Sub ClickZakoncz()
-        My.MyProject.Forms.れう.Show()
-        My.MyProject.Forms.れう.ExitButton.PerformClick()
+        My.MyProject.Forms.StartForm.Show()
+        My.MyProject.Forms.StartForm.ExitButton.PerformClick()
         AppDomain.CurrentDomain.SetData("open windows", Application.OpenForms.Count)
     End Sub
 End Class

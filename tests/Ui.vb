@@ -37,8 +37,8 @@ Public MustInherit Class UiTest
 
     ''' <summary>Opens the calculator from the start window's Kalkulacja, confirming the load notice.</summary>
     Protected Function OpenCalculator() As CalculatorForm
-        My.MyProject.Forms.れう.Show()
-        Answering(Sub() My.MyProject.Forms.れう.CalculationButton.PerformClick(), DialogResult.OK)
+        My.MyProject.Forms.StartForm.Show()
+        Answering(Sub() My.MyProject.Forms.StartForm.CalculationButton.PerformClick(), DialogResult.OK)
         Return My.MyProject.Forms.CalculatorForm
     End Function
 

@@ -13,7 +13,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.れう
+            Me.MainForm = My.Forms.StartForm
         End Sub
     End Class
 End Namespace

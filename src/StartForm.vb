@@ -1,4 +1,4 @@
-Partial Public Class れう
+Partial Public Class StartForm
 
     Private Sub F_00START_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the designer title, whose version text is fixed, so the caption shows the value

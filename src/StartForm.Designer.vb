@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class れう
+Partial Class StartForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -22,7 +22,7 @@ Partial Class れう
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(れう))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(StartForm))
         Me.CalculationButton = New System.Windows.Forms.Button
         Me.WebsiteButton = New System.Windows.Forms.Button
         Me.LicenseButton = New System.Windows.Forms.Button
@@ -91,7 +91,7 @@ Partial Class れう
         Me.LogoPictureBox.TabIndex = 5
         Me.LogoPictureBox.TabStop = False
         '
-        'れう
+        'StartForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
