@@ -1,54 +1,54 @@
 Partial Class CalculatorForm
 	Inherits System.Windows.Forms.Form
 
-	Friend WithEvents FirstKeyInputBox As System.Windows.Forms.TextBox
-	Friend WithEvents SecondKeyInputBox As System.Windows.Forms.TextBox
+	Friend WithEvents ProtectiveFilmAreaTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents EdgeGrindingLengthTextBox As System.Windows.Forms.TextBox
 	Friend WithEvents SecondEmptyFieldTextBox As System.Windows.Forms.TextBox
 	Friend WithEvents FirstEmptyFieldTextBox As System.Windows.Forms.TextBox
-	Friend WithEvents ThirdFocusInputBox As System.Windows.Forms.TextBox
+	Friend WithEvents ProfileHoleCountTextBox As System.Windows.Forms.TextBox
 	Friend WithEvents SurchargeTextBox As System.Windows.Forms.TextBox
 	Friend WithEvents DiscountTextBox As System.Windows.Forms.TextBox
-	Friend WithEvents FirstOptionCheckBox As System.Windows.Forms.CheckBox
-	Friend WithEvents SecondOptionCheckBox As System.Windows.Forms.CheckBox
-	Friend WithEvents ThirdOptionCheckBox As System.Windows.Forms.CheckBox
-	Friend WithEvents FourthOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents ChamferCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents TemperingCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents ProtectiveFilmCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents EdgeGrindingCheckBox As System.Windows.Forms.CheckBox
 	Friend WithEvents FifthOptionCheckBox As System.Windows.Forms.CheckBox
-	Friend WithEvents SixthOptionCheckBox As System.Windows.Forms.CheckBox
-	Friend WithEvents SeventhOptionCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents HingeMillingCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents ProfileHoleCheckBox As System.Windows.Forms.CheckBox
 	Friend WithEvents EighthOptionCheckBox As System.Windows.Forms.CheckBox
-	Friend WithEvents NinthOptionCheckBox As System.Windows.Forms.CheckBox
-	Friend WithEvents OptionsGroupBox As System.Windows.Forms.GroupBox
-	Friend WithEvents FirstCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents SmallGlassHoleCheckBox As System.Windows.Forms.CheckBox
+	Friend WithEvents GlassGroupBox As System.Windows.Forms.GroupBox
+	Friend WithEvents GlassQuantityUnitLabel As System.Windows.Forms.Label
 	Friend WithEvents SecondCaptionLabel As System.Windows.Forms.Label
 	Friend WithEvents ThirdCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents FirstValueTextBox As System.Windows.Forms.TextBox
-	Friend WithEvents SecondValueTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents GlassQuantityTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents GlassWidthTextBox As System.Windows.Forms.TextBox
 	Friend WithEvents ThirdValueTextBox As System.Windows.Forms.TextBox
-	Friend WithEvents SelectorComboBox As System.Windows.Forms.ComboBox
+	Friend WithEvents GlassComboBox As System.Windows.Forms.ComboBox
 	Friend WithEvents FourthCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents FifthCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents SixthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents GlassWidthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents GlassHeightCaptionLabel As System.Windows.Forms.Label
 	Friend WithEvents SeventhCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents DetailsGroupBox As System.Windows.Forms.GroupBox
-	Friend WithEvents SixthFocusInputBox As System.Windows.Forms.TextBox
+	Friend WithEvents BarsGroupBox As System.Windows.Forms.GroupBox
+	Friend WithEvents VerticalBarCountTextBox As System.Windows.Forms.TextBox
 	Friend WithEvents EighthCaptionLabel As System.Windows.Forms.Label
 	Friend WithEvents NinthCaptionLabel As System.Windows.Forms.Label
 	Friend WithEvents ActionButton As System.Windows.Forms.Button
-	Friend WithEvents TenthCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents EleventhCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents DiscountHeaderLabel As System.Windows.Forms.Label
+	Friend WithEvents ServicesDiscountLabel As System.Windows.Forms.Label
 	Friend WithEvents TwelfthCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents ThirteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents FrameDiscountLabel As System.Windows.Forms.Label
 	Friend WithEvents RateTextBox As System.Windows.Forms.TextBox
-	Friend WithEvents FourteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents DiscountNoteLabel As System.Windows.Forms.Label
 	Friend WithEvents LogoPictureBox As System.Windows.Forms.PictureBox
 	Friend WithEvents MainToolTip As System.Windows.Forms.ToolTip
 	Friend WithEvents FifteenthCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents SixteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents VerticalBarUnitLabel As System.Windows.Forms.Label
 	Friend WithEvents SeventeenthCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents EighteenthCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents NineteenthCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents TableNetTotalLabel As System.Windows.Forms.Label
+	Friend WithEvents TableNetTotalCaptionLabel As System.Windows.Forms.Label
 	Friend WithEvents TwentiethCaptionLabel As System.Windows.Forms.Label
-	Friend WithEvents TwentyFirstCaptionLabel As System.Windows.Forms.Label
+	Friend WithEvents CompanyNameLabel As System.Windows.Forms.Label
 	Friend WithEvents TwentySecondCaptionLabel As System.Windows.Forms.Label
 	Friend WithEvents Label1 As System.Windows.Forms.Label
 	Friend WithEvents lbluslugiw As System.Windows.Forms.Label
@@ -56,7 +56,7 @@ Partial Class CalculatorForm
 	Friend WithEvents awaryjne As System.Windows.Forms.Label
 	Friend WithEvents Label45 As System.Windows.Forms.Label
 	Friend WithEvents Label35 As System.Windows.Forms.Label
-	Friend WithEvents HeightInputTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents FrameWidthTextBox As System.Windows.Forms.TextBox
 	Friend WithEvents lbluslugii As System.Windows.Forms.Label
 	Friend WithEvents lblszkloi As System.Windows.Forms.Label
 	Friend WithEvents lblprofili As System.Windows.Forms.Label
@@ -71,7 +71,7 @@ Partial Class CalculatorForm
 	Friend WithEvents Label4 As System.Windows.Forms.Label
 	Friend WithEvents Label3 As System.Windows.Forms.Label
 	Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-	Friend WithEvents MarkupPercentTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents GlassDiscountTextBox As System.Windows.Forms.TextBox
 	Friend WithEvents lblrabat2 As System.Windows.Forms.Label
 	Friend WithEvents Label51 As System.Windows.Forms.Label
 	Friend WithEvents lbluslugi As System.Windows.Forms.Label

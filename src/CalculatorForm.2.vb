@@ -8,29 +8,29 @@ Partial Public Class CalculatorForm
     Public VersionSuffix As String = " v. " & System.Windows.Forms.Application.ProductVersion,
     BuildInfo As String = Windows.Forms.Application.ProductVersion.Substring(7, 2) & "." & Windows.Forms.Application.ProductVersion.Substring(4, 2) & ".20" & Windows.Forms.Application.ProductVersion.Substring(2, 2) & " r."
 
-    Dim ProfileType As Byte = 0
+    Dim ProfileIndex As Byte = 0
 
     Dim ProfileCode As String = "A"
-    Public MaterialName As String = "R1 aluminium anodowane", GlassName As String = "[4mm] Antisol",
+    Public ProfileName As String = "R1 aluminium anodowane", GlassName As String = "[4mm] Antisol",
      ExtraDescription As String = "",
      ItemName As String = "Ramka + szkło"
 
-    Public WidthMm As Decimal = 600,
-    HeightMm As Decimal = 300,
-    AmountTwelve As Decimal = 1,
-    OptionIndex As Byte = 0, ColorCode As String = "AA",
-    UnitPrice As Decimal = 52.51,
-    OpeningWidth As Decimal = 570,
-    AmountSixteen As Decimal = 270,
-    Quantity As Decimal = 1,
+    Public FrameHeightMm As Decimal = 600,
+    FrameWidthMm As Decimal = 300,
+    FrameQuantity As Decimal = 1,
+    OptionIndex As Byte = 0, GlassCode As String = "AA",
+    GlassSquareMetrePrice As Decimal = 52.51,
+    GlassHeightMm As Decimal = 570,
+    GlassWidthMm As Decimal = 270,
+    GlassQuantity As Decimal = 1,
     SquareMeterRate As Decimal = 7.43,
     TotalArea As Decimal = 0
-    Dim GlassWidth As Decimal = 2, MarginRatio As Decimal = 1, MarkupRatio As Decimal = 1
+    Dim GlassThickness As Decimal = 2, FrameDiscountRatio As Decimal = 1, GlassDiscountRatio As Decimal = 1
     Public NetPrice As Decimal = 0, GrossPrice As Decimal = 0
     Dim ThicknessFactor As Decimal = 3, Numerator As Decimal = 0.7725, Denominator As Decimal = 4,
     BaseRate As Decimal = 0.873862555
-    Public CalculationMode As Byte = 1, PriceText As String = "0,00 zł"
-    Dim PanelCount As Decimal = 0, LeafCount As Decimal = 0
+    Public CalculationMode As Byte = 1, DiscountNote As String = "0,00 zł"
+    Dim VerticalBarCount As Decimal = 0, HorizontalBarCount As Decimal = 0
 
     Public Sub New()
         InitializeComponent()

@@ -1,22 +1,22 @@
 Partial Public Class CalculatorForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents InfoLabel As System.Windows.Forms.Label
-    Friend WithEvents TotalLabel2 As System.Windows.Forms.Label
-    Friend WithEvents UnitLabel2 As System.Windows.Forms.Label
-    Friend WithEvents CodeLabel As System.Windows.Forms.Label
-    Friend WithEvents NoteLabel As System.Windows.Forms.Label
-    Friend WithEvents QuantityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GraphicsCostLabel As System.Windows.Forms.Label
+    Friend WithEvents PaintingCostLabel As System.Windows.Forms.Label
+    Friend WithEvents GraphicsSquareLabel As System.Windows.Forms.Label
+    Friend WithEvents PaintingSquareLabel As System.Windows.Forms.Label
+    Friend WithEvents PaintingUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents GraphicsAreaTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ExtraValueTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents StandardCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents SurfaceLabel As System.Windows.Forms.Label
-    Friend WithEvents PriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GraphicsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents HorizontalBarUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents HorizontalBarCountTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ProfileLabel As System.Windows.Forms.Label
-    Friend WithEvents ProfileComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents BarComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents TypeComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents ErrorLabel As System.Windows.Forms.Label
+    Friend WithEvents QuoteTypeCaptionLabel As System.Windows.Forms.Label
 
-    Private Sub OnBackClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub OnBackClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackToMenuButton.Click
         ' Close raises FormClosing, which already shows the main menu before the next line runs.
         Me.Close()
         My.Forms.StartForm.Show()
@@ -33,31 +33,31 @@ Partial Public Class CalculatorForm
 
     ''' <summary>
     ''' Values above 30 are capped to 30. Example: typing 45 makes the box and
-    ''' ThirteenthCaptionLabel read 30. Writing Text raises this handler again, and that second run
+    ''' FrameDiscountLabel read 30. Writing Text raises this handler again, and that second run
     ''' passes the check. Empty text and text that is not a number are ignored.
     ''' </summary>
-    Private Sub OnLimitChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscountPercentBox.TextChanged
+    Private Sub OnFrameDiscountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrameDiscountTextBox.TextChanged
         Dim enteredValue As Double
 
 
-        If IsNumeric(DiscountPercentBox.Text) Then
+        If IsNumeric(FrameDiscountTextBox.Text) Then
 
-            enteredValue = CDbl(DiscountPercentBox.Text)
+            enteredValue = CDbl(FrameDiscountTextBox.Text)
 
             If enteredValue > 30 Then
 
-                DiscountPercentBox.Text = 30
+                FrameDiscountTextBox.Text = 30
 
             End If
 
-            ThirteenthCaptionLabel.Text = Convert.ToDecimal(DiscountPercentBox.Text)
+            FrameDiscountLabel.Text = Convert.ToDecimal(FrameDiscountTextBox.Text)
 
         End If
 
     End Sub
 
 
-    Private Sub OnCategoryChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboProfil.SelectedIndexChanged
+    Private Sub OnProfileChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboProfil.SelectedIndexChanged
 
 
         Dim hasProfiles As Byte = 0
@@ -69,8 +69,8 @@ Partial Public Class CalculatorForm
 
             If (combowycena1.SelectedIndex = 0) Then
 
-                FourthOptionCheckBox.Checked = False
-                FourthOptionCheckBox.Enabled = True
+                EdgeGrindingCheckBox.Checked = False
+                EdgeGrindingCheckBox.Enabled = True
 
             End If
 
@@ -82,8 +82,8 @@ Partial Public Class CalculatorForm
 
             If (combowycena1.SelectedIndex = 0) Then
 
-                FourthOptionCheckBox.Checked = False
-                FourthOptionCheckBox.Enabled = True
+                EdgeGrindingCheckBox.Checked = False
+                EdgeGrindingCheckBox.Enabled = True
 
             End If
 
@@ -95,8 +95,8 @@ Partial Public Class CalculatorForm
 
             If (combowycena1.SelectedIndex = 0) Then
 
-                FourthOptionCheckBox.Checked = False
-                FourthOptionCheckBox.Enabled = True
+                EdgeGrindingCheckBox.Checked = False
+                EdgeGrindingCheckBox.Enabled = True
 
             End If
 
@@ -108,8 +108,8 @@ Partial Public Class CalculatorForm
 
             If (combowycena1.SelectedIndex = 0) Then
 
-                FourthOptionCheckBox.Checked = False
-                FourthOptionCheckBox.Enabled = True
+                EdgeGrindingCheckBox.Checked = False
+                EdgeGrindingCheckBox.Enabled = True
 
             End If
 
@@ -121,8 +121,8 @@ Partial Public Class CalculatorForm
 
             If (combowycena1.SelectedIndex = 0) Then
 
-                FourthOptionCheckBox.Checked = False
-                FourthOptionCheckBox.Enabled = True
+                EdgeGrindingCheckBox.Checked = False
+                EdgeGrindingCheckBox.Enabled = True
 
             End If
 
@@ -134,8 +134,8 @@ Partial Public Class CalculatorForm
 
             If (combowycena1.SelectedIndex = 0) Then
 
-                FourthOptionCheckBox.Checked = True
-                FourthOptionCheckBox.Enabled = False
+                EdgeGrindingCheckBox.Checked = True
+                EdgeGrindingCheckBox.Enabled = False
 
             End If
 
@@ -147,8 +147,8 @@ Partial Public Class CalculatorForm
 
             If (combowycena1.SelectedIndex = 0) Then
 
-                FourthOptionCheckBox.Checked = True
-                FourthOptionCheckBox.Enabled = False
+                EdgeGrindingCheckBox.Checked = True
+                EdgeGrindingCheckBox.Enabled = False
 
             End If
 
@@ -169,35 +169,35 @@ Partial Public Class CalculatorForm
 
                     Case 0
 
-                        ProfileComboBox.Items.Clear()
-                        ProfileComboBox.Items.Add("Szpros konstrukcyjny")
-                        ProfileComboBox.Text = "Szpros konstrukcyjny"
+                        BarComboBox.Items.Clear()
+                        BarComboBox.Items.Add("Szpros konstrukcyjny")
+                        BarComboBox.Text = "Szpros konstrukcyjny"
 
-                        ProfileComboBox.Items.Add("Szpros R1 - aluminium anoda C-0")
+                        BarComboBox.Items.Add("Szpros R1 - aluminium anoda C-0")
 
                     Case 2
 
-                        ProfileComboBox.Items.Clear()
-                        ProfileComboBox.Items.Add("Szpros konstrukcyjny")
-                        ProfileComboBox.Text = "Szpros konstrukcyjny"
+                        BarComboBox.Items.Clear()
+                        BarComboBox.Items.Add("Szpros konstrukcyjny")
+                        BarComboBox.Text = "Szpros konstrukcyjny"
 
-                        ProfileComboBox.Items.Add("Szpros R1 - aluminium anoda C-35")
+                        BarComboBox.Items.Add("Szpros R1 - aluminium anoda C-35")
 
                     Case 7
 
-                        ProfileComboBox.Items.Clear()
-                        ProfileComboBox.Items.Add("Szpros konstrukcyjny")
-                        ProfileComboBox.Text = "Szpros konstrukcyjny"
+                        BarComboBox.Items.Clear()
+                        BarComboBox.Items.Add("Szpros konstrukcyjny")
+                        BarComboBox.Text = "Szpros konstrukcyjny"
 
-                        ProfileComboBox.Items.Add("Szpros R4 - aluminium anoda C-0")
+                        BarComboBox.Items.Add("Szpros R4 - aluminium anoda C-0")
 
                     Case 9
 
-                        ProfileComboBox.Items.Clear()
-                        ProfileComboBox.Items.Add("Szpros konstrukcyjny")
-                        ProfileComboBox.Text = "Szpros konstrukcyjny"
+                        BarComboBox.Items.Clear()
+                        BarComboBox.Items.Add("Szpros konstrukcyjny")
+                        BarComboBox.Text = "Szpros konstrukcyjny"
 
-                        ProfileComboBox.Items.Add("Szpros R4 - aluminium anoda C-35")
+                        BarComboBox.Items.Add("Szpros R4 - aluminium anoda C-35")
 
                 End Select
 
@@ -214,11 +214,11 @@ Partial Public Class CalculatorForm
             ' These positions offer only the construction bar.
             Case 6, 11, 12, 18, 20, 22, 25
 
-                DetailsGroupBox.Enabled = True
+                BarsGroupBox.Enabled = True
 
-                ProfileComboBox.Items.Clear()
-                ProfileComboBox.Items.Add("Szpros konstrukcyjny")
-                ProfileComboBox.Text = "Szpros konstrukcyjny"
+                BarComboBox.Items.Clear()
+                BarComboBox.Items.Add("Szpros konstrukcyjny")
+                BarComboBox.Text = "Szpros konstrukcyjny"
 
                 hasProfiles = 1
 
@@ -239,26 +239,26 @@ Partial Public Class CalculatorForm
         ' next calculation.
         If hasProfiles = 0 Then
 
-            DetailsGroupBox.Enabled = False
-            SixthFocusInputBox.Text = "0"
-            PriceTextBox.Text = "0"
-            ProfileComboBox.Items.Clear()
-            ProfileComboBox.Text = ""
+            BarsGroupBox.Enabled = False
+            VerticalBarCountTextBox.Text = "0"
+            HorizontalBarCountTextBox.Text = "0"
+            BarComboBox.Items.Clear()
+            BarComboBox.Text = ""
 
         End If
 
         If hasProfiles = 1 Then
 
-            DetailsGroupBox.Enabled = True
+            BarsGroupBox.Enabled = True
 
         End If
 
         ' With no category selected, the position stored is -1.
-        ProfileType = Math.Round(Convert.ToDecimal(ComboProfil.SelectedIndex), 0)
-        MaterialName = ComboProfil.Text
+        ProfileIndex = Math.Round(Convert.ToDecimal(ComboProfil.SelectedIndex), 0)
+        ProfileName = ComboProfil.Text
 
         ' Focus is moved before recalculating, so the user can type the amount straight away.
-        AmountTextBox.Select()
+        FrameHeightTextBox.Select()
 
         ' PerformClick raises Click only when the button can be selected, so recalculation is
         ' skipped while CalculateButton is disabled or hidden. It runs twice in a row here.
@@ -268,555 +268,555 @@ Partial Public Class CalculatorForm
     End Sub
 
     ''' <summary>
-    ''' When CalculationMode is 2 or 3, copying the text raises FirstValueTextBox.TextChanged, so
-    ''' Quantity is set and clamped before AmountTwelve is stored. For example, entering 0 in mode 2
-    ''' leaves FirstValueTextBox at 1 and Quantity at 1, while AmountTwelve becomes 0.
+    ''' When CalculationMode is 2 or 3, copying the text raises GlassQuantityTextBox.TextChanged, so
+    ''' GlassQuantity is set and clamped before FrameQuantity is stored. For example, entering 0 in mode 2
+    ''' leaves GlassQuantityTextBox at 1 and GlassQuantity at 1, while FrameQuantity becomes 0.
     ''' </summary>
-    Private Sub OnAmountTwelveChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtprofil3.TextChanged
+    Private Sub OnFrameQuantityChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtprofil3.TextChanged
 
         If IsNumeric(txtprofil3.Text) Then
 
             If (CalculationMode = 2) Or (CalculationMode = 3) Then
-                FirstValueTextBox.Text = txtprofil3.Text
+                GlassQuantityTextBox.Text = txtprofil3.Text
             End If
 
-            AmountTwelve = Convert.ToDecimal(txtprofil3.Text)
+            FrameQuantity = Convert.ToDecimal(txtprofil3.Text)
 
         End If
 
     End Sub
 
     ''' <summary>
-    ''' OnSeriesChanged does not recalculate itself. It moves focus to the height or amount box, and
+    ''' OnGlassChanged does not recalculate itself. It moves focus to the glass height or frame height box, and
     ''' when the combo had focus that raises this LostFocus, which recalculates with the new unit
     ''' price.
     ''' </summary>
-    Private Sub OnSelectorLostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectorComboBox.LostFocus
+    Private Sub OnGlassComboLostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassComboBox.LostFocus
         CalculateButton.PerformClick()
     End Sub
 
     ''' <summary>
-    ''' Each series position sets ColorCode, UnitPrice and GlassWidth together, and these three must
+    ''' Each series position sets GlassCode, GlassSquareMetrePrice and GlassThickness together, and these three must
     ''' stay in step when a row is added or changed. A position outside 0–75, such as -1, keeps the
     ''' previous series' values.
     ''' </summary>
-    Private Sub OnSeriesChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectorComboBox.SelectedIndexChanged
+    Private Sub OnGlassChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassComboBox.SelectedIndexChanged
 
-        Select Case SelectorComboBox.SelectedIndex
+        Select Case GlassComboBox.SelectedIndex
 
             Case 0
 
-                ColorCode = "AA"
+                GlassCode = "AA"
                 ' The D suffix makes each price a Decimal literal, held exactly as written, for
                 ' example 61.0899, with no binary rounding.
-                UnitPrice = 61.0899D
-                GlassWidth = 2
+                GlassSquareMetrePrice = 61.0899D
+                GlassThickness = 2
 
             Case 1
 
-                ColorCode = "AB"
-                UnitPrice = 67.41842D
-                GlassWidth = 4
+                GlassCode = "AB"
+                GlassSquareMetrePrice = 67.41842D
+                GlassThickness = 4
 
             Case 2
 
-                ColorCode = "AC"
-                UnitPrice = 101.12006D
-                GlassWidth = 4
+                GlassCode = "AC"
+                GlassSquareMetrePrice = 101.12006D
+                GlassThickness = 4
 
             Case 3
 
-                ColorCode = "AD"
-                UnitPrice = 67.41842D
-                GlassWidth = 4
+                GlassCode = "AD"
+                GlassSquareMetrePrice = 67.41842D
+                GlassThickness = 4
 
             Case 4
 
-                ColorCode = "AE"
-                UnitPrice = 58.86432D
-                GlassWidth = 4
+                GlassCode = "AE"
+                GlassSquareMetrePrice = 58.86432D
+                GlassThickness = 4
 
             Case 5
 
-                ColorCode = "AF"
-                UnitPrice = 142.78534D
-                GlassWidth = 4
+                GlassCode = "AF"
+                GlassSquareMetrePrice = 142.78534D
+                GlassThickness = 4
 
             Case 6
 
-                ColorCode = "AG"
-                UnitPrice = 109.55304D
-                GlassWidth = 4
+                GlassCode = "AG"
+                GlassSquareMetrePrice = 109.55304D
+                GlassThickness = 4
 
             Case 7
 
-                ColorCode = "AH"
-                UnitPrice = 93.74688D
-                GlassWidth = 4
+                GlassCode = "AH"
+                GlassSquareMetrePrice = 93.74688D
+                GlassThickness = 4
 
             Case 8
 
-                ColorCode = "AI"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "AI"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 9
 
-                ColorCode = "AJ"
-                UnitPrice = 123.10334D
-                GlassWidth = 4
+                GlassCode = "AJ"
+                GlassSquareMetrePrice = 123.10334D
+                GlassThickness = 4
 
             Case 10
 
-                ColorCode = "AK"
-                UnitPrice = 214.88202D
-                GlassWidth = 4
+                GlassCode = "AK"
+                GlassSquareMetrePrice = 214.88202D
+                GlassThickness = 4
 
             Case 11
 
-                ColorCode = "AL."
-                UnitPrice = 109.55304D
-                GlassWidth = 4
+                GlassCode = "AL."
+                GlassSquareMetrePrice = 109.55304D
+                GlassThickness = 4
 
             Case 12
 
-                ColorCode = "AM"
-                UnitPrice = 214.88202D
-                GlassWidth = 4
+                GlassCode = "AM"
+                GlassSquareMetrePrice = 214.88202D
+                GlassThickness = 4
 
             Case 13
 
-                ColorCode = "AN"
-                UnitPrice = 113.76196D
-                GlassWidth = 4
+                GlassCode = "AN"
+                GlassSquareMetrePrice = 113.76196D
+                GlassThickness = 4
 
             Case 14
 
-                ColorCode = "AO"
-                UnitPrice = 69.52288D
-                GlassWidth = 4
+                GlassCode = "AO"
+                GlassSquareMetrePrice = 69.52288D
+                GlassThickness = 4
 
             Case 15
 
-                ColorCode = "AP"
-                UnitPrice = 208.56864D
-                GlassWidth = 4
+                GlassCode = "AP"
+                GlassSquareMetrePrice = 208.56864D
+                GlassThickness = 4
 
             Case 16
 
-                ColorCode = "AQ"
-                UnitPrice = 84.26924D
-                GlassWidth = 4
+                GlassCode = "AQ"
+                GlassSquareMetrePrice = 84.26924D
+                GlassThickness = 4
 
             Case 17
 
-                ColorCode = "AR"
-                UnitPrice = 81.10498D
-                GlassWidth = 4
+                GlassCode = "AR"
+                GlassSquareMetrePrice = 81.10498D
+                GlassThickness = 4
 
             Case 18
 
-                ColorCode = "AS"
-                UnitPrice = 214.88202D
-                GlassWidth = 4
+                GlassCode = "AS"
+                GlassSquareMetrePrice = 214.88202D
+                GlassThickness = 4
 
             Case 19
 
-                ColorCode = "AT"
-                UnitPrice = 88.47816D
-                GlassWidth = 5
+                GlassCode = "AT"
+                GlassSquareMetrePrice = 88.47816D
+                GlassThickness = 5
 
             Case 20
 
-                ColorCode = "AU"
-                UnitPrice = 65.31396D
-                GlassWidth = 5
+                GlassCode = "AU"
+                GlassSquareMetrePrice = 65.31396D
+                GlassThickness = 5
 
             Case 21
 
-                ColorCode = "AV"
-                UnitPrice = 109.55304D
-                GlassWidth = 5
+                GlassCode = "AV"
+                GlassSquareMetrePrice = 109.55304D
+                GlassThickness = 5
 
             Case 22
 
-                ColorCode = "AW"
-                UnitPrice = 101.12006D
-                GlassWidth = 6
+                GlassCode = "AW"
+                GlassSquareMetrePrice = 101.12006D
+                GlassThickness = 6
 
             Case 23
 
-                ColorCode = "AX"
-                UnitPrice = 158.00104D
-                GlassWidth = 6
+                GlassCode = "AX"
+                GlassSquareMetrePrice = 158.00104D
+                GlassThickness = 6
 
             Case 24
 
-                ColorCode = "AY"
-                UnitPrice = 118.80358D
-                GlassWidth = 6
+                GlassCode = "AY"
+                GlassSquareMetrePrice = 118.80358D
+                GlassThickness = 6
 
             Case 25
 
-                ColorCode = "AZ"
-                UnitPrice = 77.95586D
-                GlassWidth = 6
+                GlassCode = "AZ"
+                GlassSquareMetrePrice = 77.95586D
+                GlassThickness = 6
 
             Case 26
 
-                ColorCode = "BA"
-                UnitPrice = 122.19494D
-                GlassWidth = 6
+                GlassCode = "BA"
+                GlassSquareMetrePrice = 122.19494D
+                GlassThickness = 6
 
             Case 27
 
-                ColorCode = "BB"
-                UnitPrice = 121.13514D
-                GlassWidth = 6
+                GlassCode = "BB"
+                GlassSquareMetrePrice = 121.13514D
+                GlassThickness = 6
 
             Case 28
 
-                ColorCode = "BC"
-                UnitPrice = 130.61278D
-                GlassWidth = 8
+                GlassCode = "BC"
+                GlassSquareMetrePrice = 130.61278D
+                GlassThickness = 8
 
             Case 29
 
-                ColorCode = "BD"
-                UnitPrice = 219.10608D
-                GlassWidth = 8
+                GlassCode = "BD"
+                GlassSquareMetrePrice = 219.10608D
+                GlassThickness = 8
 
             Case 30
 
-                ColorCode = "BE"
-                UnitPrice = 130.61278D
-                GlassWidth = 8
+                GlassCode = "BE"
+                GlassSquareMetrePrice = 130.61278D
+                GlassThickness = 8
 
             Case 31
 
-                ColorCode = "BF"
-                UnitPrice = 105.34412D
-                GlassWidth = 8
+                GlassCode = "BF"
+                GlassSquareMetrePrice = 105.34412D
+                GlassThickness = 8
 
             Case 32
 
-                ColorCode = "BG"
-                UnitPrice = 198.0312D
-                GlassWidth = 8
+                GlassCode = "BG"
+                GlassSquareMetrePrice = 198.0312D
+                GlassThickness = 8
 
             Case 33
 
-                ColorCode = "BH"
-                UnitPrice = 152.73232D
-                GlassWidth = 8
+                GlassCode = "BH"
+                GlassSquareMetrePrice = 152.73232D
+                GlassThickness = 8
 
 
             Case 34
 
-                ColorCode = "BI"
-                UnitPrice = 179.07592D
-                GlassWidth = 10
+                GlassCode = "BI"
+                GlassSquareMetrePrice = 179.07592D
+                GlassThickness = 10
 
             Case 35
 
-                ColorCode = "BJ"
-                UnitPrice = 362.36076D
-                GlassWidth = 10
+                GlassCode = "BJ"
+                GlassSquareMetrePrice = 362.36076D
+                GlassThickness = 10
 
             Case 36
 
-                ColorCode = "BK"
-                UnitPrice = 179.07592D
-                GlassWidth = 10
+                GlassCode = "BK"
+                GlassSquareMetrePrice = 179.07592D
+                GlassThickness = 10
 
             Case 37
 
-                ColorCode = "BL."
-                UnitPrice = 128.50832D
-                GlassWidth = 10
+                GlassCode = "BL."
+                GlassSquareMetrePrice = 128.50832D
+                GlassThickness = 10
 
             Case 38
 
-                ColorCode = "BM"
-                UnitPrice = 214.88202D
-                GlassWidth = 12
+                GlassCode = "BM"
+                GlassSquareMetrePrice = 214.88202D
+                GlassThickness = 12
 
             Case 39
 
-                ColorCode = "BN"
-                UnitPrice = 151.68766D
-                GlassWidth = 5
+                GlassCode = "BN"
+                GlassSquareMetrePrice = 151.68766D
+                GlassThickness = 5
 
             Case 40
 
-                ColorCode = "BO"
-                UnitPrice = 183.28484D
-                GlassWidth = 5
+                GlassCode = "BO"
+                GlassSquareMetrePrice = 183.28484D
+                GlassThickness = 5
 
             Case 41
 
-                ColorCode = "BP"
-                UnitPrice = 166.43402D
-                GlassWidth = 9
+                GlassCode = "BP"
+                GlassSquareMetrePrice = 166.43402D
+                GlassThickness = 9
 
             Case 42
 
-                ColorCode = "BQ"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "BQ"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
 
             Case 43
 
-                ColorCode = "BR"
-                UnitPrice = 122.19494D
-                GlassWidth = 4
+                GlassCode = "BR"
+                GlassSquareMetrePrice = 122.19494D
+                GlassThickness = 4
 
             Case 44
 
-                ColorCode = "BS"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "BS"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 45
 
-                ColorCode = "BT"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "BT"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 46
 
-                ColorCode = "BU"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "BU"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 47
 
-                ColorCode = "BV"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "BV"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 48
 
-                ColorCode = "BW"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "BW"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 49
 
-                ColorCode = "BX"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "BX"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 50
 
-                ColorCode = "BY"
-                UnitPrice = 139.04576D
-                GlassWidth = 4
+                GlassCode = "BY"
+                GlassSquareMetrePrice = 139.04576D
+                GlassThickness = 4
 
             Case 51
 
-                ColorCode = "BZ"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "BZ"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 52
 
-                ColorCode = "CA"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "CA"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 53
 
-                ColorCode = "CB"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "CB"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 54
 
-                ColorCode = "CC"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "CC"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 55
 
-                ColorCode = "CD"
-                UnitPrice = 139.04576D
-                GlassWidth = 4
+                GlassCode = "CD"
+                GlassSquareMetrePrice = 139.04576D
+                GlassThickness = 4
 
             Case 56
 
-                ColorCode = "CE"
-                UnitPrice = 139.04576D
-                GlassWidth = 4
+                GlassCode = "CE"
+                GlassSquareMetrePrice = 139.04576D
+                GlassThickness = 4
 
             Case 57
 
-                ColorCode = "CF"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "CF"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 58
 
-                ColorCode = "CG"
-                UnitPrice = 139.04576D
-                GlassWidth = 4
+                GlassCode = "CG"
+                GlassSquareMetrePrice = 139.04576D
+                GlassThickness = 4
 
             Case 59
 
-                ColorCode = "CH"
-                UnitPrice = 139.04576D
-                GlassWidth = 4
+                GlassCode = "CH"
+                GlassSquareMetrePrice = 139.04576D
+                GlassThickness = 4
 
             Case 60
 
-                ColorCode = "CI"
-                UnitPrice = 139.04576D
-                GlassWidth = 4
+                GlassCode = "CI"
+                GlassSquareMetrePrice = 139.04576D
+                GlassThickness = 4
 
             Case 61
 
-                ColorCode = "CJ"
-                UnitPrice = 174.85186D
-                GlassWidth = 4
+                GlassCode = "CJ"
+                GlassSquareMetrePrice = 174.85186D
+                GlassThickness = 4
 
             Case 62
 
-                ColorCode = "CK"
-                UnitPrice = 174.85186D
-                GlassWidth = 4
+                GlassCode = "CK"
+                GlassSquareMetrePrice = 174.85186D
+                GlassThickness = 4
 
             Case 63
 
-                ColorCode = "CL."
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "CL."
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 64
 
-                ColorCode = "CM"
-                UnitPrice = 139.04576D
-                GlassWidth = 4
+                GlassCode = "CM"
+                GlassSquareMetrePrice = 139.04576D
+                GlassThickness = 4
 
             Case 65
 
-                ColorCode = "CN"
-                UnitPrice = 174.85186D
-                GlassWidth = 4
+                GlassCode = "CN"
+                GlassSquareMetrePrice = 174.85186D
+                GlassThickness = 4
 
             Case 66
 
-                ColorCode = "CO"
-                UnitPrice = 174.85186D
-                GlassWidth = 4
+                GlassCode = "CO"
+                GlassSquareMetrePrice = 174.85186D
+                GlassThickness = 4
 
             Case 67
 
-                ColorCode = "CP"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "CP"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 68
 
-                ColorCode = "CQ"
-                UnitPrice = 139.04576D
-                GlassWidth = 4
+                GlassCode = "CQ"
+                GlassSquareMetrePrice = 139.04576D
+                GlassThickness = 4
 
             Case 69
 
-                ColorCode = "CR"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "CR"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 70
 
-                ColorCode = "CS"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "CS"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
             Case 71
 
-                ColorCode = "CT"
-                UnitPrice = 139.04576D
-                GlassWidth = 4
+                GlassCode = "CT"
+                GlassSquareMetrePrice = 139.04576D
+                GlassThickness = 4
 
             Case 72
 
-                ColorCode = "CU"
-                UnitPrice = 174.85186D
-                GlassWidth = 4
+                GlassCode = "CU"
+                GlassSquareMetrePrice = 174.85186D
+                GlassThickness = 4
 
             Case 73
 
-                ColorCode = "CV"
-                UnitPrice = 225.41946D
-                GlassWidth = 4
+                GlassCode = "CV"
+                GlassSquareMetrePrice = 225.41946D
+                GlassThickness = 4
 
             Case 74
 
-                ColorCode = "CW"
-                UnitPrice = 162.2251D
-                GlassWidth = 4
+                GlassCode = "CW"
+                GlassSquareMetrePrice = 162.2251D
+                GlassThickness = 4
 
             Case 75
 
-                ColorCode = "CX"
-                UnitPrice = 94.80668D
-                GlassWidth = 4
+                GlassCode = "CX"
+                GlassSquareMetrePrice = 94.80668D
+                GlassThickness = 4
 
         End Select
 
-        ' SeriesName is taken from the displayed text even when the position matched no Case.
-        GlassName = SelectorComboBox.Text
+        ' GlassName is taken from the displayed text even when the position matched no Case.
+        GlassName = GlassComboBox.Text
 
-        ' Focus goes to the height box only when it accepts input, and otherwise to the amount
+        ' Focus goes to the height box only when it accepts input, and otherwise to the frame height
         ' box.
         If txtszklo1.Enabled = True Then
             txtszklo1.Select()
         Else
-            AmountTextBox.Select()
+            FrameHeightTextBox.Select()
         End If
 
     End Sub
 
 
     ''' <summary>
-    ''' Empty or non-numeric text keeps the previous HeightValue. Convert.ToDecimal parses with
+    ''' Empty or non-numeric text keeps the previous GlassHeightMm. Convert.ToDecimal parses with
     ''' the current culture's decimal separator.
     ''' </summary>
-    Private Sub OnHeightChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtszklo1.TextChanged
+    Private Sub OnGlassHeightChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtszklo1.TextChanged
 
         If IsNumeric(txtszklo1.Text) Then
-            OpeningWidth = Convert.ToDecimal(txtszklo1.Text)
+            GlassHeightMm = Convert.ToDecimal(txtszklo1.Text)
         End If
 
     End Sub
 
     ''' <summary>
-    ''' This handler fills AmountSixteen. Empty or non-numeric text keeps the previous value.
+    ''' This handler fills GlassWidthMm. Empty or non-numeric text keeps the previous value.
     ''' </summary>
-    Private Sub OnThicknessChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondValueTextBox.TextChanged
+    Private Sub OnGlassWidthChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassWidthTextBox.TextChanged
 
-        If IsNumeric(SecondValueTextBox.Text) Then
-            AmountSixteen = Convert.ToDecimal(SecondValueTextBox.Text)
+        If IsNumeric(GlassWidthTextBox.Text) Then
+            GlassWidthMm = Convert.ToDecimal(GlassWidthTextBox.Text)
         End If
 
     End Sub
 
 
     ''' <summary>
-    ''' Quantity is never below 1. Example: 0.5 or -3 becomes 1. Writing Text re-enters this
-    ''' handler, which then stores 1. Empty or non-numeric text keeps the previous Quantity.
+    ''' GlassQuantity is never below 1. Example: 0.5 or -3 becomes 1. Writing Text re-enters this
+    ''' handler, which then stores 1. Empty or non-numeric text keeps the previous GlassQuantity.
     ''' </summary>
-    Private Sub OnFirstValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstValueTextBox.TextChanged
+    Private Sub OnGlassQuantityChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassQuantityTextBox.TextChanged
 
-        If IsNumeric(FirstValueTextBox.Text) Then
+        If IsNumeric(GlassQuantityTextBox.Text) Then
 
-            If Convert.ToDecimal(FirstValueTextBox.Text) < 1 Then
-                FirstValueTextBox.Text = 1
+            If Convert.ToDecimal(GlassQuantityTextBox.Text) < 1 Then
+                GlassQuantityTextBox.Text = 1
             End If
 
-            Quantity = Convert.ToDecimal(FirstValueTextBox.Text)
+            GlassQuantity = Convert.ToDecimal(GlassQuantityTextBox.Text)
 
         End If
 

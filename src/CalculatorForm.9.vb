@@ -3,7 +3,7 @@ Partial Public Class CalculatorForm
 
     Public ProductDescription As String
     Public ExtraAmount As Decimal
-    Public MarginPercent, MarkupPercent As Decimal
+    Public FrameDiscountPercent, GlassDiscountPercent As Decimal
     Public ProductTypeCode As Byte
 #Region "ComboBoxes"
     ''' <summary>
@@ -12,210 +12,210 @@ Partial Public Class CalculatorForm
     ''' "0" or unchecked, so hidden options cannot feed into the price. Any other index skips all
     ''' branches but still runs the shared reset and recalculation at the end.
     ''' </summary>
-    Private Sub ApplyTypeSelection(ByVal sender As Object, ByVal e As System.EventArgs) Handles combowycena1.SelectedIndexChanged
+    Private Sub OnQuoteTypeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles combowycena1.SelectedIndexChanged
         If combowycena1.SelectedIndex = 0 Then 'Ramka szyby
             CalculationMode = 1
             ' The integer 0 is converted implicitly, so the box shows "0".
-            DiscountPercentBox.Text = 0
-            MarginPercent = 0
-            MarkupPercentTextBox.Text = 0
-            MarkupPercent = 0
+            FrameDiscountTextBox.Text = 0
+            FrameDiscountPercent = 0
+            GlassDiscountTextBox.Text = 0
+            GlassDiscountPercent = 0
             ExtraAmount = 0
             ItemName = "Ramka + szkło"
             ComboProfil.Enabled = True
-            AmountTextBox.Enabled = True
-            HeightInputTextBox.Enabled = True
+            FrameHeightTextBox.Enabled = True
+            FrameWidthTextBox.Enabled = True
             txtprofil3.Enabled = True
-            SelectorComboBox.Enabled = True
+            GlassComboBox.Enabled = True
             txtszklo1.Enabled = False
-            SecondValueTextBox.Enabled = False
-            FirstValueTextBox.Enabled = False
+            GlassWidthTextBox.Enabled = False
+            GlassQuantityTextBox.Enabled = False
             lblramka.Enabled = True
             lblszklo.Enabled = True
-            NinthOptionCheckBox.Enabled = True
+            SmallGlassHoleCheckBox.Enabled = True
             chkusluga2.Enabled = True
-            SeventhOptionCheckBox.Enabled = True
-            SixthOptionCheckBox.Enabled = True
+            ProfileHoleCheckBox.Enabled = True
+            HingeMillingCheckBox.Enabled = True
             chkusluga5.Enabled = True
-            FourthOptionCheckBox.Enabled = True
-            ThirdOptionCheckBox.Enabled = True
-            SecondOptionCheckBox.Enabled = True
-            FirstOptionCheckBox.Enabled = False
-            FirstOptionCheckBox.Checked = 0
-            CodeTextBox.Enabled = False
-            CodeTextBox.Text = "0"
-            CarrierLabel.Enabled = False
-            CarrierLabel.Text = "0"
+            EdgeGrindingCheckBox.Enabled = True
+            ProtectiveFilmCheckBox.Enabled = True
+            TemperingCheckBox.Enabled = True
+            ChamferCheckBox.Enabled = False
+            ChamferCheckBox.Checked = 0
+            ChamferWidthTextBox.Enabled = False
+            ChamferWidthTextBox.Text = "0"
+            ChamferCostLabel.Enabled = False
+            ChamferCostLabel.Text = "0"
             chkusluga10.Enabled = True
             chkusluga10.Checked = 0
 
             txtusluga10.Enabled = False
-            TotalLabel2.Enabled = False
-            StandardCheckBox.Enabled = True
-            StandardCheckBox.Checked = 0
-            QuantityTextBox.Enabled = False
-            InfoLabel.Enabled = False
-            ThirteenthCaptionLabel.Enabled = True
+            PaintingCostLabel.Enabled = False
+            GraphicsCheckBox.Enabled = True
+            GraphicsCheckBox.Checked = 0
+            GraphicsAreaTextBox.Enabled = False
+            GraphicsCostLabel.Enabled = False
+            FrameDiscountLabel.Enabled = True
             lblrabat2.Enabled = True
-            DiscountPercentBox.Enabled = True
-            MarkupPercentTextBox.Enabled = True
+            FrameDiscountTextBox.Enabled = True
+            GlassDiscountTextBox.Enabled = True
 
-            ' DetailsGroupBox is only switched on here, and only for the first frame model; for
+            ' BarsGroupBox is only switched on here, and only for the first frame model; for
             ' other models it keeps its current state.
             If ComboProfil.SelectedIndex = 0 Then
-                DetailsGroupBox.Enabled = True
+                BarsGroupBox.Enabled = True
             End If
         End If
         If combowycena1.SelectedIndex = 1 Then 'Plastik
             CalculationMode = 2
-            DiscountPercentBox.Text = 0
-            MarginPercent = 0
+            FrameDiscountTextBox.Text = 0
+            FrameDiscountPercent = 0
             ' A ratio of 1 means no reduction, matching a percent of 0: (100 - 0) / 100 = 1.
-            MarginRatio = 1
-            MarkupPercentTextBox.Text = 0
-            MarkupPercent = 0
-            MarkupRatio = 1
+            FrameDiscountRatio = 1
+            GlassDiscountTextBox.Text = 0
+            GlassDiscountPercent = 0
+            GlassDiscountRatio = 1
             ItemName = "Ramka"
             ComboProfil.Enabled = True
-            AmountTextBox.Enabled = True
-            HeightInputTextBox.Enabled = True
+            FrameHeightTextBox.Enabled = True
+            FrameWidthTextBox.Enabled = True
             txtprofil3.Enabled = True
-            SelectorComboBox.Enabled = False
+            GlassComboBox.Enabled = False
             txtszklo1.Enabled = False
-            SecondValueTextBox.Enabled = False
-            FirstValueTextBox.Enabled = False
+            GlassWidthTextBox.Enabled = False
+            GlassQuantityTextBox.Enabled = False
             lblramka.Enabled = True
             lblszklo.Enabled = False
             lblszkloc.Text = "- - -"
             lblszkloi.Text = "- - -"
-            EmailLabel.Text = "- - -"
-            NinthOptionCheckBox.Enabled = False
-            NinthOptionCheckBox.Checked = 0
+            GlassValueLabel.Text = "- - -"
+            SmallGlassHoleCheckBox.Enabled = False
+            SmallGlassHoleCheckBox.Checked = 0
             txtusluga1.Enabled = False
             txtusluga1.Text = "0"
-            LedgerLabel.Enabled = False
-            LedgerLabel.Text = "0"
+            SmallGlassHoleCostLabel.Enabled = False
+            SmallGlassHoleCostLabel.Text = "0"
             chkusluga2.Enabled = False
             chkusluga2.Checked = 0
             txtusluga2.Enabled = False
             txtusluga2.Text = "0"
             lblusluga2.Enabled = False
             lblusluga2.Text = "0"
-            SeventhOptionCheckBox.Enabled = True
-            SixthOptionCheckBox.Enabled = True
+            ProfileHoleCheckBox.Enabled = True
+            HingeMillingCheckBox.Enabled = True
             chkusluga5.Enabled = True
-            FourthOptionCheckBox.Enabled = False
-            FourthOptionCheckBox.Checked = 0
-            SecondKeyInputBox.Enabled = False
-            SecondKeyInputBox.Text = "0"
-            ReturnLabel.Enabled = False
-            ReturnLabel.Text = "0"
-            ThirdOptionCheckBox.Enabled = False
-            ThirdOptionCheckBox.Checked = 0
-            FirstKeyInputBox.Enabled = False
-            FirstKeyInputBox.Text = "0"
+            EdgeGrindingCheckBox.Enabled = False
+            EdgeGrindingCheckBox.Checked = 0
+            EdgeGrindingLengthTextBox.Enabled = False
+            EdgeGrindingLengthTextBox.Text = "0"
+            EdgeGrindingCostLabel.Enabled = False
+            EdgeGrindingCostLabel.Text = "0"
+            ProtectiveFilmCheckBox.Enabled = False
+            ProtectiveFilmCheckBox.Checked = 0
+            ProtectiveFilmAreaTextBox.Enabled = False
+            ProtectiveFilmAreaTextBox.Text = "0"
             lblusluga7.Enabled = False
             lblusluga7.Text = "0"
-            SecondOptionCheckBox.Enabled = False
-            SecondOptionCheckBox.Checked = 0
-            SearchTextBox.Enabled = False
-            SearchTextBox.Text = "0"
-            TrackingLabel.Enabled = False
-            TrackingLabel.Text = "0"
-            FirstOptionCheckBox.Enabled = False
-            FirstOptionCheckBox.Checked = 0
-            CodeTextBox.Enabled = False
-            CodeTextBox.Text = "0"
-            CarrierLabel.Enabled = False
-            CarrierLabel.Text = "0"
+            TemperingCheckBox.Enabled = False
+            TemperingCheckBox.Checked = 0
+            TemperingAreaTextBox.Enabled = False
+            TemperingAreaTextBox.Text = "0"
+            TemperingCostLabel.Enabled = False
+            TemperingCostLabel.Text = "0"
+            ChamferCheckBox.Enabled = False
+            ChamferCheckBox.Checked = 0
+            ChamferWidthTextBox.Enabled = False
+            ChamferWidthTextBox.Text = "0"
+            ChamferCostLabel.Enabled = False
+            ChamferCostLabel.Text = "0"
             chkusluga10.Enabled = False
             chkusluga10.Checked = 0
 
             txtusluga10.Enabled = False
             txtusluga10.Text = "0"
-            TotalLabel2.Enabled = False
-            TotalLabel2.Text = "0"
-            StandardCheckBox.Enabled = False
-            StandardCheckBox.Checked = 0
-            QuantityTextBox.Enabled = False
-            QuantityTextBox.Text = "0"
-            InfoLabel.Enabled = False
-            InfoLabel.Text = "0"
-            ThirteenthCaptionLabel.Enabled = True
+            PaintingCostLabel.Enabled = False
+            PaintingCostLabel.Text = "0"
+            GraphicsCheckBox.Enabled = False
+            GraphicsCheckBox.Checked = 0
+            GraphicsAreaTextBox.Enabled = False
+            GraphicsAreaTextBox.Text = "0"
+            GraphicsCostLabel.Enabled = False
+            GraphicsCostLabel.Text = "0"
+            FrameDiscountLabel.Enabled = True
             lblrabat2.Enabled = False
-            DiscountPercentBox.Enabled = True
-            MarkupPercentTextBox.Enabled = False
+            FrameDiscountTextBox.Enabled = True
+            GlassDiscountTextBox.Enabled = False
 
             If ComboProfil.SelectedIndex = 0 Then
-                DetailsGroupBox.Enabled = True
+                BarsGroupBox.Enabled = True
             End If
         End If
         If combowycena1.SelectedIndex = 2 Then 'szyba
             CalculationMode = 3
-            DiscountPercentBox.Text = 0
-            MarginPercent = 0
-            MarginRatio = 1
-            MarkupPercentTextBox.Text = 0
-            MarkupPercent = 0
-            MarkupRatio = 1
+            FrameDiscountTextBox.Text = 0
+            FrameDiscountPercent = 0
+            FrameDiscountRatio = 1
+            GlassDiscountTextBox.Text = 0
+            GlassDiscountPercent = 0
+            GlassDiscountRatio = 1
             ItemName = "Szkło"
             ComboProfil.Enabled = False
-            AmountTextBox.Enabled = False
-            HeightInputTextBox.Enabled = False
+            FrameHeightTextBox.Enabled = False
+            FrameWidthTextBox.Enabled = False
             txtprofil3.Enabled = False
-            SelectorComboBox.Enabled = True
+            GlassComboBox.Enabled = True
             txtszklo1.Enabled = True
-            SecondValueTextBox.Enabled = True
-            FirstValueTextBox.Enabled = True
+            GlassWidthTextBox.Enabled = True
+            GlassQuantityTextBox.Enabled = True
             lblramka.Enabled = False
-            TimeLabel.Text = "- - -"
+            FramePriceLabel.Text = "- - -"
             lblprofili.Text = "- - -"
             lblprofilw.Text = "- - -"
             lblszklo.Enabled = True
-            NinthOptionCheckBox.Enabled = True
+            SmallGlassHoleCheckBox.Enabled = True
             chkusluga2.Enabled = True
-            SeventhOptionCheckBox.Enabled = False
-            SeventhOptionCheckBox.Checked = 0
-            ThirdFocusInputBox.Enabled = False
-            ThirdFocusInputBox.Text = "0"
+            ProfileHoleCheckBox.Enabled = False
+            ProfileHoleCheckBox.Checked = 0
+            ProfileHoleCountTextBox.Enabled = False
+            ProfileHoleCountTextBox.Text = "0"
             lblusluga3.Enabled = False
             lblusluga3.Text = "0"
-            SixthOptionCheckBox.Enabled = False
-            SixthOptionCheckBox.Checked = 0
+            HingeMillingCheckBox.Enabled = False
+            HingeMillingCheckBox.Checked = 0
             txtusluga4.Enabled = False
             txtusluga4.Text = "0"
-            RefundLabel.Enabled = False
-            RefundLabel.Text = "0"
+            HingeMillingCostLabel.Enabled = False
+            HingeMillingCostLabel.Text = "0"
             chkusluga5.Enabled = False
             chkusluga5.Checked = 0
             txtusluga5.Enabled = False
             txtusluga5.Text = "0"
             lblusluga5.Enabled = False
             lblusluga5.Text = "0"
-            FourthOptionCheckBox.Enabled = True
-            ThirdOptionCheckBox.Enabled = True
-            SecondOptionCheckBox.Enabled = True
-            FirstOptionCheckBox.Enabled = True
+            EdgeGrindingCheckBox.Enabled = True
+            ProtectiveFilmCheckBox.Enabled = True
+            TemperingCheckBox.Enabled = True
+            ChamferCheckBox.Enabled = True
             chkusluga10.Enabled = True
             chkusluga10.Checked = 0
 
             txtusluga10.Enabled = False
-            TotalLabel2.Enabled = False
-            StandardCheckBox.Enabled = True
-            StandardCheckBox.Checked = 0
-            QuantityTextBox.Enabled = False
-            InfoLabel.Enabled = False
-            ThirteenthCaptionLabel.Enabled = False
+            PaintingCostLabel.Enabled = False
+            GraphicsCheckBox.Enabled = True
+            GraphicsCheckBox.Checked = 0
+            GraphicsAreaTextBox.Enabled = False
+            GraphicsCostLabel.Enabled = False
+            FrameDiscountLabel.Enabled = False
             lblrabat2.Enabled = True
-            DiscountPercentBox.Enabled = False
-            MarkupPercentTextBox.Enabled = True
+            FrameDiscountTextBox.Enabled = False
+            GlassDiscountTextBox.Enabled = True
             ' Glass has no frame details, so the group is always disabled here, whatever the model
             ' selection.
-            DetailsGroupBox.Enabled = False
+            BarsGroupBox.Enabled = False
         End If
         ' These two fields are reset for every type, including an index that matched no branch.
-        SixthFocusInputBox.Text = "0"
-        PriceTextBox.Text = "0"
+        VerticalBarCountTextBox.Text = "0"
+        HorizontalBarCountTextBox.Text = "0"
         ComboProfil.Select()
         ' Any exception from the recalculation is discarded, so a type switch always keeps the
         ' control states set above.
@@ -230,19 +230,19 @@ Partial Public Class CalculatorForm
     ''' Turns the percent text into a multiplier when the box loses focus. For example, 15 gives
     ''' (100 - 15) / 100 = 0.85.
     ''' </summary>
-    Private Sub RecalculateDiscount(ByVal sender As Object, ByVal e As System.EventArgs) Handles MarkupPercentTextBox.LostFocus
+    Private Sub OnGlassDiscountLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles GlassDiscountTextBox.LostFocus
         ' Empty or non-numeric text must become "0" first, because Convert.ToDecimal throws a
         ' FormatException on it.
-        If Not IsNumeric(MarkupPercentTextBox.Text) Then
-            MarkupPercentTextBox.Text = "0"
+        If Not IsNumeric(GlassDiscountTextBox.Text) Then
+            GlassDiscountTextBox.Text = "0"
         End If
         ' A value of 100 or more would give a ratio of zero or below, so it falls back to 0, which
         ' gives a ratio of 1.
-        If Convert.ToDecimal(MarkupPercentTextBox.Text) >= 100 Then
-            MarkupPercentTextBox.Text = "0"
+        If Convert.ToDecimal(GlassDiscountTextBox.Text) >= 100 Then
+            GlassDiscountTextBox.Text = "0"
         End If
-        MarkupRatio = (100 - Convert.ToDecimal(MarkupPercentTextBox.Text)) / 100
-        MarkupPercent = Convert.ToDecimal(MarkupPercentTextBox.Text)
+        GlassDiscountRatio = (100 - Convert.ToDecimal(GlassDiscountTextBox.Text)) / 100
+        GlassDiscountPercent = Convert.ToDecimal(GlassDiscountTextBox.Text)
         CalculateButton.PerformClick()
     End Sub
 #End Region
@@ -251,7 +251,7 @@ Partial Public Class CalculatorForm
     ''' Lets through Enter (13), Backspace (8) and digits only, so a decimal separator or minus sign
     ''' cannot be typed.
     ''' </summary>
-    Private Sub FilterNumericKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MarkupPercentTextBox.KeyPress
+    Private Sub FilterGlassDiscountKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GlassDiscountTextBox.KeyPress
         If Not Asc(e.KeyChar) = 13 And _
           Not Asc(e.KeyChar) = 8 Then
             If Not IsNumeric(e.KeyChar) Then
@@ -265,16 +265,16 @@ Partial Public Class CalculatorForm
     ''' Every typed character is rejected here. Together with the KeyDown handler that blocks
     ''' Backspace and Delete, this text cannot be changed from the keyboard.
     ''' </summary>
-    Private Sub IgnoreLengthKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtusluga10.KeyPress
+    Private Sub IgnorePaintingAreaKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtusluga10.KeyPress
         e.Handled = True
     End Sub
-    Private Sub IgnoreQuantityKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QuantityTextBox.KeyPress
+    Private Sub IgnoreGraphicsAreaKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GraphicsAreaTextBox.KeyPress
         e.Handled = True
     End Sub
     ''' <summary>
     ''' Same filter as the percent box, but a rejected key shows a message instead of a beep.
     ''' </summary>
-    Private Sub FilterPriceKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PriceTextBox.KeyPress
+    Private Sub FilterHorizontalBarCountKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HorizontalBarCountTextBox.KeyPress
         If Not Asc(e.KeyChar) = 13 And _
          Not Asc(e.KeyChar) = 8 Then
             If Not IsNumeric(e.KeyChar) Then
@@ -285,19 +285,19 @@ Partial Public Class CalculatorForm
     End Sub
 #End Region
 #Region "LostFocus"
-    Private Sub NormalizeCountText(ByVal sender As Object, ByVal e As System.EventArgs) Handles PriceTextBox.LostFocus
-        If Not IsNumeric(PriceTextBox.Text) Then
-            PriceTextBox.Text = "0"
+    Private Sub OnHorizontalBarCountLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles HorizontalBarCountTextBox.LostFocus
+        If Not IsNumeric(HorizontalBarCountTextBox.Text) Then
+            HorizontalBarCountTextBox.Text = "0"
         End If
-        ' Under the first profile, only one of these two counts can be non-zero. A non-zero value
+        ' Under the first bar, only one of these two counts can be non-zero. A non-zero value
         ' entered here clears the other one.
-        If SixthFocusInputBox.Text <> "0" And PriceTextBox.Text <> "0" And ProfileComboBox.SelectedIndex = 0 Then
-            SixthFocusInputBox.Text = "0"
+        If VerticalBarCountTextBox.Text <> "0" And HorizontalBarCountTextBox.Text <> "0" And BarComboBox.SelectedIndex = 0 Then
+            VerticalBarCountTextBox.Text = "0"
         End If
         ' A single character is left alone, so "0" stays "0"; longer text loses its leading zeros,
         ' so "007" becomes "7", and text of zeros alone is padded back to "0".
-        If PriceTextBox.TextLength = 1 Then
-        Else : PriceTextBox.Text = PriceTextBox.Text.TrimStart(CChar("0")).PadLeft(1, CChar("0"))
+        If HorizontalBarCountTextBox.TextLength = 1 Then
+        Else : HorizontalBarCountTextBox.Text = HorizontalBarCountTextBox.Text.TrimStart(CChar("0")).PadLeft(1, CChar("0"))
 
         End If
         CalculateButton.PerformClick()
@@ -308,33 +308,33 @@ Partial Public Class CalculatorForm
     ''' SuppressKeyPress is needed because Backspace arrives as a character. Setting Handled alone
     ''' would still let the text box delete text.
     ''' </summary>
-    Private Sub BlockQuantityDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles QuantityTextBox.KeyDown
+    Private Sub BlockGraphicsAreaDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GraphicsAreaTextBox.KeyDown
         If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
             e.SuppressKeyPress = True
         End If
     End Sub
-    Private Sub BlockLengthDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtusluga10.KeyDown
+    Private Sub BlockPaintingAreaDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtusluga10.KeyDown
         If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
             e.SuppressKeyPress = True
         End If
     End Sub
-    Private Sub HandleQuantityKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CodeTextBox.KeyDown
+    Private Sub BlockChamferWidthDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ChamferWidthTextBox.KeyDown
         If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
             e.SuppressKeyPress = True
         End If
     End Sub
 
-    Private Sub HandleCountKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SearchTextBox.KeyDown
+    Private Sub BlockTemperingAreaDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TemperingAreaTextBox.KeyDown
         If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
             e.SuppressKeyPress = True
         End If
     End Sub
-    Private Sub HandleSizeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FirstKeyInputBox.KeyDown
+    Private Sub BlockProtectiveFilmAreaDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ProtectiveFilmAreaTextBox.KeyDown
         If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
             e.SuppressKeyPress = True
         End If
     End Sub
-    Private Sub HandleRatioKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SecondKeyInputBox.KeyDown
+    Private Sub BlockEdgeGrindingLengthDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles EdgeGrindingLengthTextBox.KeyDown
         If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
             e.SuppressKeyPress = True
         End If
@@ -351,12 +351,12 @@ Partial Public Class CalculatorForm
     ''' KeyData must equal Keys.Delete exactly, so Delete combined with a modifier key is not
     ''' matched.
     ''' </summary>
-    Private Sub BlockDeleteKeyData(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboProfil.KeyDown
+    Private Sub BlockProfileComboDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboProfil.KeyDown
         If e.KeyData = Keys.Delete Then
             e.Handled = True
         End If
     End Sub
-    Private Sub BlockDeleteKeyDataAlt(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SelectorComboBox.KeyDown
+    Private Sub BlockGlassComboDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GlassComboBox.KeyDown
         If e.KeyData = Keys.Delete Then
             e.Handled = True
         End If
@@ -366,10 +366,10 @@ Partial Public Class CalculatorForm
     ''' Typed characters cannot change the selection. Arrow keys still work because they arrive
     ''' through KeyDown, not KeyPress.
     ''' </summary>
-    Private Sub IgnoreKeyPressSilently(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ProfileComboBox.KeyPress
+    Private Sub IgnoreBarComboKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BarComboBox.KeyPress
         e.Handled = True
     End Sub
-    Private Sub BlockDeleteKeyDataLast(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ProfileComboBox.KeyDown
+    Private Sub BlockBarComboDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BarComboBox.KeyDown
         If e.KeyData = Keys.Delete Then
             e.Handled = True
         End If

@@ -8,161 +8,161 @@ Partial Class CalculatorForm
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CalculatorForm))
-        Me.ConfirmButton = New System.Windows.Forms.Button()
-        Me.CancelButton = New System.Windows.Forms.Button()
+        Me.PrintQuoteButton = New System.Windows.Forms.Button()
+        Me.BackToMenuButton = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lbluslugiw = New System.Windows.Forms.Label()
         Me.lblbrutto = New System.Windows.Forms.Label()
         Me.awaryjne = New System.Windows.Forms.Label()
-        Me.HintLabel = New System.Windows.Forms.Label()
+        Me.NetTotalLabel = New System.Windows.Forms.Label()
         Me.Label45 = New System.Windows.Forms.Label()
         Me.Label35 = New System.Windows.Forms.Label()
-        Me.HeightInputTextBox = New System.Windows.Forms.TextBox()
-        Me.AmountTextBox = New System.Windows.Forms.TextBox()
+        Me.FrameWidthTextBox = New System.Windows.Forms.TextBox()
+        Me.FrameHeightTextBox = New System.Windows.Forms.TextBox()
         Me.lbluslugii = New System.Windows.Forms.Label()
         Me.lblszkloi = New System.Windows.Forms.Label()
         Me.lblprofili = New System.Windows.Forms.Label()
         Me.lbluslugic = New System.Windows.Forms.Label()
-        Me.DetailsGroup = New System.Windows.Forms.GroupBox()
-        Me.FourteenthCaptionLabel = New System.Windows.Forms.Label()
+        Me.TotalsGroupBox = New System.Windows.Forms.GroupBox()
+        Me.DiscountNoteLabel = New System.Windows.Forms.Label()
         Me.lblszkloc = New System.Windows.Forms.Label()
-        Me.DiscountPercentBox = New System.Windows.Forms.TextBox()
-        Me.ContactGroup = New System.Windows.Forms.GroupBox()
+        Me.FrameDiscountTextBox = New System.Windows.Forms.TextBox()
+        Me.QuoteTypeGroupBox = New System.Windows.Forms.GroupBox()
         Me.combowycena1 = New System.Windows.Forms.ComboBox()
-        Me.ErrorLabel = New System.Windows.Forms.Label()
-        Me.EmailLabel = New System.Windows.Forms.Label()
+        Me.QuoteTypeCaptionLabel = New System.Windows.Forms.Label()
+        Me.GlassValueLabel = New System.Windows.Forms.Label()
         Me.lblprofilw = New System.Windows.Forms.Label()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
-        Me.StreetLabel = New System.Windows.Forms.Label()
+        Me.FrameQuantityUnitLabel = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.PostcodeLabel = New System.Windows.Forms.Label()
+        Me.FrameHeightUnitLabel = New System.Windows.Forms.Label()
         Me.txtprofil3 = New System.Windows.Forms.TextBox()
         Me.ComboProfil = New System.Windows.Forms.ComboBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.DateLabel = New System.Windows.Forms.Label()
-        Me.TimeLabel = New System.Windows.Forms.Label()
+        Me.FrameHeightCaptionLabel = New System.Windows.Forms.Label()
+        Me.FramePriceLabel = New System.Windows.Forms.Label()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.NineteenthCaptionLabel = New System.Windows.Forms.Label()
-        Me.EighteenthCaptionLabel = New System.Windows.Forms.Label()
-        Me.MarkupPercentTextBox = New System.Windows.Forms.TextBox()
-        Me.EleventhCaptionLabel = New System.Windows.Forms.Label()
+        Me.TableNetTotalCaptionLabel = New System.Windows.Forms.Label()
+        Me.TableNetTotalLabel = New System.Windows.Forms.Label()
+        Me.GlassDiscountTextBox = New System.Windows.Forms.TextBox()
+        Me.ServicesDiscountLabel = New System.Windows.Forms.Label()
         Me.lblrabat2 = New System.Windows.Forms.Label()
-        Me.ThirteenthCaptionLabel = New System.Windows.Forms.Label()
-        Me.TenthCaptionLabel = New System.Windows.Forms.Label()
-        Me.ChoiceLabel = New System.Windows.Forms.Label()
+        Me.FrameDiscountLabel = New System.Windows.Forms.Label()
+        Me.DiscountHeaderLabel = New System.Windows.Forms.Label()
+        Me.ValueHeaderLabel = New System.Windows.Forms.Label()
         Me.Label51 = New System.Windows.Forms.Label()
-        Me.OptionTwoLabel = New System.Windows.Forms.Label()
+        Me.PriceHeaderLabel = New System.Windows.Forms.Label()
         Me.lbluslugi = New System.Windows.Forms.Label()
         Me.lblszklo = New System.Windows.Forms.Label()
         Me.lblramka = New System.Windows.Forms.Label()
-        Me.ShippingGroup = New System.Windows.Forms.GroupBox()
-        Me.InfoLabel = New System.Windows.Forms.Label()
-        Me.TotalLabel2 = New System.Windows.Forms.Label()
-        Me.UnitLabel2 = New System.Windows.Forms.Label()
-        Me.CodeLabel = New System.Windows.Forms.Label()
+        Me.ServicesGroupBox = New System.Windows.Forms.GroupBox()
+        Me.GraphicsCostLabel = New System.Windows.Forms.Label()
+        Me.PaintingCostLabel = New System.Windows.Forms.Label()
+        Me.GraphicsSquareLabel = New System.Windows.Forms.Label()
+        Me.PaintingSquareLabel = New System.Windows.Forms.Label()
         Me.lblusluga11a = New System.Windows.Forms.Label()
-        Me.NoteLabel = New System.Windows.Forms.Label()
-        Me.QuantityTextBox = New System.Windows.Forms.TextBox()
+        Me.PaintingUnitLabel = New System.Windows.Forms.Label()
+        Me.GraphicsAreaTextBox = New System.Windows.Forms.TextBox()
         Me.txtusluga10 = New System.Windows.Forms.TextBox()
-        Me.StandardCheckBox = New System.Windows.Forms.CheckBox()
+        Me.GraphicsCheckBox = New System.Windows.Forms.CheckBox()
         Me.chkusluga10 = New System.Windows.Forms.CheckBox()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
-        Me.CarrierLabel = New System.Windows.Forms.Label()
-        Me.TrackingLabel = New System.Windows.Forms.Label()
+        Me.ChamferCostLabel = New System.Windows.Forms.Label()
+        Me.TemperingCostLabel = New System.Windows.Forms.Label()
         Me.lblusluga7 = New System.Windows.Forms.Label()
-        Me.ReturnLabel = New System.Windows.Forms.Label()
+        Me.EdgeGrindingCostLabel = New System.Windows.Forms.Label()
         Me.lblusluga5 = New System.Windows.Forms.Label()
-        Me.RefundLabel = New System.Windows.Forms.Label()
+        Me.HingeMillingCostLabel = New System.Windows.Forms.Label()
         Me.lblusluga3 = New System.Windows.Forms.Label()
         Me.lblusluga2 = New System.Windows.Forms.Label()
-        Me.LedgerLabel = New System.Windows.Forms.Label()
-        Me.BalanceLabel = New System.Windows.Forms.Label()
+        Me.SmallGlassHoleCostLabel = New System.Windows.Forms.Label()
+        Me.TemperingSquareLabel = New System.Windows.Forms.Label()
         Me.lblusluga7b = New System.Windows.Forms.Label()
         Me.lblusluga9b = New System.Windows.Forms.Label()
         Me.lblusluga8a = New System.Windows.Forms.Label()
-        Me.FeeLabel = New System.Windows.Forms.Label()
-        Me.TaxLabel = New System.Windows.Forms.Label()
-        Me.DiscountLabel = New System.Windows.Forms.Label()
-        Me.SubtotalLabel = New System.Windows.Forms.Label()
+        Me.ProtectiveFilmUnitLabel = New System.Windows.Forms.Label()
+        Me.EdgeGrindingUnitLabel = New System.Windows.Forms.Label()
+        Me.RivetNutUnitLabel = New System.Windows.Forms.Label()
+        Me.HingeMillingUnitLabel = New System.Windows.Forms.Label()
         Me.lblusluga3a = New System.Windows.Forms.Label()
         Me.lblusluga2a = New System.Windows.Forms.Label()
         Me.UnitLabel = New System.Windows.Forms.Label()
-        Me.CodeTextBox = New System.Windows.Forms.TextBox()
-        Me.SearchTextBox = New System.Windows.Forms.TextBox()
-        Me.FirstKeyInputBox = New System.Windows.Forms.TextBox()
-        Me.SecondKeyInputBox = New System.Windows.Forms.TextBox()
+        Me.ChamferWidthTextBox = New System.Windows.Forms.TextBox()
+        Me.TemperingAreaTextBox = New System.Windows.Forms.TextBox()
+        Me.ProtectiveFilmAreaTextBox = New System.Windows.Forms.TextBox()
+        Me.EdgeGrindingLengthTextBox = New System.Windows.Forms.TextBox()
         Me.txtusluga5 = New System.Windows.Forms.TextBox()
         Me.txtusluga4 = New System.Windows.Forms.TextBox()
-        Me.ThirdFocusInputBox = New System.Windows.Forms.TextBox()
+        Me.ProfileHoleCountTextBox = New System.Windows.Forms.TextBox()
         Me.txtusluga2 = New System.Windows.Forms.TextBox()
         Me.txtusluga1 = New System.Windows.Forms.TextBox()
-        Me.FirstOptionCheckBox = New System.Windows.Forms.CheckBox()
-        Me.SecondOptionCheckBox = New System.Windows.Forms.CheckBox()
-        Me.ThirdOptionCheckBox = New System.Windows.Forms.CheckBox()
-        Me.FourthOptionCheckBox = New System.Windows.Forms.CheckBox()
+        Me.ChamferCheckBox = New System.Windows.Forms.CheckBox()
+        Me.TemperingCheckBox = New System.Windows.Forms.CheckBox()
+        Me.ProtectiveFilmCheckBox = New System.Windows.Forms.CheckBox()
+        Me.EdgeGrindingCheckBox = New System.Windows.Forms.CheckBox()
         Me.chkusluga5 = New System.Windows.Forms.CheckBox()
-        Me.SixthOptionCheckBox = New System.Windows.Forms.CheckBox()
-        Me.SeventhOptionCheckBox = New System.Windows.Forms.CheckBox()
+        Me.HingeMillingCheckBox = New System.Windows.Forms.CheckBox()
+        Me.ProfileHoleCheckBox = New System.Windows.Forms.CheckBox()
         Me.chkusluga2 = New System.Windows.Forms.CheckBox()
-        Me.NinthOptionCheckBox = New System.Windows.Forms.CheckBox()
-        Me.OptionsGroupBox = New System.Windows.Forms.GroupBox()
-        Me.FirstCaptionLabel = New System.Windows.Forms.Label()
+        Me.SmallGlassHoleCheckBox = New System.Windows.Forms.CheckBox()
+        Me.GlassGroupBox = New System.Windows.Forms.GroupBox()
+        Me.GlassQuantityUnitLabel = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
-        Me.FirstValueTextBox = New System.Windows.Forms.TextBox()
-        Me.SecondValueTextBox = New System.Windows.Forms.TextBox()
+        Me.GlassQuantityTextBox = New System.Windows.Forms.TextBox()
+        Me.GlassWidthTextBox = New System.Windows.Forms.TextBox()
         Me.txtszklo1 = New System.Windows.Forms.TextBox()
-        Me.SelectorComboBox = New System.Windows.Forms.ComboBox()
+        Me.GlassComboBox = New System.Windows.Forms.ComboBox()
         Me.Label11 = New System.Windows.Forms.Label()
-        Me.FifthCaptionLabel = New System.Windows.Forms.Label()
-        Me.SixthCaptionLabel = New System.Windows.Forms.Label()
+        Me.GlassWidthCaptionLabel = New System.Windows.Forms.Label()
+        Me.GlassHeightCaptionLabel = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.DetailsGroupBox = New System.Windows.Forms.GroupBox()
-        Me.ProfileComboBox = New System.Windows.Forms.ComboBox()
-        Me.SurfaceLabel = New System.Windows.Forms.Label()
-        Me.PriceTextBox = New System.Windows.Forms.TextBox()
+        Me.BarsGroupBox = New System.Windows.Forms.GroupBox()
+        Me.BarComboBox = New System.Windows.Forms.ComboBox()
+        Me.HorizontalBarUnitLabel = New System.Windows.Forms.Label()
+        Me.HorizontalBarCountTextBox = New System.Windows.Forms.TextBox()
         Me.Label21 = New System.Windows.Forms.Label()
-        Me.SixteenthCaptionLabel = New System.Windows.Forms.Label()
-        Me.SixthFocusInputBox = New System.Windows.Forms.TextBox()
+        Me.VerticalBarUnitLabel = New System.Windows.Forms.Label()
+        Me.VerticalBarCountTextBox = New System.Windows.Forms.TextBox()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.CalculateButton = New System.Windows.Forms.Button()
         Me.LogoPictureBox = New System.Windows.Forms.PictureBox()
         Me.MainToolTip = New System.Windows.Forms.ToolTip(Me._components)
         Me.Label28 = New System.Windows.Forms.Label()
-        Me.TwentyFirstCaptionLabel = New System.Windows.Forms.Label()
+        Me.CompanyNameLabel = New System.Windows.Forms.Label()
         Me.Label31 = New System.Windows.Forms.Label()
-        Me.DetailsGroup.SuspendLayout()
-        Me.ContactGroup.SuspendLayout()
+        Me.TotalsGroupBox.SuspendLayout()
+        Me.QuoteTypeGroupBox.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
-        Me.ShippingGroup.SuspendLayout()
-        Me.OptionsGroupBox.SuspendLayout()
-        Me.DetailsGroupBox.SuspendLayout()
+        Me.ServicesGroupBox.SuspendLayout()
+        Me.GlassGroupBox.SuspendLayout()
+        Me.BarsGroupBox.SuspendLayout()
         CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'ConfirmButton
+        'PrintQuoteButton
         '
-        Me.ConfirmButton.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.ConfirmButton.Location = New System.Drawing.Point(735, 513)
-        Me.ConfirmButton.Name = "BTN_DRUKUJ"
-        Me.ConfirmButton.Size = New System.Drawing.Size(112, 25)
-        Me.ConfirmButton.TabIndex = 107
-        Me.ConfirmButton.Text = "Drukuj"
-        Me.ConfirmButton.UseVisualStyleBackColor = True
+        Me.PrintQuoteButton.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.PrintQuoteButton.Location = New System.Drawing.Point(735, 513)
+        Me.PrintQuoteButton.Name = "BTN_DRUKUJ"
+        Me.PrintQuoteButton.Size = New System.Drawing.Size(112, 25)
+        Me.PrintQuoteButton.TabIndex = 107
+        Me.PrintQuoteButton.Text = "Drukuj"
+        Me.PrintQuoteButton.UseVisualStyleBackColor = True
         '
-        'CancelButton
+        'BackToMenuButton
         '
-        Me.CancelButton.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CancelButton.Location = New System.Drawing.Point(735, 539)
-        Me.CancelButton.Name = "BTN_ZAKONCZ"
-        Me.CancelButton.Size = New System.Drawing.Size(112, 25)
-        Me.CancelButton.TabIndex = 108
-        Me.CancelButton.Text = "Zakończ"
-        Me.CancelButton.UseVisualStyleBackColor = True
+        Me.BackToMenuButton.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.BackToMenuButton.Location = New System.Drawing.Point(735, 539)
+        Me.BackToMenuButton.Name = "BTN_ZAKONCZ"
+        Me.BackToMenuButton.Size = New System.Drawing.Size(112, 25)
+        Me.BackToMenuButton.TabIndex = 108
+        Me.BackToMenuButton.Text = "Zakończ"
+        Me.BackToMenuButton.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -206,18 +206,18 @@ Partial Class CalculatorForm
         Me.awaryjne.TabIndex = 96
         Me.awaryjne.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'HintLabel
+        'NetTotalLabel
         '
-        Me.HintLabel.BackColor = System.Drawing.Color.Red
-        Me.HintLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.HintLabel.Font = New System.Drawing.Font("Times New Roman", 15.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.HintLabel.ForeColor = System.Drawing.Color.Black
-        Me.HintLabel.Location = New System.Drawing.Point(205, 22)
-        Me.HintLabel.Name = "lblnetto"
-        Me.HintLabel.Size = New System.Drawing.Size(146, 32)
-        Me.HintLabel.TabIndex = 103
-        Me.HintLabel.Text = "- - -,- - zł"
-        Me.HintLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.NetTotalLabel.BackColor = System.Drawing.Color.Red
+        Me.NetTotalLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.NetTotalLabel.Font = New System.Drawing.Font("Times New Roman", 15.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.NetTotalLabel.ForeColor = System.Drawing.Color.Black
+        Me.NetTotalLabel.Location = New System.Drawing.Point(205, 22)
+        Me.NetTotalLabel.Name = "lblnetto"
+        Me.NetTotalLabel.Size = New System.Drawing.Size(146, 32)
+        Me.NetTotalLabel.TabIndex = 103
+        Me.NetTotalLabel.Text = "- - -,- - zł"
+        Me.NetTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label45
         '
@@ -241,24 +241,24 @@ Partial Class CalculatorForm
         '
         'txtprofil2
         '
-        Me.HeightInputTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.HeightInputTextBox.Location = New System.Drawing.Point(170, 53)
-        Me.HeightInputTextBox.Name = "txtprofil2"
-        Me.HeightInputTextBox.Size = New System.Drawing.Size(135, 19)
-        Me.HeightInputTextBox.TabIndex = 12
-        Me.HeightInputTextBox.Text = "300"
-        Me.HeightInputTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.FrameWidthTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.FrameWidthTextBox.Location = New System.Drawing.Point(170, 53)
+        Me.FrameWidthTextBox.Name = "txtprofil2"
+        Me.FrameWidthTextBox.Size = New System.Drawing.Size(135, 19)
+        Me.FrameWidthTextBox.TabIndex = 12
+        Me.FrameWidthTextBox.Text = "300"
+        Me.FrameWidthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'AmountTextBox
+        'FrameHeightTextBox
         '
-        Me.AmountTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.AmountTextBox.Location = New System.Drawing.Point(170, 33)
-        Me.AmountTextBox.Name = "Txtprofil1"
-        Me.AmountTextBox.Size = New System.Drawing.Size(135, 19)
-        Me.AmountTextBox.TabIndex = 9
-        Me.AmountTextBox.Text = "600"
-        Me.AmountTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.AmountTextBox.WordWrap = False
+        Me.FrameHeightTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.FrameHeightTextBox.Location = New System.Drawing.Point(170, 33)
+        Me.FrameHeightTextBox.Name = "Txtprofil1"
+        Me.FrameHeightTextBox.Size = New System.Drawing.Size(135, 19)
+        Me.FrameHeightTextBox.TabIndex = 9
+        Me.FrameHeightTextBox.Text = "600"
+        Me.FrameHeightTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.FrameHeightTextBox.WordWrap = False
         '
         'lbluslugii
         '
@@ -302,26 +302,26 @@ Partial Class CalculatorForm
         Me.lbluslugic.Text = "- - -"
         Me.lbluslugic.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'DetailsGroup
+        'TotalsGroupBox
         '
-        Me.DetailsGroup.Controls.Add(Me.lblbrutto)
-        Me.DetailsGroup.Controls.Add(Me.HintLabel)
-        Me.DetailsGroup.Controls.Add(Me.Label45)
-        Me.DetailsGroup.Controls.Add(Me.Label35)
-        Me.DetailsGroup.Location = New System.Drawing.Point(435, 394)
-        Me.DetailsGroup.Name = "GroupBox1"
-        Me.DetailsGroup.Size = New System.Drawing.Size(412, 112)
-        Me.DetailsGroup.TabIndex = 115
-        Me.DetailsGroup.TabStop = False
+        Me.TotalsGroupBox.Controls.Add(Me.lblbrutto)
+        Me.TotalsGroupBox.Controls.Add(Me.NetTotalLabel)
+        Me.TotalsGroupBox.Controls.Add(Me.Label45)
+        Me.TotalsGroupBox.Controls.Add(Me.Label35)
+        Me.TotalsGroupBox.Location = New System.Drawing.Point(435, 394)
+        Me.TotalsGroupBox.Name = "GroupBox1"
+        Me.TotalsGroupBox.Size = New System.Drawing.Size(412, 112)
+        Me.TotalsGroupBox.TabIndex = 115
+        Me.TotalsGroupBox.TabStop = False
         '
-        'FourteenthCaptionLabel
+        'DiscountNoteLabel
         '
-        Me.FourteenthCaptionLabel.AutoSize = True
-        Me.FourteenthCaptionLabel.Location = New System.Drawing.Point(49, 143)
-        Me.FourteenthCaptionLabel.Name = "Label18"
-        Me.FourteenthCaptionLabel.Size = New System.Drawing.Size(10, 13)
-        Me.FourteenthCaptionLabel.TabIndex = 106
-        Me.FourteenthCaptionLabel.Text = " "
+        Me.DiscountNoteLabel.AutoSize = True
+        Me.DiscountNoteLabel.Location = New System.Drawing.Point(49, 143)
+        Me.DiscountNoteLabel.Name = "Label18"
+        Me.DiscountNoteLabel.Size = New System.Drawing.Size(10, 13)
+        Me.DiscountNoteLabel.TabIndex = 106
+        Me.DiscountNoteLabel.Text = " "
         '
         'lblszkloc
         '
@@ -335,25 +335,25 @@ Partial Class CalculatorForm
         '
         'txtrabat1
         '
-        Me.DiscountPercentBox.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.DiscountPercentBox.Location = New System.Drawing.Point(100, 44)
-        Me.DiscountPercentBox.Name = "txtrabat1"
-        Me.DiscountPercentBox.Size = New System.Drawing.Size(59, 21)
-        Me.DiscountPercentBox.TabIndex = 6
-        Me.DiscountPercentBox.Text = "0"
-        Me.DiscountPercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.FrameDiscountTextBox.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.FrameDiscountTextBox.Location = New System.Drawing.Point(100, 44)
+        Me.FrameDiscountTextBox.Name = "txtrabat1"
+        Me.FrameDiscountTextBox.Size = New System.Drawing.Size(59, 21)
+        Me.FrameDiscountTextBox.TabIndex = 6
+        Me.FrameDiscountTextBox.Text = "0"
+        Me.FrameDiscountTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'ContactGroup
+        'QuoteTypeGroupBox
         '
-        Me.ContactGroup.Controls.Add(Me.combowycena1)
-        Me.ContactGroup.Controls.Add(Me.ErrorLabel)
-        Me.ContactGroup.Controls.Add(Me.awaryjne)
-        Me.ContactGroup.Font = New System.Drawing.Font("Tahoma", 8.0!)
-        Me.ContactGroup.Location = New System.Drawing.Point(13, 83)
-        Me.ContactGroup.Name = "GroupBox8"
-        Me.ContactGroup.Size = New System.Drawing.Size(834, 40)
-        Me.ContactGroup.TabIndex = 109
-        Me.ContactGroup.TabStop = False
+        Me.QuoteTypeGroupBox.Controls.Add(Me.combowycena1)
+        Me.QuoteTypeGroupBox.Controls.Add(Me.QuoteTypeCaptionLabel)
+        Me.QuoteTypeGroupBox.Controls.Add(Me.awaryjne)
+        Me.QuoteTypeGroupBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.QuoteTypeGroupBox.Location = New System.Drawing.Point(13, 83)
+        Me.QuoteTypeGroupBox.Name = "GroupBox8"
+        Me.QuoteTypeGroupBox.Size = New System.Drawing.Size(834, 40)
+        Me.QuoteTypeGroupBox.TabIndex = 109
+        Me.QuoteTypeGroupBox.TabStop = False
         '
         'combowycena1
         '
@@ -366,25 +366,25 @@ Partial Class CalculatorForm
         Me.combowycena1.Size = New System.Drawing.Size(246, 19)
         Me.combowycena1.TabIndex = 98
         '
-        'ErrorLabel
+        'QuoteTypeCaptionLabel
         '
-        Me.ErrorLabel.AutoSize = True
-        Me.ErrorLabel.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.ErrorLabel.Location = New System.Drawing.Point(6, 16)
-        Me.ErrorLabel.Name = "Label17"
-        Me.ErrorLabel.Size = New System.Drawing.Size(71, 17)
-        Me.ErrorLabel.TabIndex = 97
-        Me.ErrorLabel.Text = "WYCENA"
+        Me.QuoteTypeCaptionLabel.AutoSize = True
+        Me.QuoteTypeCaptionLabel.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.QuoteTypeCaptionLabel.Location = New System.Drawing.Point(6, 16)
+        Me.QuoteTypeCaptionLabel.Name = "Label17"
+        Me.QuoteTypeCaptionLabel.Size = New System.Drawing.Size(71, 17)
+        Me.QuoteTypeCaptionLabel.TabIndex = 97
+        Me.QuoteTypeCaptionLabel.Text = "WYCENA"
         '
-        'EmailLabel
+        'GlassValueLabel
         '
-        Me.EmailLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.EmailLabel.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.EmailLabel.Location = New System.Drawing.Point(286, 66)
-        Me.EmailLabel.Name = "lblszklow"
-        Me.EmailLabel.Size = New System.Drawing.Size(59, 17)
-        Me.EmailLabel.TabIndex = 93
-        Me.EmailLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.GlassValueLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.GlassValueLabel.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.GlassValueLabel.Location = New System.Drawing.Point(286, 66)
+        Me.GlassValueLabel.Name = "lblszklow"
+        Me.GlassValueLabel.Size = New System.Drawing.Size(59, 17)
+        Me.GlassValueLabel.TabIndex = 93
+        Me.GlassValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblprofilw
         '
@@ -398,16 +398,16 @@ Partial Class CalculatorForm
         '
         'GroupBox6
         '
-        Me.GroupBox6.Controls.Add(Me.HeightInputTextBox)
-        Me.GroupBox6.Controls.Add(Me.StreetLabel)
+        Me.GroupBox6.Controls.Add(Me.FrameWidthTextBox)
+        Me.GroupBox6.Controls.Add(Me.FrameQuantityUnitLabel)
         Me.GroupBox6.Controls.Add(Me.Label6)
-        Me.GroupBox6.Controls.Add(Me.PostcodeLabel)
+        Me.GroupBox6.Controls.Add(Me.FrameHeightUnitLabel)
         Me.GroupBox6.Controls.Add(Me.txtprofil3)
-        Me.GroupBox6.Controls.Add(Me.AmountTextBox)
+        Me.GroupBox6.Controls.Add(Me.FrameHeightTextBox)
         Me.GroupBox6.Controls.Add(Me.ComboProfil)
         Me.GroupBox6.Controls.Add(Me.Label4)
         Me.GroupBox6.Controls.Add(Me.Label3)
-        Me.GroupBox6.Controls.Add(Me.DateLabel)
+        Me.GroupBox6.Controls.Add(Me.FrameHeightCaptionLabel)
         Me.GroupBox6.Controls.Add(Me.Label1)
         Me.GroupBox6.Font = New System.Drawing.Font("Tahoma", 8.0!)
         Me.GroupBox6.Location = New System.Drawing.Point(13, 122)
@@ -416,15 +416,15 @@ Partial Class CalculatorForm
         Me.GroupBox6.TabIndex = 110
         Me.GroupBox6.TabStop = False
         '
-        'StreetLabel
+        'FrameQuantityUnitLabel
         '
-        Me.StreetLabel.AutoSize = True
-        Me.StreetLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.StreetLabel.Location = New System.Drawing.Point(311, 77)
-        Me.StreetLabel.Name = "Label7"
-        Me.StreetLabel.Size = New System.Drawing.Size(19, 12)
-        Me.StreetLabel.TabIndex = 19
-        Me.StreetLabel.Text = "szt."
+        Me.FrameQuantityUnitLabel.AutoSize = True
+        Me.FrameQuantityUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.FrameQuantityUnitLabel.Location = New System.Drawing.Point(311, 77)
+        Me.FrameQuantityUnitLabel.Name = "Label7"
+        Me.FrameQuantityUnitLabel.Size = New System.Drawing.Size(19, 12)
+        Me.FrameQuantityUnitLabel.TabIndex = 19
+        Me.FrameQuantityUnitLabel.Text = "szt."
         '
         'Label6
         '
@@ -436,15 +436,15 @@ Partial Class CalculatorForm
         Me.Label6.TabIndex = 13
         Me.Label6.Text = "mm"
         '
-        'PostcodeLabel
+        'FrameHeightUnitLabel
         '
-        Me.PostcodeLabel.AutoSize = True
-        Me.PostcodeLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.PostcodeLabel.Location = New System.Drawing.Point(311, 36)
-        Me.PostcodeLabel.Name = "Label5"
-        Me.PostcodeLabel.Size = New System.Drawing.Size(21, 12)
-        Me.PostcodeLabel.TabIndex = 10
-        Me.PostcodeLabel.Text = "mm"
+        Me.FrameHeightUnitLabel.AutoSize = True
+        Me.FrameHeightUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.FrameHeightUnitLabel.Location = New System.Drawing.Point(311, 36)
+        Me.FrameHeightUnitLabel.Name = "Label5"
+        Me.FrameHeightUnitLabel.Size = New System.Drawing.Size(21, 12)
+        Me.FrameHeightUnitLabel.TabIndex = 10
+        Me.FrameHeightUnitLabel.Text = "mm"
         '
         'txtprofil3
         '
@@ -487,49 +487,49 @@ Partial Class CalculatorForm
         Me.Label3.TabIndex = 11
         Me.Label3.Text = "Szerokość"
         '
-        'DateLabel
+        'FrameHeightCaptionLabel
         '
-        Me.DateLabel.AutoSize = True
-        Me.DateLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.DateLabel.Location = New System.Drawing.Point(84, 36)
-        Me.DateLabel.Name = "Label2"
-        Me.DateLabel.Size = New System.Drawing.Size(52, 12)
-        Me.DateLabel.TabIndex = 8
-        Me.DateLabel.Text = "Wysokość"
+        Me.FrameHeightCaptionLabel.AutoSize = True
+        Me.FrameHeightCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.FrameHeightCaptionLabel.Location = New System.Drawing.Point(84, 36)
+        Me.FrameHeightCaptionLabel.Name = "Label2"
+        Me.FrameHeightCaptionLabel.Size = New System.Drawing.Size(52, 12)
+        Me.FrameHeightCaptionLabel.TabIndex = 8
+        Me.FrameHeightCaptionLabel.Text = "Wysokość"
         '
-        'TimeLabel
+        'FramePriceLabel
         '
-        Me.TimeLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TimeLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.TimeLabel.Location = New System.Drawing.Point(162, 46)
-        Me.TimeLabel.Name = "lblprofilc"
-        Me.TimeLabel.Size = New System.Drawing.Size(59, 17)
-        Me.TimeLabel.TabIndex = 86
-        Me.TimeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.FramePriceLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.FramePriceLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.FramePriceLabel.Location = New System.Drawing.Point(162, 46)
+        Me.FramePriceLabel.Name = "lblprofilc"
+        Me.FramePriceLabel.Size = New System.Drawing.Size(59, 17)
+        Me.FramePriceLabel.TabIndex = 86
+        Me.FramePriceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.FourteenthCaptionLabel)
-        Me.GroupBox2.Controls.Add(Me.NineteenthCaptionLabel)
-        Me.GroupBox2.Controls.Add(Me.EighteenthCaptionLabel)
-        Me.GroupBox2.Controls.Add(Me.MarkupPercentTextBox)
-        Me.GroupBox2.Controls.Add(Me.EleventhCaptionLabel)
+        Me.GroupBox2.Controls.Add(Me.DiscountNoteLabel)
+        Me.GroupBox2.Controls.Add(Me.TableNetTotalCaptionLabel)
+        Me.GroupBox2.Controls.Add(Me.TableNetTotalLabel)
+        Me.GroupBox2.Controls.Add(Me.GlassDiscountTextBox)
+        Me.GroupBox2.Controls.Add(Me.ServicesDiscountLabel)
         Me.GroupBox2.Controls.Add(Me.lblrabat2)
-        Me.GroupBox2.Controls.Add(Me.DiscountPercentBox)
-        Me.GroupBox2.Controls.Add(Me.ThirteenthCaptionLabel)
-        Me.GroupBox2.Controls.Add(Me.TenthCaptionLabel)
+        Me.GroupBox2.Controls.Add(Me.FrameDiscountTextBox)
+        Me.GroupBox2.Controls.Add(Me.FrameDiscountLabel)
+        Me.GroupBox2.Controls.Add(Me.DiscountHeaderLabel)
         Me.GroupBox2.Controls.Add(Me.lbluslugiw)
-        Me.GroupBox2.Controls.Add(Me.EmailLabel)
+        Me.GroupBox2.Controls.Add(Me.GlassValueLabel)
         Me.GroupBox2.Controls.Add(Me.lblprofilw)
         Me.GroupBox2.Controls.Add(Me.lbluslugii)
         Me.GroupBox2.Controls.Add(Me.lblszkloi)
         Me.GroupBox2.Controls.Add(Me.lblprofili)
         Me.GroupBox2.Controls.Add(Me.lbluslugic)
         Me.GroupBox2.Controls.Add(Me.lblszkloc)
-        Me.GroupBox2.Controls.Add(Me.TimeLabel)
-        Me.GroupBox2.Controls.Add(Me.ChoiceLabel)
+        Me.GroupBox2.Controls.Add(Me.FramePriceLabel)
+        Me.GroupBox2.Controls.Add(Me.ValueHeaderLabel)
         Me.GroupBox2.Controls.Add(Me.Label51)
-        Me.GroupBox2.Controls.Add(Me.OptionTwoLabel)
+        Me.GroupBox2.Controls.Add(Me.PriceHeaderLabel)
         Me.GroupBox2.Controls.Add(Me.lbluslugi)
         Me.GroupBox2.Controls.Add(Me.lblszklo)
         Me.GroupBox2.Controls.Add(Me.lblramka)
@@ -539,47 +539,47 @@ Partial Class CalculatorForm
         Me.GroupBox2.TabIndex = 114
         Me.GroupBox2.TabStop = False
         '
-        'NineteenthCaptionLabel
+        'TableNetTotalCaptionLabel
         '
-        Me.NineteenthCaptionLabel.AutoSize = True
-        Me.NineteenthCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.NineteenthCaptionLabel.Location = New System.Drawing.Point(221, 119)
-        Me.NineteenthCaptionLabel.Name = "Label27"
-        Me.NineteenthCaptionLabel.Size = New System.Drawing.Size(59, 12)
-        Me.NineteenthCaptionLabel.TabIndex = 103
-        Me.NineteenthCaptionLabel.Text = "Razem netto"
+        Me.TableNetTotalCaptionLabel.AutoSize = True
+        Me.TableNetTotalCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.TableNetTotalCaptionLabel.Location = New System.Drawing.Point(221, 119)
+        Me.TableNetTotalCaptionLabel.Name = "Label27"
+        Me.TableNetTotalCaptionLabel.Size = New System.Drawing.Size(59, 12)
+        Me.TableNetTotalCaptionLabel.TabIndex = 103
+        Me.TableNetTotalCaptionLabel.Text = "Razem netto"
         '
-        'EighteenthCaptionLabel
+        'TableNetTotalLabel
         '
-        Me.EighteenthCaptionLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.EighteenthCaptionLabel.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.EighteenthCaptionLabel.Location = New System.Drawing.Point(286, 116)
-        Me.EighteenthCaptionLabel.Name = "Label24"
-        Me.EighteenthCaptionLabel.Size = New System.Drawing.Size(59, 17)
-        Me.EighteenthCaptionLabel.TabIndex = 102
-        Me.EighteenthCaptionLabel.Text = "0"
-        Me.EighteenthCaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.TableNetTotalLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TableNetTotalLabel.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.TableNetTotalLabel.Location = New System.Drawing.Point(286, 116)
+        Me.TableNetTotalLabel.Name = "Label24"
+        Me.TableNetTotalLabel.Size = New System.Drawing.Size(59, 17)
+        Me.TableNetTotalLabel.TabIndex = 102
+        Me.TableNetTotalLabel.Text = "0"
+        Me.TableNetTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txtrabat2
         '
-        Me.MarkupPercentTextBox.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.MarkupPercentTextBox.Location = New System.Drawing.Point(100, 64)
-        Me.MarkupPercentTextBox.Name = "txtrabat2"
-        Me.MarkupPercentTextBox.Size = New System.Drawing.Size(59, 21)
-        Me.MarkupPercentTextBox.TabIndex = 22
-        Me.MarkupPercentTextBox.Text = "0"
-        Me.MarkupPercentTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GlassDiscountTextBox.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.GlassDiscountTextBox.Location = New System.Drawing.Point(100, 64)
+        Me.GlassDiscountTextBox.Name = "txtrabat2"
+        Me.GlassDiscountTextBox.Size = New System.Drawing.Size(59, 21)
+        Me.GlassDiscountTextBox.TabIndex = 22
+        Me.GlassDiscountTextBox.Text = "0"
+        Me.GlassDiscountTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'EleventhCaptionLabel
+        'ServicesDiscountLabel
         '
-        Me.EleventhCaptionLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.EleventhCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.EleventhCaptionLabel.Location = New System.Drawing.Point(100, 86)
-        Me.EleventhCaptionLabel.Name = "lblrabat4"
-        Me.EleventhCaptionLabel.Size = New System.Drawing.Size(59, 17)
-        Me.EleventhCaptionLabel.TabIndex = 98
-        Me.EleventhCaptionLabel.Text = "- - -"
-        Me.EleventhCaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ServicesDiscountLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.ServicesDiscountLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ServicesDiscountLabel.Location = New System.Drawing.Point(100, 86)
+        Me.ServicesDiscountLabel.Name = "lblrabat4"
+        Me.ServicesDiscountLabel.Size = New System.Drawing.Size(59, 17)
+        Me.ServicesDiscountLabel.TabIndex = 98
+        Me.ServicesDiscountLabel.Text = "- - -"
+        Me.ServicesDiscountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblrabat2
         '
@@ -592,38 +592,38 @@ Partial Class CalculatorForm
         Me.lblrabat2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.lblrabat2.Visible = False
         '
-        'ThirteenthCaptionLabel
+        'FrameDiscountLabel
         '
-        Me.ThirteenthCaptionLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ThirteenthCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.ThirteenthCaptionLabel.Location = New System.Drawing.Point(348, 46)
-        Me.ThirteenthCaptionLabel.Name = "lblrabat1"
-        Me.ThirteenthCaptionLabel.Size = New System.Drawing.Size(59, 17)
-        Me.ThirteenthCaptionLabel.TabIndex = 85
-        Me.ThirteenthCaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.ThirteenthCaptionLabel.Visible = False
+        Me.FrameDiscountLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.FrameDiscountLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.FrameDiscountLabel.Location = New System.Drawing.Point(348, 46)
+        Me.FrameDiscountLabel.Name = "lblrabat1"
+        Me.FrameDiscountLabel.Size = New System.Drawing.Size(59, 17)
+        Me.FrameDiscountLabel.TabIndex = 85
+        Me.FrameDiscountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.FrameDiscountLabel.Visible = False
         '
-        'TenthCaptionLabel
+        'DiscountHeaderLabel
         '
-        Me.TenthCaptionLabel.AutoSize = True
-        Me.TenthCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.TenthCaptionLabel.Location = New System.Drawing.Point(114, 14)
-        Me.TenthCaptionLabel.Name = "Label16"
-        Me.TenthCaptionLabel.Size = New System.Drawing.Size(30, 24)
-        Me.TenthCaptionLabel.TabIndex = 80
-        Me.TenthCaptionLabel.Text = "Rabat" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "[%]"
-        Me.TenthCaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.DiscountHeaderLabel.AutoSize = True
+        Me.DiscountHeaderLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.DiscountHeaderLabel.Location = New System.Drawing.Point(114, 14)
+        Me.DiscountHeaderLabel.Name = "Label16"
+        Me.DiscountHeaderLabel.Size = New System.Drawing.Size(30, 24)
+        Me.DiscountHeaderLabel.TabIndex = 80
+        Me.DiscountHeaderLabel.Text = "Rabat" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "[%]"
+        Me.DiscountHeaderLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'ChoiceLabel
+        'ValueHeaderLabel
         '
-        Me.ChoiceLabel.AutoSize = True
-        Me.ChoiceLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.ChoiceLabel.Location = New System.Drawing.Point(294, 14)
-        Me.ChoiceLabel.Name = "Label52"
-        Me.ChoiceLabel.Size = New System.Drawing.Size(42, 24)
-        Me.ChoiceLabel.TabIndex = 83
-        Me.ChoiceLabel.Text = "Wartość" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "[zł]"
-        Me.ChoiceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ValueHeaderLabel.AutoSize = True
+        Me.ValueHeaderLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ValueHeaderLabel.Location = New System.Drawing.Point(294, 14)
+        Me.ValueHeaderLabel.Name = "Label52"
+        Me.ValueHeaderLabel.Size = New System.Drawing.Size(42, 24)
+        Me.ValueHeaderLabel.TabIndex = 83
+        Me.ValueHeaderLabel.Text = "Wartość" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "[zł]"
+        Me.ValueHeaderLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label51
         '
@@ -636,16 +636,16 @@ Partial Class CalculatorForm
         Me.Label51.Text = "Ilość" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "[szt.]"
         Me.Label51.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'OptionTwoLabel
+        'PriceHeaderLabel
         '
-        Me.OptionTwoLabel.AutoSize = True
-        Me.OptionTwoLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.OptionTwoLabel.Location = New System.Drawing.Point(177, 14)
-        Me.OptionTwoLabel.Name = "Label34"
-        Me.OptionTwoLabel.Size = New System.Drawing.Size(28, 24)
-        Me.OptionTwoLabel.TabIndex = 81
-        Me.OptionTwoLabel.Text = "Cena" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "[zł]"
-        Me.OptionTwoLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.PriceHeaderLabel.AutoSize = True
+        Me.PriceHeaderLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.PriceHeaderLabel.Location = New System.Drawing.Point(177, 14)
+        Me.PriceHeaderLabel.Name = "Label34"
+        Me.PriceHeaderLabel.Size = New System.Drawing.Size(28, 24)
+        Me.PriceHeaderLabel.TabIndex = 81
+        Me.PriceHeaderLabel.Text = "Cena" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "[zł]"
+        Me.PriceHeaderLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbluslugi
         '
@@ -677,110 +677,110 @@ Partial Class CalculatorForm
         Me.lblramka.TabIndex = 84
         Me.lblramka.Text = "Ramka"
         '
-        'ShippingGroup
+        'ServicesGroupBox
         '
-        Me.ShippingGroup.Controls.Add(Me.InfoLabel)
-        Me.ShippingGroup.Controls.Add(Me.TotalLabel2)
-        Me.ShippingGroup.Controls.Add(Me.UnitLabel2)
-        Me.ShippingGroup.Controls.Add(Me.CodeLabel)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga11a)
-        Me.ShippingGroup.Controls.Add(Me.NoteLabel)
-        Me.ShippingGroup.Controls.Add(Me.QuantityTextBox)
-        Me.ShippingGroup.Controls.Add(Me.txtusluga10)
-        Me.ShippingGroup.Controls.Add(Me.StandardCheckBox)
-        Me.ShippingGroup.Controls.Add(Me.chkusluga10)
-        Me.ShippingGroup.Controls.Add(Me.Label23)
-        Me.ShippingGroup.Controls.Add(Me.Label20)
-        Me.ShippingGroup.Controls.Add(Me.CarrierLabel)
-        Me.ShippingGroup.Controls.Add(Me.TrackingLabel)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga7)
-        Me.ShippingGroup.Controls.Add(Me.ReturnLabel)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga5)
-        Me.ShippingGroup.Controls.Add(Me.RefundLabel)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga3)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga2)
-        Me.ShippingGroup.Controls.Add(Me.LedgerLabel)
-        Me.ShippingGroup.Controls.Add(Me.BalanceLabel)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga7b)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga9b)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga8a)
-        Me.ShippingGroup.Controls.Add(Me.FeeLabel)
-        Me.ShippingGroup.Controls.Add(Me.TaxLabel)
-        Me.ShippingGroup.Controls.Add(Me.DiscountLabel)
-        Me.ShippingGroup.Controls.Add(Me.SubtotalLabel)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga3a)
-        Me.ShippingGroup.Controls.Add(Me.lblusluga2a)
-        Me.ShippingGroup.Controls.Add(Me.UnitLabel)
-        Me.ShippingGroup.Controls.Add(Me.CodeTextBox)
-        Me.ShippingGroup.Controls.Add(Me.SearchTextBox)
-        Me.ShippingGroup.Controls.Add(Me.FirstKeyInputBox)
-        Me.ShippingGroup.Controls.Add(Me.SecondKeyInputBox)
-        Me.ShippingGroup.Controls.Add(Me.txtusluga5)
-        Me.ShippingGroup.Controls.Add(Me.txtusluga4)
-        Me.ShippingGroup.Controls.Add(Me.ThirdFocusInputBox)
-        Me.ShippingGroup.Controls.Add(Me.txtusluga2)
-        Me.ShippingGroup.Controls.Add(Me.txtusluga1)
-        Me.ShippingGroup.Controls.Add(Me.FirstOptionCheckBox)
-        Me.ShippingGroup.Controls.Add(Me.SecondOptionCheckBox)
-        Me.ShippingGroup.Controls.Add(Me.ThirdOptionCheckBox)
-        Me.ShippingGroup.Controls.Add(Me.FourthOptionCheckBox)
-        Me.ShippingGroup.Controls.Add(Me.chkusluga5)
-        Me.ShippingGroup.Controls.Add(Me.SixthOptionCheckBox)
-        Me.ShippingGroup.Controls.Add(Me.SeventhOptionCheckBox)
-        Me.ShippingGroup.Controls.Add(Me.chkusluga2)
-        Me.ShippingGroup.Controls.Add(Me.NinthOptionCheckBox)
-        Me.ShippingGroup.Font = New System.Drawing.Font("Tahoma", 8.0!)
-        Me.ShippingGroup.Location = New System.Drawing.Point(434, 122)
-        Me.ShippingGroup.Name = "GroupBox3"
-        Me.ShippingGroup.Size = New System.Drawing.Size(413, 272)
-        Me.ShippingGroup.TabIndex = 113
-        Me.ShippingGroup.TabStop = False
+        Me.ServicesGroupBox.Controls.Add(Me.GraphicsCostLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.PaintingCostLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.GraphicsSquareLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.PaintingSquareLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga11a)
+        Me.ServicesGroupBox.Controls.Add(Me.PaintingUnitLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.GraphicsAreaTextBox)
+        Me.ServicesGroupBox.Controls.Add(Me.txtusluga10)
+        Me.ServicesGroupBox.Controls.Add(Me.GraphicsCheckBox)
+        Me.ServicesGroupBox.Controls.Add(Me.chkusluga10)
+        Me.ServicesGroupBox.Controls.Add(Me.Label23)
+        Me.ServicesGroupBox.Controls.Add(Me.Label20)
+        Me.ServicesGroupBox.Controls.Add(Me.ChamferCostLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.TemperingCostLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga7)
+        Me.ServicesGroupBox.Controls.Add(Me.EdgeGrindingCostLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga5)
+        Me.ServicesGroupBox.Controls.Add(Me.HingeMillingCostLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga3)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga2)
+        Me.ServicesGroupBox.Controls.Add(Me.SmallGlassHoleCostLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.TemperingSquareLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga7b)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga9b)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga8a)
+        Me.ServicesGroupBox.Controls.Add(Me.ProtectiveFilmUnitLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.EdgeGrindingUnitLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.RivetNutUnitLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.HingeMillingUnitLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga3a)
+        Me.ServicesGroupBox.Controls.Add(Me.lblusluga2a)
+        Me.ServicesGroupBox.Controls.Add(Me.UnitLabel)
+        Me.ServicesGroupBox.Controls.Add(Me.ChamferWidthTextBox)
+        Me.ServicesGroupBox.Controls.Add(Me.TemperingAreaTextBox)
+        Me.ServicesGroupBox.Controls.Add(Me.ProtectiveFilmAreaTextBox)
+        Me.ServicesGroupBox.Controls.Add(Me.EdgeGrindingLengthTextBox)
+        Me.ServicesGroupBox.Controls.Add(Me.txtusluga5)
+        Me.ServicesGroupBox.Controls.Add(Me.txtusluga4)
+        Me.ServicesGroupBox.Controls.Add(Me.ProfileHoleCountTextBox)
+        Me.ServicesGroupBox.Controls.Add(Me.txtusluga2)
+        Me.ServicesGroupBox.Controls.Add(Me.txtusluga1)
+        Me.ServicesGroupBox.Controls.Add(Me.ChamferCheckBox)
+        Me.ServicesGroupBox.Controls.Add(Me.TemperingCheckBox)
+        Me.ServicesGroupBox.Controls.Add(Me.ProtectiveFilmCheckBox)
+        Me.ServicesGroupBox.Controls.Add(Me.EdgeGrindingCheckBox)
+        Me.ServicesGroupBox.Controls.Add(Me.chkusluga5)
+        Me.ServicesGroupBox.Controls.Add(Me.HingeMillingCheckBox)
+        Me.ServicesGroupBox.Controls.Add(Me.ProfileHoleCheckBox)
+        Me.ServicesGroupBox.Controls.Add(Me.chkusluga2)
+        Me.ServicesGroupBox.Controls.Add(Me.SmallGlassHoleCheckBox)
+        Me.ServicesGroupBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.ServicesGroupBox.Location = New System.Drawing.Point(434, 122)
+        Me.ServicesGroupBox.Name = "GroupBox3"
+        Me.ServicesGroupBox.Size = New System.Drawing.Size(413, 272)
+        Me.ServicesGroupBox.TabIndex = 113
+        Me.ServicesGroupBox.TabStop = False
         '
-        'InfoLabel
+        'GraphicsCostLabel
         '
-        Me.InfoLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.InfoLabel.Enabled = False
-        Me.InfoLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.InfoLabel.Location = New System.Drawing.Point(337, 237)
-        Me.InfoLabel.Name = "lblusluga11"
-        Me.InfoLabel.Size = New System.Drawing.Size(59, 17)
-        Me.InfoLabel.TabIndex = 147
-        Me.InfoLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.GraphicsCostLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.GraphicsCostLabel.Enabled = False
+        Me.GraphicsCostLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.GraphicsCostLabel.Location = New System.Drawing.Point(337, 237)
+        Me.GraphicsCostLabel.Name = "lblusluga11"
+        Me.GraphicsCostLabel.Size = New System.Drawing.Size(59, 17)
+        Me.GraphicsCostLabel.TabIndex = 147
+        Me.GraphicsCostLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'TotalLabel2
+        'PaintingCostLabel
         '
-        Me.TotalLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TotalLabel2.Enabled = False
-        Me.TotalLabel2.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.TotalLabel2.Location = New System.Drawing.Point(337, 217)
-        Me.TotalLabel2.Name = "lblusluga10"
-        Me.TotalLabel2.Size = New System.Drawing.Size(59, 17)
-        Me.TotalLabel2.TabIndex = 142
-        Me.TotalLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.PaintingCostLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PaintingCostLabel.Enabled = False
+        Me.PaintingCostLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.PaintingCostLabel.Location = New System.Drawing.Point(337, 217)
+        Me.PaintingCostLabel.Name = "lblusluga10"
+        Me.PaintingCostLabel.Size = New System.Drawing.Size(59, 17)
+        Me.PaintingCostLabel.TabIndex = 142
+        Me.PaintingCostLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'UnitLabel2
+        'GraphicsSquareLabel
         '
-        Me.UnitLabel2.AutoSize = True
-        Me.UnitLabel2.Enabled = False
-        Me.UnitLabel2.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.UnitLabel2.Location = New System.Drawing.Point(320, 235)
-        Me.UnitLabel2.Name = "lblusluga11b"
-        Me.UnitLabel2.Size = New System.Drawing.Size(9, 9)
-        Me.UnitLabel2.TabIndex = 146
-        Me.UnitLabel2.Text = "2"
-        Me.UnitLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.GraphicsSquareLabel.AutoSize = True
+        Me.GraphicsSquareLabel.Enabled = False
+        Me.GraphicsSquareLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.GraphicsSquareLabel.Location = New System.Drawing.Point(320, 235)
+        Me.GraphicsSquareLabel.Name = "lblusluga11b"
+        Me.GraphicsSquareLabel.Size = New System.Drawing.Size(9, 9)
+        Me.GraphicsSquareLabel.TabIndex = 146
+        Me.GraphicsSquareLabel.Text = "2"
+        Me.GraphicsSquareLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'CodeLabel
+        'PaintingSquareLabel
         '
-        Me.CodeLabel.AutoSize = True
-        Me.CodeLabel.Enabled = False
-        Me.CodeLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CodeLabel.Location = New System.Drawing.Point(320, 215)
-        Me.CodeLabel.Name = "lblusluga10b"
-        Me.CodeLabel.Size = New System.Drawing.Size(9, 9)
-        Me.CodeLabel.TabIndex = 141
-        Me.CodeLabel.Text = "2"
-        Me.CodeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.PaintingSquareLabel.AutoSize = True
+        Me.PaintingSquareLabel.Enabled = False
+        Me.PaintingSquareLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.PaintingSquareLabel.Location = New System.Drawing.Point(320, 215)
+        Me.PaintingSquareLabel.Name = "lblusluga10b"
+        Me.PaintingSquareLabel.Size = New System.Drawing.Size(9, 9)
+        Me.PaintingSquareLabel.TabIndex = 141
+        Me.PaintingSquareLabel.Text = "2"
+        Me.PaintingSquareLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblusluga11a
         '
@@ -794,27 +794,27 @@ Partial Class CalculatorForm
         Me.lblusluga11a.Text = "m"
         Me.lblusluga11a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NoteLabel
+        'PaintingUnitLabel
         '
-        Me.NoteLabel.AutoSize = True
-        Me.NoteLabel.Enabled = False
-        Me.NoteLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.NoteLabel.Location = New System.Drawing.Point(312, 219)
-        Me.NoteLabel.Name = "lblusluga10a"
-        Me.NoteLabel.Size = New System.Drawing.Size(13, 12)
-        Me.NoteLabel.TabIndex = 140
-        Me.NoteLabel.Text = "m"
-        Me.NoteLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.PaintingUnitLabel.AutoSize = True
+        Me.PaintingUnitLabel.Enabled = False
+        Me.PaintingUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.PaintingUnitLabel.Location = New System.Drawing.Point(312, 219)
+        Me.PaintingUnitLabel.Name = "lblusluga10a"
+        Me.PaintingUnitLabel.Size = New System.Drawing.Size(13, 12)
+        Me.PaintingUnitLabel.TabIndex = 140
+        Me.PaintingUnitLabel.Text = "m"
+        Me.PaintingUnitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'QuantityTextBox
+        'GraphicsAreaTextBox
         '
-        Me.QuantityTextBox.Enabled = False
-        Me.QuantityTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.QuantityTextBox.Location = New System.Drawing.Point(245, 236)
-        Me.QuantityTextBox.Name = "txtusluga11"
-        Me.QuantityTextBox.Size = New System.Drawing.Size(64, 19)
-        Me.QuantityTextBox.TabIndex = 144
-        Me.QuantityTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.GraphicsAreaTextBox.Enabled = False
+        Me.GraphicsAreaTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.GraphicsAreaTextBox.Location = New System.Drawing.Point(245, 236)
+        Me.GraphicsAreaTextBox.Name = "txtusluga11"
+        Me.GraphicsAreaTextBox.Size = New System.Drawing.Size(64, 19)
+        Me.GraphicsAreaTextBox.TabIndex = 144
+        Me.GraphicsAreaTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'txtusluga10
         '
@@ -826,16 +826,16 @@ Partial Class CalculatorForm
         Me.txtusluga10.TabIndex = 139
         Me.txtusluga10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'StandardCheckBox
+        'GraphicsCheckBox
         '
-        Me.StandardCheckBox.AutoSize = True
-        Me.StandardCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.StandardCheckBox.Location = New System.Drawing.Point(25, 236)
-        Me.StandardCheckBox.Name = "chkusluga11"
-        Me.StandardCheckBox.Size = New System.Drawing.Size(94, 16)
-        Me.StandardCheckBox.TabIndex = 143
-        Me.StandardCheckBox.Text = "Grafika na szkle"
-        Me.StandardCheckBox.UseVisualStyleBackColor = True
+        Me.GraphicsCheckBox.AutoSize = True
+        Me.GraphicsCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.GraphicsCheckBox.Location = New System.Drawing.Point(25, 236)
+        Me.GraphicsCheckBox.Name = "chkusluga11"
+        Me.GraphicsCheckBox.Size = New System.Drawing.Size(94, 16)
+        Me.GraphicsCheckBox.TabIndex = 143
+        Me.GraphicsCheckBox.Text = "Grafika na szkle"
+        Me.GraphicsCheckBox.UseVisualStyleBackColor = True
         '
         'chkusluga10
         '
@@ -868,27 +868,27 @@ Partial Class CalculatorForm
         Me.Label20.TabIndex = 33
         Me.Label20.Text = "szerokość:"
         '
-        'CarrierLabel
+        'ChamferCostLabel
         '
-        Me.CarrierLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.CarrierLabel.Enabled = False
-        Me.CarrierLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.CarrierLabel.Location = New System.Drawing.Point(337, 197)
-        Me.CarrierLabel.Name = "lblusluga9"
-        Me.CarrierLabel.Size = New System.Drawing.Size(59, 17)
-        Me.CarrierLabel.TabIndex = 75
-        Me.CarrierLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ChamferCostLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.ChamferCostLabel.Enabled = False
+        Me.ChamferCostLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ChamferCostLabel.Location = New System.Drawing.Point(337, 197)
+        Me.ChamferCostLabel.Name = "lblusluga9"
+        Me.ChamferCostLabel.Size = New System.Drawing.Size(59, 17)
+        Me.ChamferCostLabel.TabIndex = 75
+        Me.ChamferCostLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'TrackingLabel
+        'TemperingCostLabel
         '
-        Me.TrackingLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TrackingLabel.Enabled = False
-        Me.TrackingLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.TrackingLabel.Location = New System.Drawing.Point(337, 177)
-        Me.TrackingLabel.Name = "lblusluga8"
-        Me.TrackingLabel.Size = New System.Drawing.Size(59, 17)
-        Me.TrackingLabel.TabIndex = 71
-        Me.TrackingLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.TemperingCostLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TemperingCostLabel.Enabled = False
+        Me.TemperingCostLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.TemperingCostLabel.Location = New System.Drawing.Point(337, 177)
+        Me.TemperingCostLabel.Name = "lblusluga8"
+        Me.TemperingCostLabel.Size = New System.Drawing.Size(59, 17)
+        Me.TemperingCostLabel.TabIndex = 71
+        Me.TemperingCostLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblusluga7
         '
@@ -901,16 +901,16 @@ Partial Class CalculatorForm
         Me.lblusluga7.TabIndex = 66
         Me.lblusluga7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'ReturnLabel
+        'EdgeGrindingCostLabel
         '
-        Me.ReturnLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ReturnLabel.Enabled = False
-        Me.ReturnLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.ReturnLabel.Location = New System.Drawing.Point(337, 137)
-        Me.ReturnLabel.Name = "lblusluga6"
-        Me.ReturnLabel.Size = New System.Drawing.Size(59, 17)
-        Me.ReturnLabel.TabIndex = 61
-        Me.ReturnLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.EdgeGrindingCostLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.EdgeGrindingCostLabel.Enabled = False
+        Me.EdgeGrindingCostLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.EdgeGrindingCostLabel.Location = New System.Drawing.Point(337, 137)
+        Me.EdgeGrindingCostLabel.Name = "lblusluga6"
+        Me.EdgeGrindingCostLabel.Size = New System.Drawing.Size(59, 17)
+        Me.EdgeGrindingCostLabel.TabIndex = 61
+        Me.EdgeGrindingCostLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblusluga5
         '
@@ -923,16 +923,16 @@ Partial Class CalculatorForm
         Me.lblusluga5.TabIndex = 57
         Me.lblusluga5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'RefundLabel
+        'HingeMillingCostLabel
         '
-        Me.RefundLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.RefundLabel.Enabled = False
-        Me.RefundLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.RefundLabel.Location = New System.Drawing.Point(337, 97)
-        Me.RefundLabel.Name = "lblusluga4"
-        Me.RefundLabel.Size = New System.Drawing.Size(59, 17)
-        Me.RefundLabel.TabIndex = 53
-        Me.RefundLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.HingeMillingCostLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.HingeMillingCostLabel.Enabled = False
+        Me.HingeMillingCostLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.HingeMillingCostLabel.Location = New System.Drawing.Point(337, 97)
+        Me.HingeMillingCostLabel.Name = "lblusluga4"
+        Me.HingeMillingCostLabel.Size = New System.Drawing.Size(59, 17)
+        Me.HingeMillingCostLabel.TabIndex = 53
+        Me.HingeMillingCostLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblusluga3
         '
@@ -956,28 +956,28 @@ Partial Class CalculatorForm
         Me.lblusluga2.TabIndex = 45
         Me.lblusluga2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'LedgerLabel
+        'SmallGlassHoleCostLabel
         '
-        Me.LedgerLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.LedgerLabel.Enabled = False
-        Me.LedgerLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.LedgerLabel.Location = New System.Drawing.Point(337, 37)
-        Me.LedgerLabel.Name = "lblusluga1"
-        Me.LedgerLabel.Size = New System.Drawing.Size(59, 17)
-        Me.LedgerLabel.TabIndex = 41
-        Me.LedgerLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.SmallGlassHoleCostLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.SmallGlassHoleCostLabel.Enabled = False
+        Me.SmallGlassHoleCostLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.SmallGlassHoleCostLabel.Location = New System.Drawing.Point(337, 37)
+        Me.SmallGlassHoleCostLabel.Name = "lblusluga1"
+        Me.SmallGlassHoleCostLabel.Size = New System.Drawing.Size(59, 17)
+        Me.SmallGlassHoleCostLabel.TabIndex = 41
+        Me.SmallGlassHoleCostLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'BalanceLabel
+        'TemperingSquareLabel
         '
-        Me.BalanceLabel.AutoSize = True
-        Me.BalanceLabel.Enabled = False
-        Me.BalanceLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.BalanceLabel.Location = New System.Drawing.Point(320, 175)
-        Me.BalanceLabel.Name = "lblusluga8b"
-        Me.BalanceLabel.Size = New System.Drawing.Size(9, 9)
-        Me.BalanceLabel.TabIndex = 70
-        Me.BalanceLabel.Text = "2"
-        Me.BalanceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TemperingSquareLabel.AutoSize = True
+        Me.TemperingSquareLabel.Enabled = False
+        Me.TemperingSquareLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.TemperingSquareLabel.Location = New System.Drawing.Point(320, 175)
+        Me.TemperingSquareLabel.Name = "lblusluga8b"
+        Me.TemperingSquareLabel.Size = New System.Drawing.Size(9, 9)
+        Me.TemperingSquareLabel.TabIndex = 70
+        Me.TemperingSquareLabel.Text = "2"
+        Me.TemperingSquareLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblusluga7b
         '
@@ -1015,53 +1015,53 @@ Partial Class CalculatorForm
         Me.lblusluga8a.Text = "m"
         Me.lblusluga8a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'FeeLabel
+        'ProtectiveFilmUnitLabel
         '
-        Me.FeeLabel.AutoSize = True
-        Me.FeeLabel.Enabled = False
-        Me.FeeLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.FeeLabel.Location = New System.Drawing.Point(312, 159)
-        Me.FeeLabel.Name = "lblusluga7a"
-        Me.FeeLabel.Size = New System.Drawing.Size(13, 12)
-        Me.FeeLabel.TabIndex = 64
-        Me.FeeLabel.Text = "m"
-        Me.FeeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ProtectiveFilmUnitLabel.AutoSize = True
+        Me.ProtectiveFilmUnitLabel.Enabled = False
+        Me.ProtectiveFilmUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ProtectiveFilmUnitLabel.Location = New System.Drawing.Point(312, 159)
+        Me.ProtectiveFilmUnitLabel.Name = "lblusluga7a"
+        Me.ProtectiveFilmUnitLabel.Size = New System.Drawing.Size(13, 12)
+        Me.ProtectiveFilmUnitLabel.TabIndex = 64
+        Me.ProtectiveFilmUnitLabel.Text = "m"
+        Me.ProtectiveFilmUnitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'TaxLabel
+        'EdgeGrindingUnitLabel
         '
-        Me.TaxLabel.AutoSize = True
-        Me.TaxLabel.Enabled = False
-        Me.TaxLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.TaxLabel.Location = New System.Drawing.Point(312, 139)
-        Me.TaxLabel.Name = "lblusluga6a"
-        Me.TaxLabel.Size = New System.Drawing.Size(22, 12)
-        Me.TaxLabel.TabIndex = 60
-        Me.TaxLabel.Text = "mb."
-        Me.TaxLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.EdgeGrindingUnitLabel.AutoSize = True
+        Me.EdgeGrindingUnitLabel.Enabled = False
+        Me.EdgeGrindingUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.EdgeGrindingUnitLabel.Location = New System.Drawing.Point(312, 139)
+        Me.EdgeGrindingUnitLabel.Name = "lblusluga6a"
+        Me.EdgeGrindingUnitLabel.Size = New System.Drawing.Size(22, 12)
+        Me.EdgeGrindingUnitLabel.TabIndex = 60
+        Me.EdgeGrindingUnitLabel.Text = "mb."
+        Me.EdgeGrindingUnitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'DiscountLabel
+        'RivetNutUnitLabel
         '
-        Me.DiscountLabel.AutoSize = True
-        Me.DiscountLabel.Enabled = False
-        Me.DiscountLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.DiscountLabel.Location = New System.Drawing.Point(312, 119)
-        Me.DiscountLabel.Name = "lblusluga5a"
-        Me.DiscountLabel.Size = New System.Drawing.Size(19, 12)
-        Me.DiscountLabel.TabIndex = 56
-        Me.DiscountLabel.Text = "szt."
-        Me.DiscountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.RivetNutUnitLabel.AutoSize = True
+        Me.RivetNutUnitLabel.Enabled = False
+        Me.RivetNutUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.RivetNutUnitLabel.Location = New System.Drawing.Point(312, 119)
+        Me.RivetNutUnitLabel.Name = "lblusluga5a"
+        Me.RivetNutUnitLabel.Size = New System.Drawing.Size(19, 12)
+        Me.RivetNutUnitLabel.TabIndex = 56
+        Me.RivetNutUnitLabel.Text = "szt."
+        Me.RivetNutUnitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'SubtotalLabel
+        'HingeMillingUnitLabel
         '
-        Me.SubtotalLabel.AutoSize = True
-        Me.SubtotalLabel.Enabled = False
-        Me.SubtotalLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SubtotalLabel.Location = New System.Drawing.Point(312, 99)
-        Me.SubtotalLabel.Name = "lblusluga4a"
-        Me.SubtotalLabel.Size = New System.Drawing.Size(19, 12)
-        Me.SubtotalLabel.TabIndex = 52
-        Me.SubtotalLabel.Text = "szt."
-        Me.SubtotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.HingeMillingUnitLabel.AutoSize = True
+        Me.HingeMillingUnitLabel.Enabled = False
+        Me.HingeMillingUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.HingeMillingUnitLabel.Location = New System.Drawing.Point(312, 99)
+        Me.HingeMillingUnitLabel.Name = "lblusluga4a"
+        Me.HingeMillingUnitLabel.Size = New System.Drawing.Size(19, 12)
+        Me.HingeMillingUnitLabel.TabIndex = 52
+        Me.HingeMillingUnitLabel.Text = "szt."
+        Me.HingeMillingUnitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblusluga3a
         '
@@ -1099,46 +1099,46 @@ Partial Class CalculatorForm
         Me.UnitLabel.Text = "szt."
         Me.UnitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'CodeTextBox
+        'ChamferWidthTextBox
         '
-        Me.CodeTextBox.Enabled = False
-        Me.CodeTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.CodeTextBox.Location = New System.Drawing.Point(245, 196)
-        Me.CodeTextBox.Name = "txtusluga9"
-        Me.CodeTextBox.Size = New System.Drawing.Size(64, 19)
-        Me.CodeTextBox.TabIndex = 73
-        Me.CodeTextBox.Text = "0"
-        Me.CodeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.ChamferWidthTextBox.Enabled = False
+        Me.ChamferWidthTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ChamferWidthTextBox.Location = New System.Drawing.Point(245, 196)
+        Me.ChamferWidthTextBox.Name = "txtusluga9"
+        Me.ChamferWidthTextBox.Size = New System.Drawing.Size(64, 19)
+        Me.ChamferWidthTextBox.TabIndex = 73
+        Me.ChamferWidthTextBox.Text = "0"
+        Me.ChamferWidthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'SearchTextBox
+        'TemperingAreaTextBox
         '
-        Me.SearchTextBox.Enabled = False
-        Me.SearchTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SearchTextBox.Location = New System.Drawing.Point(245, 176)
-        Me.SearchTextBox.Name = "txtusluga8"
-        Me.SearchTextBox.Size = New System.Drawing.Size(64, 19)
-        Me.SearchTextBox.TabIndex = 68
-        Me.SearchTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TemperingAreaTextBox.Enabled = False
+        Me.TemperingAreaTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.TemperingAreaTextBox.Location = New System.Drawing.Point(245, 176)
+        Me.TemperingAreaTextBox.Name = "txtusluga8"
+        Me.TemperingAreaTextBox.Size = New System.Drawing.Size(64, 19)
+        Me.TemperingAreaTextBox.TabIndex = 68
+        Me.TemperingAreaTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'FirstKeyInputBox
+        'ProtectiveFilmAreaTextBox
         '
-        Me.FirstKeyInputBox.Enabled = False
-        Me.FirstKeyInputBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.FirstKeyInputBox.Location = New System.Drawing.Point(245, 156)
-        Me.FirstKeyInputBox.Name = "txtusluga7"
-        Me.FirstKeyInputBox.Size = New System.Drawing.Size(64, 19)
-        Me.FirstKeyInputBox.TabIndex = 63
-        Me.FirstKeyInputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.ProtectiveFilmAreaTextBox.Enabled = False
+        Me.ProtectiveFilmAreaTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ProtectiveFilmAreaTextBox.Location = New System.Drawing.Point(245, 156)
+        Me.ProtectiveFilmAreaTextBox.Name = "txtusluga7"
+        Me.ProtectiveFilmAreaTextBox.Size = New System.Drawing.Size(64, 19)
+        Me.ProtectiveFilmAreaTextBox.TabIndex = 63
+        Me.ProtectiveFilmAreaTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'SecondKeyInputBox
+        'EdgeGrindingLengthTextBox
         '
-        Me.SecondKeyInputBox.Enabled = False
-        Me.SecondKeyInputBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SecondKeyInputBox.Location = New System.Drawing.Point(245, 136)
-        Me.SecondKeyInputBox.Name = "txtusluga6"
-        Me.SecondKeyInputBox.Size = New System.Drawing.Size(64, 19)
-        Me.SecondKeyInputBox.TabIndex = 59
-        Me.SecondKeyInputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.EdgeGrindingLengthTextBox.Enabled = False
+        Me.EdgeGrindingLengthTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.EdgeGrindingLengthTextBox.Location = New System.Drawing.Point(245, 136)
+        Me.EdgeGrindingLengthTextBox.Name = "txtusluga6"
+        Me.EdgeGrindingLengthTextBox.Size = New System.Drawing.Size(64, 19)
+        Me.EdgeGrindingLengthTextBox.TabIndex = 59
+        Me.EdgeGrindingLengthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'txtusluga5
         '
@@ -1162,16 +1162,16 @@ Partial Class CalculatorForm
         Me.txtusluga4.Text = "0"
         Me.txtusluga4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'ThirdFocusInputBox
+        'ProfileHoleCountTextBox
         '
-        Me.ThirdFocusInputBox.Enabled = False
-        Me.ThirdFocusInputBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.ThirdFocusInputBox.Location = New System.Drawing.Point(245, 76)
-        Me.ThirdFocusInputBox.Name = "txtusluga3"
-        Me.ThirdFocusInputBox.Size = New System.Drawing.Size(64, 19)
-        Me.ThirdFocusInputBox.TabIndex = 47
-        Me.ThirdFocusInputBox.Text = "0"
-        Me.ThirdFocusInputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.ProfileHoleCountTextBox.Enabled = False
+        Me.ProfileHoleCountTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ProfileHoleCountTextBox.Location = New System.Drawing.Point(245, 76)
+        Me.ProfileHoleCountTextBox.Name = "txtusluga3"
+        Me.ProfileHoleCountTextBox.Size = New System.Drawing.Size(64, 19)
+        Me.ProfileHoleCountTextBox.TabIndex = 47
+        Me.ProfileHoleCountTextBox.Text = "0"
+        Me.ProfileHoleCountTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'txtusluga2
         '
@@ -1195,49 +1195,49 @@ Partial Class CalculatorForm
         Me.txtusluga1.Text = "0"
         Me.txtusluga1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'FirstOptionCheckBox
+        'ChamferCheckBox
         '
-        Me.FirstOptionCheckBox.AutoSize = True
-        Me.FirstOptionCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.FirstOptionCheckBox.Location = New System.Drawing.Point(25, 196)
-        Me.FirstOptionCheckBox.Name = "chkusluga9"
-        Me.FirstOptionCheckBox.Size = New System.Drawing.Size(115, 16)
-        Me.FirstOptionCheckBox.TabIndex = 72
-        Me.FirstOptionCheckBox.Text = "Fazowanie do 25mm"
-        Me.FirstOptionCheckBox.UseVisualStyleBackColor = True
+        Me.ChamferCheckBox.AutoSize = True
+        Me.ChamferCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ChamferCheckBox.Location = New System.Drawing.Point(25, 196)
+        Me.ChamferCheckBox.Name = "chkusluga9"
+        Me.ChamferCheckBox.Size = New System.Drawing.Size(115, 16)
+        Me.ChamferCheckBox.TabIndex = 72
+        Me.ChamferCheckBox.Text = "Fazowanie do 25mm"
+        Me.ChamferCheckBox.UseVisualStyleBackColor = True
         '
-        'SecondOptionCheckBox
+        'TemperingCheckBox
         '
-        Me.SecondOptionCheckBox.AutoSize = True
-        Me.SecondOptionCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SecondOptionCheckBox.Location = New System.Drawing.Point(25, 176)
-        Me.SecondOptionCheckBox.Name = "chkusluga8"
-        Me.SecondOptionCheckBox.Size = New System.Drawing.Size(99, 16)
-        Me.SecondOptionCheckBox.TabIndex = 67
-        Me.SecondOptionCheckBox.Text = "Hartowanie szkła"
-        Me.SecondOptionCheckBox.UseVisualStyleBackColor = True
+        Me.TemperingCheckBox.AutoSize = True
+        Me.TemperingCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.TemperingCheckBox.Location = New System.Drawing.Point(25, 176)
+        Me.TemperingCheckBox.Name = "chkusluga8"
+        Me.TemperingCheckBox.Size = New System.Drawing.Size(99, 16)
+        Me.TemperingCheckBox.TabIndex = 67
+        Me.TemperingCheckBox.Text = "Hartowanie szkła"
+        Me.TemperingCheckBox.UseVisualStyleBackColor = True
         '
-        'ThirdOptionCheckBox
+        'ProtectiveFilmCheckBox
         '
-        Me.ThirdOptionCheckBox.AutoSize = True
-        Me.ThirdOptionCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.ThirdOptionCheckBox.Location = New System.Drawing.Point(25, 156)
-        Me.ThirdOptionCheckBox.Name = "chkusluga7"
-        Me.ThirdOptionCheckBox.Size = New System.Drawing.Size(207, 16)
-        Me.ThirdOptionCheckBox.TabIndex = 62
-        Me.ThirdOptionCheckBox.Text = "Podklejanie folią zabezpieczającą mleczną"
-        Me.ThirdOptionCheckBox.UseVisualStyleBackColor = True
+        Me.ProtectiveFilmCheckBox.AutoSize = True
+        Me.ProtectiveFilmCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ProtectiveFilmCheckBox.Location = New System.Drawing.Point(25, 156)
+        Me.ProtectiveFilmCheckBox.Name = "chkusluga7"
+        Me.ProtectiveFilmCheckBox.Size = New System.Drawing.Size(207, 16)
+        Me.ProtectiveFilmCheckBox.TabIndex = 62
+        Me.ProtectiveFilmCheckBox.Text = "Podklejanie folią zabezpieczającą mleczną"
+        Me.ProtectiveFilmCheckBox.UseVisualStyleBackColor = True
         '
-        'FourthOptionCheckBox
+        'EdgeGrindingCheckBox
         '
-        Me.FourthOptionCheckBox.AutoSize = True
-        Me.FourthOptionCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.FourthOptionCheckBox.Location = New System.Drawing.Point(25, 136)
-        Me.FourthOptionCheckBox.Name = "chkusluga6"
-        Me.FourthOptionCheckBox.Size = New System.Drawing.Size(140, 16)
-        Me.FourthOptionCheckBox.TabIndex = 58
-        Me.FourthOptionCheckBox.Text = "Szlifowanie krawędzi szkła"
-        Me.FourthOptionCheckBox.UseVisualStyleBackColor = True
+        Me.EdgeGrindingCheckBox.AutoSize = True
+        Me.EdgeGrindingCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.EdgeGrindingCheckBox.Location = New System.Drawing.Point(25, 136)
+        Me.EdgeGrindingCheckBox.Name = "chkusluga6"
+        Me.EdgeGrindingCheckBox.Size = New System.Drawing.Size(140, 16)
+        Me.EdgeGrindingCheckBox.TabIndex = 58
+        Me.EdgeGrindingCheckBox.Text = "Szlifowanie krawędzi szkła"
+        Me.EdgeGrindingCheckBox.UseVisualStyleBackColor = True
         '
         'chkusluga5
         '
@@ -1250,27 +1250,27 @@ Partial Class CalculatorForm
         Me.chkusluga5.Text = "Montaż nitonakrętek"
         Me.chkusluga5.UseVisualStyleBackColor = True
         '
-        'SixthOptionCheckBox
+        'HingeMillingCheckBox
         '
-        Me.SixthOptionCheckBox.AutoSize = True
-        Me.SixthOptionCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SixthOptionCheckBox.Location = New System.Drawing.Point(25, 96)
-        Me.SixthOptionCheckBox.Name = "chkusluga4"
-        Me.SixthOptionCheckBox.Size = New System.Drawing.Size(161, 16)
-        Me.SixthOptionCheckBox.TabIndex = 50
-        Me.SixthOptionCheckBox.Text = "Frezowanie ramki pod zawiasy"
-        Me.SixthOptionCheckBox.UseVisualStyleBackColor = True
+        Me.HingeMillingCheckBox.AutoSize = True
+        Me.HingeMillingCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.HingeMillingCheckBox.Location = New System.Drawing.Point(25, 96)
+        Me.HingeMillingCheckBox.Name = "chkusluga4"
+        Me.HingeMillingCheckBox.Size = New System.Drawing.Size(161, 16)
+        Me.HingeMillingCheckBox.TabIndex = 50
+        Me.HingeMillingCheckBox.Text = "Frezowanie ramki pod zawiasy"
+        Me.HingeMillingCheckBox.UseVisualStyleBackColor = True
         '
-        'SeventhOptionCheckBox
+        'ProfileHoleCheckBox
         '
-        Me.SeventhOptionCheckBox.AutoSize = True
-        Me.SeventhOptionCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SeventhOptionCheckBox.Location = New System.Drawing.Point(25, 76)
-        Me.SeventhOptionCheckBox.Name = "chkusluga3"
-        Me.SeventhOptionCheckBox.Size = New System.Drawing.Size(147, 16)
-        Me.SeventhOptionCheckBox.TabIndex = 46
-        Me.SeventhOptionCheckBox.Text = "Wiercenie otworu w profilu"
-        Me.SeventhOptionCheckBox.UseVisualStyleBackColor = True
+        Me.ProfileHoleCheckBox.AutoSize = True
+        Me.ProfileHoleCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.ProfileHoleCheckBox.Location = New System.Drawing.Point(25, 76)
+        Me.ProfileHoleCheckBox.Name = "chkusluga3"
+        Me.ProfileHoleCheckBox.Size = New System.Drawing.Size(147, 16)
+        Me.ProfileHoleCheckBox.TabIndex = 46
+        Me.ProfileHoleCheckBox.Text = "Wiercenie otworu w profilu"
+        Me.ProfileHoleCheckBox.UseVisualStyleBackColor = True
         '
         'chkusluga2
         '
@@ -1283,46 +1283,46 @@ Partial Class CalculatorForm
         Me.chkusluga2.Text = "Wiercenie otworu od Ø20 mm w szkle"
         Me.chkusluga2.UseVisualStyleBackColor = True
         '
-        'NinthOptionCheckBox
+        'SmallGlassHoleCheckBox
         '
-        Me.NinthOptionCheckBox.AutoSize = True
-        Me.NinthOptionCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.NinthOptionCheckBox.Location = New System.Drawing.Point(25, 36)
-        Me.NinthOptionCheckBox.Name = "chkusluga1"
-        Me.NinthOptionCheckBox.Size = New System.Drawing.Size(194, 16)
-        Me.NinthOptionCheckBox.TabIndex = 38
-        Me.NinthOptionCheckBox.Text = "Wiercenie otworu do Ø20 mm w szkle"
-        Me.NinthOptionCheckBox.UseVisualStyleBackColor = True
+        Me.SmallGlassHoleCheckBox.AutoSize = True
+        Me.SmallGlassHoleCheckBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.SmallGlassHoleCheckBox.Location = New System.Drawing.Point(25, 36)
+        Me.SmallGlassHoleCheckBox.Name = "chkusluga1"
+        Me.SmallGlassHoleCheckBox.Size = New System.Drawing.Size(194, 16)
+        Me.SmallGlassHoleCheckBox.TabIndex = 38
+        Me.SmallGlassHoleCheckBox.Text = "Wiercenie otworu do Ø20 mm w szkle"
+        Me.SmallGlassHoleCheckBox.UseVisualStyleBackColor = True
         '
-        'OptionsGroupBox
+        'GlassGroupBox
         '
-        Me.OptionsGroupBox.Controls.Add(Me.FirstCaptionLabel)
-        Me.OptionsGroupBox.Controls.Add(Me.Label9)
-        Me.OptionsGroupBox.Controls.Add(Me.Label10)
-        Me.OptionsGroupBox.Controls.Add(Me.FirstValueTextBox)
-        Me.OptionsGroupBox.Controls.Add(Me.SecondValueTextBox)
-        Me.OptionsGroupBox.Controls.Add(Me.txtszklo1)
-        Me.OptionsGroupBox.Controls.Add(Me.SelectorComboBox)
-        Me.OptionsGroupBox.Controls.Add(Me.Label11)
-        Me.OptionsGroupBox.Controls.Add(Me.FifthCaptionLabel)
-        Me.OptionsGroupBox.Controls.Add(Me.SixthCaptionLabel)
-        Me.OptionsGroupBox.Controls.Add(Me.Label14)
-        Me.OptionsGroupBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
-        Me.OptionsGroupBox.Location = New System.Drawing.Point(13, 219)
-        Me.OptionsGroupBox.Name = "GroupBox5"
-        Me.OptionsGroupBox.Size = New System.Drawing.Size(413, 102)
-        Me.OptionsGroupBox.TabIndex = 111
-        Me.OptionsGroupBox.TabStop = False
+        Me.GlassGroupBox.Controls.Add(Me.GlassQuantityUnitLabel)
+        Me.GlassGroupBox.Controls.Add(Me.Label9)
+        Me.GlassGroupBox.Controls.Add(Me.Label10)
+        Me.GlassGroupBox.Controls.Add(Me.GlassQuantityTextBox)
+        Me.GlassGroupBox.Controls.Add(Me.GlassWidthTextBox)
+        Me.GlassGroupBox.Controls.Add(Me.txtszklo1)
+        Me.GlassGroupBox.Controls.Add(Me.GlassComboBox)
+        Me.GlassGroupBox.Controls.Add(Me.Label11)
+        Me.GlassGroupBox.Controls.Add(Me.GlassWidthCaptionLabel)
+        Me.GlassGroupBox.Controls.Add(Me.GlassHeightCaptionLabel)
+        Me.GlassGroupBox.Controls.Add(Me.Label14)
+        Me.GlassGroupBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.GlassGroupBox.Location = New System.Drawing.Point(13, 219)
+        Me.GlassGroupBox.Name = "GroupBox5"
+        Me.GlassGroupBox.Size = New System.Drawing.Size(413, 102)
+        Me.GlassGroupBox.TabIndex = 111
+        Me.GlassGroupBox.TabStop = False
         '
-        'FirstCaptionLabel
+        'GlassQuantityUnitLabel
         '
-        Me.FirstCaptionLabel.AutoSize = True
-        Me.FirstCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.FirstCaptionLabel.Location = New System.Drawing.Point(309, 78)
-        Me.FirstCaptionLabel.Name = "Label8"
-        Me.FirstCaptionLabel.Size = New System.Drawing.Size(19, 12)
-        Me.FirstCaptionLabel.TabIndex = 32
-        Me.FirstCaptionLabel.Text = "szt."
+        Me.GlassQuantityUnitLabel.AutoSize = True
+        Me.GlassQuantityUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.GlassQuantityUnitLabel.Location = New System.Drawing.Point(309, 78)
+        Me.GlassQuantityUnitLabel.Name = "Label8"
+        Me.GlassQuantityUnitLabel.Size = New System.Drawing.Size(19, 12)
+        Me.GlassQuantityUnitLabel.TabIndex = 32
+        Me.GlassQuantityUnitLabel.Text = "szt."
         '
         'Label9
         '
@@ -1344,25 +1344,25 @@ Partial Class CalculatorForm
         Me.Label10.TabIndex = 26
         Me.Label10.Text = "mm"
         '
-        'FirstValueTextBox
+        'GlassQuantityTextBox
         '
-        Me.FirstValueTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
-        Me.FirstValueTextBox.Location = New System.Drawing.Point(170, 73)
-        Me.FirstValueTextBox.Name = "txtszklo3"
-        Me.FirstValueTextBox.Size = New System.Drawing.Size(135, 20)
-        Me.FirstValueTextBox.TabIndex = 31
-        Me.FirstValueTextBox.Text = "1"
-        Me.FirstValueTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.GlassQuantityTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.GlassQuantityTextBox.Location = New System.Drawing.Point(170, 73)
+        Me.GlassQuantityTextBox.Name = "txtszklo3"
+        Me.GlassQuantityTextBox.Size = New System.Drawing.Size(135, 20)
+        Me.GlassQuantityTextBox.TabIndex = 31
+        Me.GlassQuantityTextBox.Text = "1"
+        Me.GlassQuantityTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'SecondValueTextBox
+        'GlassWidthTextBox
         '
-        Me.SecondValueTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
-        Me.SecondValueTextBox.Location = New System.Drawing.Point(170, 53)
-        Me.SecondValueTextBox.Name = "txtszklo2"
-        Me.SecondValueTextBox.Size = New System.Drawing.Size(135, 20)
-        Me.SecondValueTextBox.TabIndex = 28
-        Me.SecondValueTextBox.Text = "70"
-        Me.SecondValueTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.GlassWidthTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.GlassWidthTextBox.Location = New System.Drawing.Point(170, 53)
+        Me.GlassWidthTextBox.Name = "txtszklo2"
+        Me.GlassWidthTextBox.Size = New System.Drawing.Size(135, 20)
+        Me.GlassWidthTextBox.TabIndex = 28
+        Me.GlassWidthTextBox.Text = "70"
+        Me.GlassWidthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'txtszklo1
         '
@@ -1374,16 +1374,16 @@ Partial Class CalculatorForm
         Me.txtszklo1.Text = "70"
         Me.txtszklo1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'SelectorComboBox
+        'GlassComboBox
         '
-        Me.SelectorComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.SelectorComboBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SelectorComboBox.FormattingEnabled = True
-        Me.SelectorComboBox.Items.AddRange(New Object() {"[2 mm] Float antyrefleksyjny", "[4 mm] Antisol brązowy", "[4 mm] Antisol ciemny grafit ", "[4 mm] Antisol grafitowy", "[4 mm] Float - szkło bezbarwne", "[4 mm] Lacobel 9003,0337,1013,9006,9007, 5001", "[4 mm] Lacobel: 8017,7013,2230,5002", "[4 mm] Lacobel: 9005,7035,9010,4006,7016,1015,1236,2232", "[4 mm] Lakomat biały/szary", "[4 mm] Lustro brązowe", "[4 mm] Lustro brązowe - matelac", "[4 mm] Lustro grafitowe", "[4 mm] Lustro grafitowe - matelac", "[4 mm] Lustro Optiwhtie", "[4 mm] Lustro srebrne", "[4 mm] Lustro srebrne - matelac", "[4 mm] OptiWhite - szkło bezbarwne", "[4 mm] Satinato", "[4 mm] Szkło Matelac - wszystkie", "[5 mm] Antisol grafitowy", "[5 mm] Float - szkło bezbarwne", "[5 mm] OptiWhite - szkło bezbarwne", "[6 mm] Antisol brązowy", "[6 mm] Antisol ciemny grafit ", "[6 mm] Antisol grafitowy", "[6 mm] Float - szkło bezbarwne", "[6 mm] OptiWhite - szkło bezbarwne", "[6 mm] Satinato", "[8 mm] Antisol brązowy", "[8 mm] Antisol ciemny grafit ", "[8 mm] Antisol grafitowy", "[8 mm] Float - szkło bezbarwne", "[8 mm] OptiWhite - szkło bezbarwne", "[8 mm] Satinato", "[10 mm] Antisol brązowy", "[10 mm] Antisol ciemny grafit ", "[10 mm] Antisol grafitowy", "[10 mm] Float - szkło bezbarwne", "[12 mm] Float - szkło bezbarwne", "szkło laminowane 22.1", "szkło laminowane 22.1 mat", "szkło laminowane 44.1", "Szkło malowane CI 3M15 PUDROWY RÓŻ 4,0", "Szkło malowane CI 7042 GOŁĘBI 4,0", "Szkło malowane CI 5S24 BŁĘKITNY 4,0", "Szkło malowane CI 9S03 POLARNY 4,0", "Szkło malowane CI 7046 PLATYNOWY 4,0", "Szkło malowane CI 7S32 TOFFI 4,0", "Szkło malowane CI 8S19 KAWOWY 4,0", "Szkło malowane CI 7M21 BAZALTOWY 4,0", "Szkło malowane CI 6M04 SZMARAGDOWY 4,0", "Szkło malowane CI 7M30 ORZECHOWY 4,0", "Szkło malowane CI 9M03 SOFT BIAŁY 4,0", "Szkło malowane CI 9005 SOFT CZARNY 4,0", "Szkło malowane CI 7M30 SOFT ORZECHOWY 4,0", "Szkło malowane CI 7M30 ARENA ORZECHOWY 4,0", "Szkło malowane CI 7M30 ESTO ORZECHOWY 4,0", "Szkło malowane CI 7M30 TELA ORZECHOWY 4,0", "Szkło malowane CI 7M30 GLOS ORZECHOWY 4,0", "Szkło malowane CI  8M17KASZTANOWY 4,0", "Szkło malowane CI 1013 PERŁOWY 4,0", "Szkło malowane CI 1015 WANILIOWY 4,0", "Szkło malowane CI 1M04 MIODOWY 4,0", "Szkło malowane CI 1M13 BANANOWY 4,0", "Szkło malowane CI 1M19 CAPPUCINO 4,0", "Szkło malowane CI 1M20 PISTACJOWY 4,0", "Szkło malowane CI 3004 CZEREŚNIOWY 4,0", "Szkło malowane CI 4M01 LILIOWY 4,0", "Szkło malowane CI 4M07 ŚLIWKOWY 4,0", "Szkło malowane CI 5M23 MODRY 4,0", "Szkło malowane CI 5M24 NIEZAPOMINAJKA 4,0", "Szkło malowane CI 7012 GRAFITOWY 4,0", "Szkło malowane CI 7M44 SZAMPAŃSKI 4,0", "Szkło malowane CI 8017 CZEKOLADOWY 4,0", "Szkło malowane CI 8022 HEBAN 4,0", "Szkło malowane CI JAGODOWY 4,0"})
-        Me.SelectorComboBox.Location = New System.Drawing.Point(86, 10)
-        Me.SelectorComboBox.Name = "Comboszklo"
-        Me.SelectorComboBox.Size = New System.Drawing.Size(246, 19)
-        Me.SelectorComboBox.TabIndex = 23
+        Me.GlassComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.GlassComboBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.GlassComboBox.FormattingEnabled = True
+        Me.GlassComboBox.Items.AddRange(New Object() {"[2 mm] Float antyrefleksyjny", "[4 mm] Antisol brązowy", "[4 mm] Antisol ciemny grafit ", "[4 mm] Antisol grafitowy", "[4 mm] Float - szkło bezbarwne", "[4 mm] Lacobel 9003,0337,1013,9006,9007, 5001", "[4 mm] Lacobel: 8017,7013,2230,5002", "[4 mm] Lacobel: 9005,7035,9010,4006,7016,1015,1236,2232", "[4 mm] Lakomat biały/szary", "[4 mm] Lustro brązowe", "[4 mm] Lustro brązowe - matelac", "[4 mm] Lustro grafitowe", "[4 mm] Lustro grafitowe - matelac", "[4 mm] Lustro Optiwhtie", "[4 mm] Lustro srebrne", "[4 mm] Lustro srebrne - matelac", "[4 mm] OptiWhite - szkło bezbarwne", "[4 mm] Satinato", "[4 mm] Szkło Matelac - wszystkie", "[5 mm] Antisol grafitowy", "[5 mm] Float - szkło bezbarwne", "[5 mm] OptiWhite - szkło bezbarwne", "[6 mm] Antisol brązowy", "[6 mm] Antisol ciemny grafit ", "[6 mm] Antisol grafitowy", "[6 mm] Float - szkło bezbarwne", "[6 mm] OptiWhite - szkło bezbarwne", "[6 mm] Satinato", "[8 mm] Antisol brązowy", "[8 mm] Antisol ciemny grafit ", "[8 mm] Antisol grafitowy", "[8 mm] Float - szkło bezbarwne", "[8 mm] OptiWhite - szkło bezbarwne", "[8 mm] Satinato", "[10 mm] Antisol brązowy", "[10 mm] Antisol ciemny grafit ", "[10 mm] Antisol grafitowy", "[10 mm] Float - szkło bezbarwne", "[12 mm] Float - szkło bezbarwne", "szkło laminowane 22.1", "szkło laminowane 22.1 mat", "szkło laminowane 44.1", "Szkło malowane CI 3M15 PUDROWY RÓŻ 4,0", "Szkło malowane CI 7042 GOŁĘBI 4,0", "Szkło malowane CI 5S24 BŁĘKITNY 4,0", "Szkło malowane CI 9S03 POLARNY 4,0", "Szkło malowane CI 7046 PLATYNOWY 4,0", "Szkło malowane CI 7S32 TOFFI 4,0", "Szkło malowane CI 8S19 KAWOWY 4,0", "Szkło malowane CI 7M21 BAZALTOWY 4,0", "Szkło malowane CI 6M04 SZMARAGDOWY 4,0", "Szkło malowane CI 7M30 ORZECHOWY 4,0", "Szkło malowane CI 9M03 SOFT BIAŁY 4,0", "Szkło malowane CI 9005 SOFT CZARNY 4,0", "Szkło malowane CI 7M30 SOFT ORZECHOWY 4,0", "Szkło malowane CI 7M30 ARENA ORZECHOWY 4,0", "Szkło malowane CI 7M30 ESTO ORZECHOWY 4,0", "Szkło malowane CI 7M30 TELA ORZECHOWY 4,0", "Szkło malowane CI 7M30 GLOS ORZECHOWY 4,0", "Szkło malowane CI  8M17KASZTANOWY 4,0", "Szkło malowane CI 1013 PERŁOWY 4,0", "Szkło malowane CI 1015 WANILIOWY 4,0", "Szkło malowane CI 1M04 MIODOWY 4,0", "Szkło malowane CI 1M13 BANANOWY 4,0", "Szkło malowane CI 1M19 CAPPUCINO 4,0", "Szkło malowane CI 1M20 PISTACJOWY 4,0", "Szkło malowane CI 3004 CZEREŚNIOWY 4,0", "Szkło malowane CI 4M01 LILIOWY 4,0", "Szkło malowane CI 4M07 ŚLIWKOWY 4,0", "Szkło malowane CI 5M23 MODRY 4,0", "Szkło malowane CI 5M24 NIEZAPOMINAJKA 4,0", "Szkło malowane CI 7012 GRAFITOWY 4,0", "Szkło malowane CI 7M44 SZAMPAŃSKI 4,0", "Szkło malowane CI 8017 CZEKOLADOWY 4,0", "Szkło malowane CI 8022 HEBAN 4,0", "Szkło malowane CI JAGODOWY 4,0"})
+        Me.GlassComboBox.Location = New System.Drawing.Point(86, 10)
+        Me.GlassComboBox.Name = "Comboszklo"
+        Me.GlassComboBox.Size = New System.Drawing.Size(246, 19)
+        Me.GlassComboBox.TabIndex = 23
         '
         'Label11
         '
@@ -1395,25 +1395,25 @@ Partial Class CalculatorForm
         Me.Label11.TabIndex = 30
         Me.Label11.Text = "Ilość"
         '
-        'FifthCaptionLabel
+        'GlassWidthCaptionLabel
         '
-        Me.FifthCaptionLabel.AutoSize = True
-        Me.FifthCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.FifthCaptionLabel.Location = New System.Drawing.Point(85, 58)
-        Me.FifthCaptionLabel.Name = "Label12"
-        Me.FifthCaptionLabel.Size = New System.Drawing.Size(51, 12)
-        Me.FifthCaptionLabel.TabIndex = 27
-        Me.FifthCaptionLabel.Text = "Szerokość"
+        Me.GlassWidthCaptionLabel.AutoSize = True
+        Me.GlassWidthCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.GlassWidthCaptionLabel.Location = New System.Drawing.Point(85, 58)
+        Me.GlassWidthCaptionLabel.Name = "Label12"
+        Me.GlassWidthCaptionLabel.Size = New System.Drawing.Size(51, 12)
+        Me.GlassWidthCaptionLabel.TabIndex = 27
+        Me.GlassWidthCaptionLabel.Text = "Szerokość"
         '
-        'SixthCaptionLabel
+        'GlassHeightCaptionLabel
         '
-        Me.SixthCaptionLabel.AutoSize = True
-        Me.SixthCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SixthCaptionLabel.Location = New System.Drawing.Point(85, 38)
-        Me.SixthCaptionLabel.Name = "Label13"
-        Me.SixthCaptionLabel.Size = New System.Drawing.Size(52, 12)
-        Me.SixthCaptionLabel.TabIndex = 24
-        Me.SixthCaptionLabel.Text = "Wysokość"
+        Me.GlassHeightCaptionLabel.AutoSize = True
+        Me.GlassHeightCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.GlassHeightCaptionLabel.Location = New System.Drawing.Point(85, 38)
+        Me.GlassHeightCaptionLabel.Name = "Label13"
+        Me.GlassHeightCaptionLabel.Size = New System.Drawing.Size(52, 12)
+        Me.GlassHeightCaptionLabel.TabIndex = 24
+        Me.GlassHeightCaptionLabel.Text = "Wysokość"
         '
         'Label14
         '
@@ -1425,52 +1425,52 @@ Partial Class CalculatorForm
         Me.Label14.TabIndex = 20
         Me.Label14.Text = "SZKŁO"
         '
-        'DetailsGroupBox
+        'BarsGroupBox
         '
-        Me.DetailsGroupBox.Controls.Add(Me.ProfileComboBox)
-        Me.DetailsGroupBox.Controls.Add(Me.SurfaceLabel)
-        Me.DetailsGroupBox.Controls.Add(Me.PriceTextBox)
-        Me.DetailsGroupBox.Controls.Add(Me.Label21)
-        Me.DetailsGroupBox.Controls.Add(Me.SixteenthCaptionLabel)
-        Me.DetailsGroupBox.Controls.Add(Me.SixthFocusInputBox)
-        Me.DetailsGroupBox.Controls.Add(Me.Label22)
-        Me.DetailsGroupBox.Controls.Add(Me.Label25)
-        Me.DetailsGroupBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
-        Me.DetailsGroupBox.Location = New System.Drawing.Point(13, 315)
-        Me.DetailsGroupBox.Name = "GroupBox4"
-        Me.DetailsGroupBox.Size = New System.Drawing.Size(413, 79)
-        Me.DetailsGroupBox.TabIndex = 112
-        Me.DetailsGroupBox.TabStop = False
+        Me.BarsGroupBox.Controls.Add(Me.BarComboBox)
+        Me.BarsGroupBox.Controls.Add(Me.HorizontalBarUnitLabel)
+        Me.BarsGroupBox.Controls.Add(Me.HorizontalBarCountTextBox)
+        Me.BarsGroupBox.Controls.Add(Me.Label21)
+        Me.BarsGroupBox.Controls.Add(Me.VerticalBarUnitLabel)
+        Me.BarsGroupBox.Controls.Add(Me.VerticalBarCountTextBox)
+        Me.BarsGroupBox.Controls.Add(Me.Label22)
+        Me.BarsGroupBox.Controls.Add(Me.Label25)
+        Me.BarsGroupBox.Font = New System.Drawing.Font("Tahoma", 8.0!)
+        Me.BarsGroupBox.Location = New System.Drawing.Point(13, 315)
+        Me.BarsGroupBox.Name = "GroupBox4"
+        Me.BarsGroupBox.Size = New System.Drawing.Size(413, 79)
+        Me.BarsGroupBox.TabIndex = 112
+        Me.BarsGroupBox.TabStop = False
         '
-        'ProfileComboBox
+        'BarComboBox
         '
-        Me.ProfileComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ProfileComboBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.ProfileComboBox.FormattingEnabled = True
-        Me.ProfileComboBox.Location = New System.Drawing.Point(86, 10)
-        Me.ProfileComboBox.Name = "combozawias1"
-        Me.ProfileComboBox.Size = New System.Drawing.Size(246, 19)
-        Me.ProfileComboBox.TabIndex = 33
+        Me.BarComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.BarComboBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.BarComboBox.FormattingEnabled = True
+        Me.BarComboBox.Location = New System.Drawing.Point(86, 10)
+        Me.BarComboBox.Name = "combozawias1"
+        Me.BarComboBox.Size = New System.Drawing.Size(246, 19)
+        Me.BarComboBox.TabIndex = 33
         '
-        'SurfaceLabel
+        'HorizontalBarUnitLabel
         '
-        Me.SurfaceLabel.AutoSize = True
-        Me.SurfaceLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SurfaceLabel.Location = New System.Drawing.Point(309, 55)
-        Me.SurfaceLabel.Name = "Label15"
-        Me.SurfaceLabel.Size = New System.Drawing.Size(19, 12)
-        Me.SurfaceLabel.TabIndex = 40
-        Me.SurfaceLabel.Text = "szt."
+        Me.HorizontalBarUnitLabel.AutoSize = True
+        Me.HorizontalBarUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.HorizontalBarUnitLabel.Location = New System.Drawing.Point(309, 55)
+        Me.HorizontalBarUnitLabel.Name = "Label15"
+        Me.HorizontalBarUnitLabel.Size = New System.Drawing.Size(19, 12)
+        Me.HorizontalBarUnitLabel.TabIndex = 40
+        Me.HorizontalBarUnitLabel.Text = "szt."
         '
-        'PriceTextBox
+        'HorizontalBarCountTextBox
         '
-        Me.PriceTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.PriceTextBox.Location = New System.Drawing.Point(170, 52)
-        Me.PriceTextBox.Name = "txtszpros2"
-        Me.PriceTextBox.Size = New System.Drawing.Size(135, 19)
-        Me.PriceTextBox.TabIndex = 39
-        Me.PriceTextBox.Text = "1"
-        Me.PriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.HorizontalBarCountTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.HorizontalBarCountTextBox.Location = New System.Drawing.Point(170, 52)
+        Me.HorizontalBarCountTextBox.Name = "txtszpros2"
+        Me.HorizontalBarCountTextBox.Size = New System.Drawing.Size(135, 19)
+        Me.HorizontalBarCountTextBox.TabIndex = 39
+        Me.HorizontalBarCountTextBox.Text = "1"
+        Me.HorizontalBarCountTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label21
         '
@@ -1482,25 +1482,25 @@ Partial Class CalculatorForm
         Me.Label21.TabIndex = 38
         Me.Label21.Text = "Ilość poziomych"
         '
-        'SixteenthCaptionLabel
+        'VerticalBarUnitLabel
         '
-        Me.SixteenthCaptionLabel.AutoSize = True
-        Me.SixteenthCaptionLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SixteenthCaptionLabel.Location = New System.Drawing.Point(309, 36)
-        Me.SixteenthCaptionLabel.Name = "Label19"
-        Me.SixteenthCaptionLabel.Size = New System.Drawing.Size(19, 12)
-        Me.SixteenthCaptionLabel.TabIndex = 37
-        Me.SixteenthCaptionLabel.Text = "szt."
+        Me.VerticalBarUnitLabel.AutoSize = True
+        Me.VerticalBarUnitLabel.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.VerticalBarUnitLabel.Location = New System.Drawing.Point(309, 36)
+        Me.VerticalBarUnitLabel.Name = "Label19"
+        Me.VerticalBarUnitLabel.Size = New System.Drawing.Size(19, 12)
+        Me.VerticalBarUnitLabel.TabIndex = 37
+        Me.VerticalBarUnitLabel.Text = "szt."
         '
-        'SixthFocusInputBox
+        'VerticalBarCountTextBox
         '
-        Me.SixthFocusInputBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
-        Me.SixthFocusInputBox.Location = New System.Drawing.Point(170, 33)
-        Me.SixthFocusInputBox.Name = "txtszpros1"
-        Me.SixthFocusInputBox.Size = New System.Drawing.Size(135, 19)
-        Me.SixthFocusInputBox.TabIndex = 36
-        Me.SixthFocusInputBox.Text = "1"
-        Me.SixthFocusInputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.VerticalBarCountTextBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
+        Me.VerticalBarCountTextBox.Location = New System.Drawing.Point(170, 33)
+        Me.VerticalBarCountTextBox.Name = "txtszpros1"
+        Me.VerticalBarCountTextBox.Size = New System.Drawing.Size(135, 19)
+        Me.VerticalBarCountTextBox.TabIndex = 36
+        Me.VerticalBarCountTextBox.Text = "1"
+        Me.VerticalBarCountTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label22
         '
@@ -1553,17 +1553,17 @@ Partial Class CalculatorForm
         Me.Label28.TabIndex = 139
         Me.Label28.Text = "www.firma.example"
         '
-        'TwentyFirstCaptionLabel
+        'CompanyNameLabel
         '
-        Me.TwentyFirstCaptionLabel.AutoSize = True
-        Me.TwentyFirstCaptionLabel.BackColor = System.Drawing.Color.White
-        Me.TwentyFirstCaptionLabel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.TwentyFirstCaptionLabel.ForeColor = System.Drawing.Color.DimGray
-        Me.TwentyFirstCaptionLabel.Location = New System.Drawing.Point(556, 11)
-        Me.TwentyFirstCaptionLabel.Name = "Label29"
-        Me.TwentyFirstCaptionLabel.Size = New System.Drawing.Size(108, 13)
-        Me.TwentyFirstCaptionLabel.TabIndex = 138
-        Me.TwentyFirstCaptionLabel.Text = "FIRMA Spółka z o.o."
+        Me.CompanyNameLabel.AutoSize = True
+        Me.CompanyNameLabel.BackColor = System.Drawing.Color.White
+        Me.CompanyNameLabel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CompanyNameLabel.ForeColor = System.Drawing.Color.DimGray
+        Me.CompanyNameLabel.Location = New System.Drawing.Point(556, 11)
+        Me.CompanyNameLabel.Name = "Label29"
+        Me.CompanyNameLabel.Size = New System.Drawing.Size(108, 13)
+        Me.CompanyNameLabel.TabIndex = 138
+        Me.CompanyNameLabel.Text = "FIRMA Spółka z o.o."
         '
         'Label31
         '
@@ -1584,19 +1584,19 @@ Partial Class CalculatorForm
         Me.ClientSize = New System.Drawing.Size(860, 578)
         Me.ControlBox = False
         Me.Controls.Add(Me.Label28)
-        Me.Controls.Add(Me.TwentyFirstCaptionLabel)
+        Me.Controls.Add(Me.CompanyNameLabel)
         Me.Controls.Add(Me.Label31)
         Me.Controls.Add(Me.LogoPictureBox)
         Me.Controls.Add(Me.CalculateButton)
-        Me.Controls.Add(Me.ContactGroup)
-        Me.Controls.Add(Me.CancelButton)
-        Me.Controls.Add(Me.ConfirmButton)
+        Me.Controls.Add(Me.QuoteTypeGroupBox)
+        Me.Controls.Add(Me.BackToMenuButton)
+        Me.Controls.Add(Me.PrintQuoteButton)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox6)
-        Me.Controls.Add(Me.OptionsGroupBox)
-        Me.Controls.Add(Me.DetailsGroupBox)
-        Me.Controls.Add(Me.ShippingGroup)
-        Me.Controls.Add(Me.DetailsGroup)
+        Me.Controls.Add(Me.GlassGroupBox)
+        Me.Controls.Add(Me.BarsGroupBox)
+        Me.Controls.Add(Me.ServicesGroupBox)
+        Me.Controls.Add(Me.TotalsGroupBox)
         Me.ForeColor = System.Drawing.Color.Red
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Icon = CType(resources.GetObject("く"), System.Drawing.Icon)
@@ -1605,20 +1605,20 @@ Partial Class CalculatorForm
         Me.Name = "F_01KALKULACJA"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "tekst"
-        Me.DetailsGroup.ResumeLayout(False)
-        Me.DetailsGroup.PerformLayout()
-        Me.ContactGroup.ResumeLayout(False)
-        Me.ContactGroup.PerformLayout()
+        Me.TotalsGroupBox.ResumeLayout(False)
+        Me.TotalsGroupBox.PerformLayout()
+        Me.QuoteTypeGroupBox.ResumeLayout(False)
+        Me.QuoteTypeGroupBox.PerformLayout()
         Me.GroupBox6.ResumeLayout(False)
         Me.GroupBox6.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
-        Me.ShippingGroup.ResumeLayout(False)
-        Me.ShippingGroup.PerformLayout()
-        Me.OptionsGroupBox.ResumeLayout(False)
-        Me.OptionsGroupBox.PerformLayout()
-        Me.DetailsGroupBox.ResumeLayout(False)
-        Me.DetailsGroupBox.PerformLayout()
+        Me.ServicesGroupBox.ResumeLayout(False)
+        Me.ServicesGroupBox.PerformLayout()
+        Me.GlassGroupBox.ResumeLayout(False)
+        Me.GlassGroupBox.PerformLayout()
+        Me.BarsGroupBox.ResumeLayout(False)
+        Me.BarsGroupBox.PerformLayout()
         CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -32,7 +32,7 @@ Partial Public Class CalculatorForm
 
     Friend WithEvents _twelfthLabel As Label
 
-    Friend WithEvents DiscountPercentBox As TextBox
+    Friend WithEvents FrameDiscountTextBox As TextBox
 
     Friend WithEvents _secondGroupBox As GroupBox
 
@@ -264,9 +264,9 @@ Partial Public Class CalculatorForm
     ''' Decimal fields start at 0 and use base-10 arithmetic, so sums such as 0.1 + 0.2 come out
     ''' exact. Results beyond the Decimal range throw OverflowException.
     ''' </summary>
-    Public AmountOne As Decimal
-    Public AmountTwo As Decimal
-    Public AmountThree As Decimal
+    Public NetTotal As Decimal
+    Public FrameUnitPrice As Decimal
+    Public GlassUnitPrice As Decimal
     Public AmountFour As Decimal
     Public AmountFive As Decimal
     Public AmountSix As Decimal
@@ -277,7 +277,7 @@ Partial Public Class CalculatorForm
     Public TextThree As String
     Public TextFour As String
     Public TextFive As String
-    Public AmountThirteen As Decimal
+    Public FramePerimeter As Decimal
     Public FlagOne As Byte
     Public AmountFourteen As Decimal
     Public AmountFifteen As Decimal
@@ -285,20 +285,20 @@ Partial Public Class CalculatorForm
     Public AmountNineteen As Decimal
     Private _extraAmountOne As Decimal
     Private _extraAmountTwo As Decimal
-    Private SurfaceWeight As Decimal
+    Private GlassArea As Decimal
     Private _amountFive As Decimal
     Public AmountTwenty As Decimal
-    Public AmountTwentyOne As Decimal
-    Public AmountTwentyTwo As Decimal
-    Public AmountTwentyThree As Decimal
-    Public AmountTwentyFour As Decimal
-    Public AmountTwentyFive As Decimal
-    Public AmountTwentySix As Decimal
-    Public AmountTwentySeven As Decimal
-    Public AmountTwentyEight As Decimal
-    Public AmountTwentyNine As Decimal
-    Public AmountThirty As Decimal
-    Public AmountThirtyOne As Decimal
+    Public LargeGlassHolesCost As Decimal
+    Public ProfileHolesCost As Decimal
+    Public HingeMillingCost As Decimal
+    Public RivetNutsCost As Decimal
+    Public EdgeGrindingCost As Decimal
+    Public ProtectiveFilmCost As Decimal
+    Public TemperingCost As Decimal
+    Public ChamferCost As Decimal
+    Public PaintingCost As Decimal
+    Public GraphicsCost As Decimal
+    Public ServicesTotal As Decimal
     Public AmountThirtyTwo As Decimal
     Public AmountThirtyThree As Decimal
     Private _extraAmountThree As Decimal

@@ -45,7 +45,7 @@ Public Class PrintSettingsForm
     ''' not seen by this window. Convert.ToDecimal throws if either text is empty or not a number,
     ''' so constructing the form throws in that case.
     ''' </summary>
-    Dim hardware As Decimal = Convert.ToDecimal(My.Forms.CalculatorForm.SixthFocusInputBox.Text) + Convert.ToDecimal(My.Forms.CalculatorForm.PriceTextBox.Text)
+    Dim hardware As Decimal = Convert.ToDecimal(My.Forms.CalculatorForm.VerticalBarCountTextBox.Text) + Convert.ToDecimal(My.Forms.CalculatorForm.HorizontalBarCountTextBox.Text)
 
 
     Sub New()
@@ -123,7 +123,7 @@ Public Class PrintSettingsForm
 
             e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
             ' Centres the width label on x = 414, the midpoint of the outline's 304 to 524 span.
-            e.Graphics.DrawString(My.Forms.CalculatorForm.AmountSixteen, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountSixteen, f).Width / 2, 180)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.GlassWidthMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.GlassWidthMm, f).Width / 2, 180)
             '--------------------------
             'BOK
             '--------------------------
@@ -134,16 +134,16 @@ Public Class PrintSettingsForm
             e.Graphics.ResetTransform()
             ' Rotating by 270 makes text run upward from the origin. Adding half the string width
             ' to y therefore centres the label on y = 347, next to the 239 to 459 side.
-            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.OpeningWidth, f).Width / 2))
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.GlassHeightMm, f).Width / 2))
             e.Graphics.RotateTransform(270)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.OpeningWidth, f, Brushes.Black, 0, 0)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.GlassHeightMm, f, Brushes.Black, 0, 0)
             ' The transform is reset after each rotated label so that later drawing is not
             ' rotated.
             e.Graphics.ResetTransform()
 
         End If
 
-        If Not My.Forms.CalculatorForm.SixthOptionCheckBox.Checked And My.Forms.CalculatorForm.CalculationMode <> 3 Then
+        If Not My.Forms.CalculatorForm.HingeMillingCheckBox.Checked And My.Forms.CalculatorForm.CalculationMode <> 3 Then
 
             '--------------------------
             'GÓRA
@@ -153,7 +153,7 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
 
             e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.HeightMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.HeightMm, f).Width / 2, 180)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameWidthMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameWidthMm, f).Width / 2, 180)
             '--------------------------
             'BOK
             '--------------------------
@@ -162,9 +162,9 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
             e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
             e.Graphics.ResetTransform()
-            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.WidthMm, f).Width / 2))
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameHeightMm, f).Width / 2))
             e.Graphics.RotateTransform(270)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.WidthMm, f, Brushes.Black, 0, 0)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameHeightMm, f, Brushes.Black, 0, 0)
             e.Graphics.ResetTransform()
 
 
@@ -173,7 +173,7 @@ Public Class PrintSettingsForm
         ' Runs only until a hinge radio has been touched. Once reczne is above 0, a hinge block
         ' draws the dimensions. Dropping the reczne test would draw them twice, and the left-side
         ' height dimension would also appear when the left hinge moves it to the right.
-        If My.Forms.CalculatorForm.SixthOptionCheckBox.Checked And My.Forms.CalculatorForm.CalculationMode <> 3 And reczne = 0 Then
+        If My.Forms.CalculatorForm.HingeMillingCheckBox.Checked And My.Forms.CalculatorForm.CalculationMode <> 3 And reczne = 0 Then
 
             '--------------------------
             'GÓRA
@@ -183,7 +183,7 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
 
             e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.HeightMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.HeightMm, f).Width / 2, 180)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameWidthMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameWidthMm, f).Width / 2, 180)
             '--------------------------
             'BOK
             '--------------------------
@@ -192,9 +192,9 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
             e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
             e.Graphics.ResetTransform()
-            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.WidthMm, f).Width / 2))
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameHeightMm, f).Width / 2))
             e.Graphics.RotateTransform(270)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.WidthMm, f, Brushes.Black, 0, 0)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameHeightMm, f, Brushes.Black, 0, 0)
             e.Graphics.ResetTransform()
 
 
@@ -223,7 +223,7 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
 
             e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.HeightMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.HeightMm, f).Width / 2, 180)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameWidthMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameWidthMm, f).Width / 2, 180)
 
             '---------------------
             'BOK
@@ -235,9 +235,9 @@ Public Class PrintSettingsForm
             e.Graphics.ResetTransform()
             ' Rotating by 90 makes text run downward, so half the width is subtracted to centre it
             ' on y = 347.
-            e.Graphics.TranslateTransform(582, 347 - (e.Graphics.MeasureString(My.Forms.CalculatorForm.WidthMm, f).Width / 2))
+            e.Graphics.TranslateTransform(582, 347 - (e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameHeightMm, f).Width / 2))
             e.Graphics.RotateTransform(90)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.WidthMm, f, Brushes.Black, 0, 0)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameHeightMm, f, Brushes.Black, 0, 0)
             e.Graphics.ResetTransform()
 
         End If
@@ -262,7 +262,7 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
 
             e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.HeightMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.HeightMm, f).Width / 2, 180)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameWidthMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameWidthMm, f).Width / 2, 180)
 
             '---------------------
             'BOK
@@ -272,9 +272,9 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
             e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
             e.Graphics.ResetTransform()
-            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.WidthMm, f).Width / 2))
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameHeightMm, f).Width / 2))
             e.Graphics.RotateTransform(270)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.WidthMm, f, Brushes.Black, 0, 0)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameHeightMm, f, Brushes.Black, 0, 0)
             e.Graphics.ResetTransform()
 
         End If
@@ -297,7 +297,7 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 524, 473, 524, 510)
 
             e.Graphics.DrawLine(Pens.Black, 306, 500, 522, 500)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.HeightMm, f, Brushes.Black, 413 - (e.Graphics.MeasureString(My.Forms.CalculatorForm.HeightMm, f).Width / 2), 502)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameWidthMm, f, Brushes.Black, 413 - (e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameWidthMm, f).Width / 2), 502)
 
 
             '---------------------
@@ -308,9 +308,9 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
             e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
             e.Graphics.ResetTransform()
-            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.WidthMm, f).Width / 2))
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameHeightMm, f).Width / 2))
             e.Graphics.RotateTransform(270)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.WidthMm, f, Brushes.Black, 0, 0)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameHeightMm, f, Brushes.Black, 0, 0)
             e.Graphics.ResetTransform()
 
         End If
@@ -335,7 +335,7 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 524, 188, 524, 225)
 
             e.Graphics.DrawLine(Pens.Black, 306, 198, 522, 198)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.HeightMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.HeightMm, f).Width / 2, 180)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameWidthMm, f, Brushes.Black, 414 - e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameWidthMm, f).Width / 2, 180)
 
 
             '---------------------
@@ -346,9 +346,9 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 253, 459, 290, 459)
             e.Graphics.DrawLine(Pens.Black, 263, 241, 263, 457)
             e.Graphics.ResetTransform()
-            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.WidthMm, f).Width / 2))
+            e.Graphics.TranslateTransform(246, 347 + (e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameHeightMm, f).Width / 2))
             e.Graphics.RotateTransform(270)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.WidthMm, f, Brushes.Black, 0, 0)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameHeightMm, f, Brushes.Black, 0, 0)
             e.Graphics.ResetTransform()
 
         End If
@@ -437,9 +437,9 @@ Public Class PrintSettingsForm
 
         If My.Forms.CalculatorForm.CalculationMode = 1 Or My.Forms.CalculatorForm.CalculationMode = 2 Or My.Forms.CalculatorForm.CalculationMode = 4 Then
 
-            e.Graphics.DrawString(My.Forms.CalculatorForm.MaterialName, f, Brushes.Black, 310, 548)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.WidthMm & " x " & My.Forms.CalculatorForm.HeightMm, f, Brushes.Black, 310, 562)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.AmountTwelve & " szt.", f, Brushes.Black, 310, 576)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.ProfileName, f, Brushes.Black, 310, 548)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameHeightMm & " x " & My.Forms.CalculatorForm.FrameWidthMm, f, Brushes.Black, 310, 562)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.FrameQuantity & " szt.", f, Brushes.Black, 310, 576)
 
         Else
 
@@ -467,8 +467,8 @@ Public Class PrintSettingsForm
         If My.Forms.CalculatorForm.CalculationMode = 1 Or My.Forms.CalculatorForm.CalculationMode = 3 Or My.Forms.CalculatorForm.CalculationMode = 4 Then
 
             e.Graphics.DrawString(My.Forms.CalculatorForm.GlassName, f, Brushes.Black, 310, 593)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.OpeningWidth & " x " & My.Forms.CalculatorForm.AmountSixteen, f, Brushes.Black, 310, 607)
-            e.Graphics.DrawString(My.Forms.CalculatorForm.Quantity & " szt.", f, Brushes.Black, 310, 621)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.GlassHeightMm & " x " & My.Forms.CalculatorForm.GlassWidthMm, f, Brushes.Black, 310, 607)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.GlassQuantity & " szt.", f, Brushes.Black, 310, 621)
 
         Else
 
@@ -491,8 +491,8 @@ Public Class PrintSettingsForm
         ' Zero bars per frame prints blank lines instead of the bar type and counts.
         If hardware > 0 Then
 
-            e.Graphics.DrawString(My.Forms.CalculatorForm.ProfileComboBox.Text, f, Brushes.Black, 310, 638)
-            e.Graphics.DrawString("Pionowy: " & My.Forms.CalculatorForm.SixthFocusInputBox.Text & " szt., Poziomy: " & My.Forms.CalculatorForm.PriceTextBox.Text & " szt. (w jednej ramce)", f, Brushes.Black, 310, 652)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.BarComboBox.Text, f, Brushes.Black, 310, 638)
+            e.Graphics.DrawString("Pionowy: " & My.Forms.CalculatorForm.VerticalBarCountTextBox.Text & " szt., Poziomy: " & My.Forms.CalculatorForm.HorizontalBarCountTextBox.Text & " szt. (w jednej ramce)", f, Brushes.Black, 310, 652)
 
         Else
 
@@ -507,7 +507,7 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawString("Wiercenie otworu do Ø20 mm w szkle:", f, Brushes.Black, 220, 669)
 
-        If My.Forms.CalculatorForm.NinthOptionCheckBox.Checked Then
+        If My.Forms.CalculatorForm.SmallGlassHoleCheckBox.Checked Then
 
             e.Graphics.DrawString(My.Forms.CalculatorForm.txtusluga1.Text & " szt. (w jednym szkle)", f, Brushes.Black, 500, 669)
 
@@ -533,9 +533,9 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawString("Wiercenie otworu w profilu:", f, Brushes.Black, 220, 697)
 
-        If My.Forms.CalculatorForm.SeventhOptionCheckBox.Checked Then
+        If My.Forms.CalculatorForm.ProfileHoleCheckBox.Checked Then
 
-            e.Graphics.DrawString(My.Forms.CalculatorForm.ThirdFocusInputBox.Text & " szt. (w jednej ramce)", f, Brushes.Black, 500, 697)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.ProfileHoleCountTextBox.Text & " szt. (w jednej ramce)", f, Brushes.Black, 500, 697)
 
         Else
 
@@ -546,7 +546,7 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawString("Frezowanie ramki pod zawiasy:", f, Brushes.Black, 220, 711)
 
-        If My.Forms.CalculatorForm.SixthOptionCheckBox.Checked Then
+        If My.Forms.CalculatorForm.HingeMillingCheckBox.Checked Then
 
             e.Graphics.DrawString(My.Forms.CalculatorForm.txtusluga4.Text & " szt. (w jednej ramce)", f, Brushes.Black, 500, 711)
 
@@ -572,9 +572,9 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawString("Szlifowanie krawędzi szkła:", f, Brushes.Black, 220, 739)
 
-        If My.Forms.CalculatorForm.FourthOptionCheckBox.Checked Then
+        If My.Forms.CalculatorForm.EdgeGrindingCheckBox.Checked Then
 
-            e.Graphics.DrawString(My.Forms.CalculatorForm.SecondKeyInputBox.Text & " mb.", f, Brushes.Black, 500, 739)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.EdgeGrindingLengthTextBox.Text & " mb.", f, Brushes.Black, 500, 739)
 
         Else
 
@@ -584,9 +584,9 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawString("Podklejanie folią zabezpieczającą mleczną:", f, Brushes.Black, 220, 753)
 
-        If My.Forms.CalculatorForm.ThirdOptionCheckBox.Checked Then
+        If My.Forms.CalculatorForm.ProtectiveFilmCheckBox.Checked Then
 
-            e.Graphics.DrawString(My.Forms.CalculatorForm.FirstKeyInputBox.Text & " mkw.", f, Brushes.Black, 500, 753)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.ProtectiveFilmAreaTextBox.Text & " mkw.", f, Brushes.Black, 500, 753)
 
         Else
 
@@ -596,9 +596,9 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawString("Hartowanie szkła:", f, Brushes.Black, 220, 767)
 
-        If My.Forms.CalculatorForm.SecondOptionCheckBox.Checked Then
+        If My.Forms.CalculatorForm.TemperingCheckBox.Checked Then
 
-            e.Graphics.DrawString(My.Forms.CalculatorForm.SearchTextBox.Text & " mkw.", f, Brushes.Black, 500, 767)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.TemperingAreaTextBox.Text & " mkw.", f, Brushes.Black, 500, 767)
 
         Else
 
@@ -608,9 +608,9 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawString("Fazowanie:", f, Brushes.Black, 220, 781)
 
-        If My.Forms.CalculatorForm.FirstOptionCheckBox.Checked Then
+        If My.Forms.CalculatorForm.ChamferCheckBox.Checked Then
 
-            e.Graphics.DrawString(My.Forms.CalculatorForm.CodeTextBox.Text & " mm", f, Brushes.Black, 500, 781)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.ChamferWidthTextBox.Text & " mm", f, Brushes.Black, 500, 781)
 
         Else
 
@@ -632,9 +632,9 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawString("Grafika na szkle:", f, Brushes.Black, 220, 809)
 
-        If My.Forms.CalculatorForm.StandardCheckBox.Checked Then
+        If My.Forms.CalculatorForm.GraphicsCheckBox.Checked Then
 
-            e.Graphics.DrawString(My.Forms.CalculatorForm.QuantityTextBox.Text & " mkw.", f, Brushes.Black, 500, 809)
+            e.Graphics.DrawString(My.Forms.CalculatorForm.GraphicsAreaTextBox.Text & " mkw.", f, Brushes.Black, 500, 809)
 
         Else
 
@@ -673,45 +673,45 @@ Public Class PrintSettingsForm
         ' Numbers are right-aligned 10 units inside the right edge of their cell: quantity at 179
         ' (edge 189), net price at 375 (edge 385), net value at 490, gross price at 627 and gross
         ' value at 742.
-        e.Graphics.DrawString(My.Forms.CalculatorForm.AmountTwelve, f, Brushes.Black, 179 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountTwelve, f).Width, tabW + 21)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.FrameQuantity, f, Brushes.Black, 179 - e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameQuantity, f).Width, tabW + 21)
         e.Graphics.DrawString("szt.", f, Brushes.Black, 219 - (e.Graphics.MeasureString("j.m.", f).Width / 2), tabW + 21)
-        e.Graphics.DrawString(My.Forms.CalculatorForm.MarginPercent & "%", f, Brushes.Black, 300 - e.Graphics.MeasureString(My.Forms.CalculatorForm.MarginPercent & "%", f).Width, tabW + 21)
-        e.Graphics.DrawString(My.Forms.CalculatorForm.AmountTwo, f, Brushes.Black, 375 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountTwo, f).Width, tabW + 21)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.FrameDiscountPercent & "%", f, Brushes.Black, 300 - e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameDiscountPercent & "%", f).Width, tabW + 21)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.FrameUnitPrice, f, Brushes.Black, 375 - e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameUnitPrice, f).Width, tabW + 21)
         ' Net value is net unit price times quantity. Example: ct = 100 and de = 3 give 300, and a
         ' gross value of 369.
-        e.Graphics.DrawString(My.Forms.CalculatorForm.AmountTwo * My.Forms.CalculatorForm.AmountTwelve, f, Brushes.Black, 490 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountTwo * My.Forms.CalculatorForm.AmountTwelve, f).Width, tabW + 21)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.FrameUnitPrice * My.Forms.CalculatorForm.FrameQuantity, f, Brushes.Black, 490 - e.Graphics.MeasureString(My.Forms.CalculatorForm.FrameUnitPrice * My.Forms.CalculatorForm.FrameQuantity, f).Width, tabW + 21)
         e.Graphics.DrawString("23%", f, Brushes.Black, 530 - (e.Graphics.MeasureString("23%", f).Width / 2), tabW + 21)
         ' Gross unit price is the net price times 1.23 (23% VAT), rounded to two places. Example:
         ' ct = 100 gives 123.
-        e.Graphics.DrawString(Math.Round((My.Forms.CalculatorForm.AmountTwo) * 1.23, 2), f, Brushes.Black, 627 - e.Graphics.MeasureString(Math.Round((My.Forms.CalculatorForm.AmountTwo) * 1.23, 2), f).Width, tabW + 21)
+        e.Graphics.DrawString(Math.Round((My.Forms.CalculatorForm.FrameUnitPrice) * 1.23, 2), f, Brushes.Black, 627 - e.Graphics.MeasureString(Math.Round((My.Forms.CalculatorForm.FrameUnitPrice) * 1.23, 2), f).Width, tabW + 21)
         ' The gross value is rounded once, after multiplying by the quantity, not built from the
         ' rounded unit price. Example: ct = 10.01 and de = 3 give a unit of 12.31 but a value of
         ' 36.94 (36.9369), not 3 x 12.31 = 36.93.
-        e.Graphics.DrawString(Math.Round((My.Forms.CalculatorForm.AmountTwo) * 1.23 * (My.Forms.CalculatorForm.AmountTwelve), 2), f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.AmountTwo * 1.23 * My.Forms.CalculatorForm.AmountTwelve, 2), f).Width, tabW + 21)
+        e.Graphics.DrawString(Math.Round((My.Forms.CalculatorForm.FrameUnitPrice) * 1.23 * (My.Forms.CalculatorForm.FrameQuantity), 2), f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.FrameUnitPrice * 1.23 * My.Forms.CalculatorForm.FrameQuantity, 2), f).Width, tabW + 21)
 
         e.Graphics.DrawRectangles(Pens.Black, tabBar)
         e.Graphics.DrawString("SZKŁO", f, Brushes.Black, 63, tabW + 40)
-        e.Graphics.DrawString(My.Forms.CalculatorForm.Quantity, f, Brushes.Black, 179 - e.Graphics.MeasureString(My.Forms.CalculatorForm.Quantity, f).Width, tabW + 40)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.GlassQuantity, f, Brushes.Black, 179 - e.Graphics.MeasureString(My.Forms.CalculatorForm.GlassQuantity, f).Width, tabW + 40)
         e.Graphics.DrawString("szt.", f, Brushes.Black, 219 - (e.Graphics.MeasureString("j.m.", f).Width / 2), tabW + 40)
-        e.Graphics.DrawString(My.Forms.CalculatorForm.MarkupPercent & "%", f, Brushes.Black, 300 - e.Graphics.MeasureString(My.Forms.CalculatorForm.MarkupPercent & "%", f).Width, tabW + 40)
-        e.Graphics.DrawString(My.Forms.CalculatorForm.AmountThree, f, Brushes.Black, 375 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountThree, f).Width, tabW + 40)
-        e.Graphics.DrawString(My.Forms.CalculatorForm.AmountThree * My.Forms.CalculatorForm.Quantity, f, Brushes.Black, 490 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountThree * My.Forms.CalculatorForm.Quantity, f).Width, tabW + 40)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.GlassDiscountPercent & "%", f, Brushes.Black, 300 - e.Graphics.MeasureString(My.Forms.CalculatorForm.GlassDiscountPercent & "%", f).Width, tabW + 40)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.GlassUnitPrice, f, Brushes.Black, 375 - e.Graphics.MeasureString(My.Forms.CalculatorForm.GlassUnitPrice, f).Width, tabW + 40)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.GlassUnitPrice * My.Forms.CalculatorForm.GlassQuantity, f, Brushes.Black, 490 - e.Graphics.MeasureString(My.Forms.CalculatorForm.GlassUnitPrice * My.Forms.CalculatorForm.GlassQuantity, f).Width, tabW + 40)
         e.Graphics.DrawString("23%", f, Brushes.Black, 530 - (e.Graphics.MeasureString("23%", f).Width / 2), tabW + 40)
-        e.Graphics.DrawString(Math.Round((My.Forms.CalculatorForm.AmountThree) * 1.23, 2), f, Brushes.Black, 627 - e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.AmountThree * 1.23, 2), f).Width, tabW + 40)
-        e.Graphics.DrawString(Math.Round((My.Forms.CalculatorForm.AmountThree) * 1.23 * (My.Forms.CalculatorForm.Quantity), 2), f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.AmountThree * 1.23 * My.Forms.CalculatorForm.Quantity, 2), f).Width, tabW + 40)
+        e.Graphics.DrawString(Math.Round((My.Forms.CalculatorForm.GlassUnitPrice) * 1.23, 2), f, Brushes.Black, 627 - e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.GlassUnitPrice * 1.23, 2), f).Width, tabW + 40)
+        e.Graphics.DrawString(Math.Round((My.Forms.CalculatorForm.GlassUnitPrice) * 1.23 * (My.Forms.CalculatorForm.GlassQuantity), 2), f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.GlassUnitPrice * 1.23 * My.Forms.CalculatorForm.GlassQuantity, 2), f).Width, tabW + 40)
 
         e.Graphics.DrawRectangles(Pens.Black, tabServe1)
         e.Graphics.DrawString("SZPROS", f, Brushes.Black, 63, tabW + 59)
         ' The bar quantity covers all frames: bars per frame times frame count. Example: 2
         ' vertical plus 1 horizontal bars with de = 4 give 12.
-        e.Graphics.DrawString(hardware * My.Forms.CalculatorForm.AmountTwelve, f, Brushes.Black, 179 - e.Graphics.MeasureString(hardware * My.Forms.CalculatorForm.AmountTwelve, f).Width, tabW + 59)
+        e.Graphics.DrawString(hardware * My.Forms.CalculatorForm.FrameQuantity, f, Brushes.Black, 179 - e.Graphics.MeasureString(hardware * My.Forms.CalculatorForm.FrameQuantity, f).Width, tabW + 59)
         e.Graphics.DrawString("szt.", f, Brushes.Black, 219 - (e.Graphics.MeasureString("j.m.", f).Width / 2), tabW + 59)
         e.Graphics.DrawString("- - -", f, Brushes.Black, 278 - (e.Graphics.MeasureString("- - -", f).Width / 2), tabW + 59)
         e.Graphics.DrawString("- - -", f, Brushes.Black, 346 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountFour, f).Width, tabW + 59)
         e.Graphics.DrawString("- - -", f, Brushes.Black, 470 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountFour * hardware, f).Width, tabW + 59)
         e.Graphics.DrawString("- - -", f, Brushes.Black, 530 - (e.Graphics.MeasureString("23%", f).Width / 2), tabW + 59)
         e.Graphics.DrawString("- - -", f, Brushes.Black, 598 - (e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.AmountFour * 1.23, 2), f).Width), tabW + 59)
-        e.Graphics.DrawString("- - -", f, Brushes.Black, 722 - (e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.AmountFour * 1.23 * hardware * My.Forms.CalculatorForm.AmountTwelve, 2), f).Width), tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 722 - (e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.AmountFour * 1.23 * hardware * My.Forms.CalculatorForm.FrameQuantity, 2), f).Width), tabW + 59)
 
         e.Graphics.DrawRectangles(Pens.Black, tabServe2)
         e.Graphics.DrawString("USŁUGI", f, Brushes.Black, 63, tabW + 78)
@@ -726,15 +726,15 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawRectangles(Pens.Black, tabCovers)
         e.Graphics.DrawString("RAZEM", f, Brushes.Black, 63, tabW + 97)
-        e.Graphics.DrawString(My.Forms.CalculatorForm.AmountOne & " zł", f, Brushes.Black, 490 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountOne & " zł", f).Width, tabW + 97)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.NetTotal & " zł", f, Brushes.Black, 490 - e.Graphics.MeasureString(My.Forms.CalculatorForm.NetTotal & " zł", f).Width, tabW + 97)
         ' Math.Round with two digits rounds halves to even: 0.125 gives 0.12. Only this cell is
         ' forced to two decimals with "0.00". The other cells use default number formatting, so
         ' they may show fewer decimals.
-        e.Graphics.DrawString(Math.Round(My.Forms.CalculatorForm.AmountOne * 1.23, 2).ToString("0.00") & " zł", f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.AmountOne * 1.23, 2).ToString("0.00") & " zł", f).Width, tabW + 97)
+        e.Graphics.DrawString(Math.Round(My.Forms.CalculatorForm.NetTotal * 1.23, 2).ToString("0.00") & " zł", f, Brushes.Black, 742 - e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.NetTotal * 1.23, 2).ToString("0.00") & " zł", f).Width, tabW + 97)
 
         ' This caption sits 25 units above the table, so it moves together with tabW.
         e.Graphics.DrawString("Wynik kalkulacji wstępnej przy założonych warunkach:", f, Brushes.Black, 60, tabW - 25)
-        e.Graphics.DrawString(My.Forms.CalculatorForm.FourteenthCaptionLabel.Text, f, Brushes.Black, 60, tabW + 120)
+        e.Graphics.DrawString(My.Forms.CalculatorForm.DiscountNoteLabel.Text, f, Brushes.Black, 60, tabW + 120)
 
         '////// STOPKA
 
@@ -909,7 +909,7 @@ Public Class PrintSettingsForm
         ' sf (drilling in the profile) enables the handle controls, and se (frame milling for
         ' hinges) enables the hinge controls. The four branches cover every combination of the
         ' two. The spacing box always starts disabled until the handle checkbox is ticked.
-        If Not My.Forms.CalculatorForm.SeventhOptionCheckBox.Checked And Not My.Forms.CalculatorForm.SixthOptionCheckBox.Checked Then
+        If Not My.Forms.CalculatorForm.ProfileHoleCheckBox.Checked And Not My.Forms.CalculatorForm.HingeMillingCheckBox.Checked Then
             '(frez i wierc-off)
             Radio_zp.Enabled = False
             RadioHingeZl.Enabled = False
@@ -927,7 +927,7 @@ Public Class PrintSettingsForm
             chkpodnos.Enabled = False
             SpacingCheckBox2.Enabled = False
 
-        ElseIf My.Forms.CalculatorForm.SeventhOptionCheckBox.Checked And Not My.Forms.CalculatorForm.SixthOptionCheckBox.Checked Then '(frez-off wierc-on)
+        ElseIf My.Forms.CalculatorForm.ProfileHoleCheckBox.Checked And Not My.Forms.CalculatorForm.HingeMillingCheckBox.Checked Then '(frez-off wierc-on)
             Radio_zp.Enabled = False
             RadioHingeZl.Enabled = False
             RadioHingeZg2.Enabled = False
@@ -944,7 +944,7 @@ Public Class PrintSettingsForm
             chkpodnos.Enabled = True
             SpacingCheckBox2.Enabled = True
 
-        ElseIf Not My.Forms.CalculatorForm.SeventhOptionCheckBox.Checked And My.Forms.CalculatorForm.SixthOptionCheckBox.Checked Then '(frez-on wierc-off)
+        ElseIf Not My.Forms.CalculatorForm.ProfileHoleCheckBox.Checked And My.Forms.CalculatorForm.HingeMillingCheckBox.Checked Then '(frez-on wierc-off)
 
             Radio_zp.Enabled = True
             RadioHingeZl.Enabled = True
@@ -962,7 +962,7 @@ Public Class PrintSettingsForm
             chkpodnos.Enabled = False
             SpacingCheckBox2.Enabled = False
 
-        ElseIf My.Forms.CalculatorForm.SeventhOptionCheckBox.Checked And My.Forms.CalculatorForm.SixthOptionCheckBox.Checked Then '(frez-on wierc-on)
+        ElseIf My.Forms.CalculatorForm.ProfileHoleCheckBox.Checked And My.Forms.CalculatorForm.HingeMillingCheckBox.Checked Then '(frez-on wierc-on)
 
             Radio_zp.Enabled = True
             RadioHingeZl.Enabled = True

@@ -5,24 +5,24 @@ Public Class PrintWindowTests
 
     ''' <summary>Opens the print window from the calculator's Drukuj on the default quote.</summary>
     Private Function OpenPrintWindow(calculator As CalculatorForm) As PrintSettingsForm
-        calculator.ConfirmButton.PerformClick()
+        calculator.PrintQuoteButton.PerformClick()
         Return My.MyProject.Forms.PrintSettingsForm
     End Function
 
     <Fact>
     Public Sub DrukujWarnsOfMissingQuantitiesAndOpensThePrintWindow()
         Dim calculator = OpenCalculator()
-        calculator.NinthOptionCheckBox.Checked = True
-        calculator.SixthOptionCheckBox.Checked = True
+        calculator.SmallGlassHoleCheckBox.Checked = True
+        calculator.HingeMillingCheckBox.Checked = True
         Enter(calculator.txtusluga4, "2")
-        Answering(Sub() calculator.ConfirmButton.PerformClick(), DialogResult.Cancel)
+        Answering(Sub() calculator.PrintQuoteButton.PerformClick(), DialogResult.Cancel)
         Assert.Equal("Brak informacji o:" & vbLf & " - ilości otworów do Ø20 mm w szkle. " & vbLf & vbLf & "Czy chcesz kontynuować?", Shown.Last())
-        Assert.True(calculator.NinthOptionCheckBox.Checked)
+        Assert.True(calculator.SmallGlassHoleCheckBox.Checked)
         Assert.True(calculator.Enabled)
 
-        Answering(Sub() calculator.ConfirmButton.PerformClick(), DialogResult.OK)
-        Assert.False(calculator.NinthOptionCheckBox.Checked)
-        Assert.True(calculator.SixthOptionCheckBox.Checked)
+        Answering(Sub() calculator.PrintQuoteButton.PerformClick(), DialogResult.OK)
+        Assert.False(calculator.SmallGlassHoleCheckBox.Checked)
+        Assert.True(calculator.HingeMillingCheckBox.Checked)
         Assert.True(My.MyProject.Forms.PrintSettingsForm.Visible)
         Assert.False(calculator.Enabled)
     End Sub
@@ -34,10 +34,10 @@ Public Class PrintWindowTests
         Assert.False(window.RadioHingeZl.Enabled Or window.Radio_ul.Enabled Or window.HingeComboBox2.Enabled)
         window.BTN_ANULUJ.PerformClick()
 
-        calculator.SixthOptionCheckBox.Checked = True
+        calculator.HingeMillingCheckBox.Checked = True
         Enter(calculator.txtusluga4, "2")
-        calculator.SeventhOptionCheckBox.Checked = True
-        Enter(calculator.ThirdFocusInputBox, "1")
+        calculator.ProfileHoleCheckBox.Checked = True
+        Enter(calculator.ProfileHoleCountTextBox, "1")
         window = OpenPrintWindow(calculator)
         Assert.True(window.RadioHingeZl.Enabled And window.Radio_ul.Enabled And window.HingeComboBox2.Enabled)
         window.RadioHingeZl.Checked = True
@@ -70,7 +70,7 @@ Public Class PrintWindowTests
         Dim calculator = OpenCalculator()
         Dim defaultQuote = PrintedPage(calculator)
         Assert.Equal(defaultQuote, PrintedPage(calculator))
-        Enter(calculator.DiscountPercentBox, "10")
+        Enter(calculator.FrameDiscountTextBox, "10")
         Assert.NotEqual(defaultQuote, PrintedPage(calculator))
 
         Dim window = OpenPrintWindow(calculator)
