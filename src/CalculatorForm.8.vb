@@ -210,7 +210,7 @@ Partial Public Class CalculatorForm
             lblszkloi.Text = GlassQuantityTextBox.Text
             GlassValueLabel.Text = Math.Round((Convert.ToDecimal(lblszkloc.Text) * Convert.ToDecimal(lblszkloi.Text)), 2).ToString("0.00")
             GlassUnitPrice = Convert.ToDecimal(lblszkloc.Text)
-            AmountFour = 0
+            BarUnitPrice = 0
             NetTotal = Math.Round(Convert.ToDecimal(GlassValueLabel.Text) + ServicesTotal, 2)
             NetTotalLabel.Text = NetTotal.ToString("0.00") + " zł"
             lblbrutto.Text = Math.Round(NetTotal * 1.23, 2).ToString("0.00") + " zł"

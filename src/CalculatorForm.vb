@@ -267,7 +267,7 @@ Partial Public Class CalculatorForm
     Public NetTotal As Decimal
     Public FrameUnitPrice As Decimal
     Public GlassUnitPrice As Decimal
-    Public AmountFour As Decimal
+    Public BarUnitPrice As Decimal
     Public AmountFive As Decimal
     Public AmountSix As Decimal
     Public AmountSeven As Decimal

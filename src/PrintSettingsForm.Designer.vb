@@ -23,60 +23,60 @@ Partial Class PrintSettingsForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PrintSettingsForm))
-        Me.PrintButton2 = New System.Windows.Forms.Button
+        Me.PrintButton = New System.Windows.Forms.Button
         Me.BTN_ANULUJ = New System.Windows.Forms.Button
         Me.DocumentToPrint = New System.Drawing.Printing.PrintDocument
         Me.PrintSetupDialog = New System.Windows.Forms.PrintDialog
         Me.FrameMillingLabel = New System.Windows.Forms.Label
-        Me.DrillingLabel2 = New System.Windows.Forms.Label
+        Me.DrillingLabel = New System.Windows.Forms.Label
         Me.lblrozstaw = New System.Windows.Forms.Label
         Me.SpacingTextBox = New System.Windows.Forms.TextBox
         Me.Radio_up = New System.Windows.Forms.RadioButton
         Me.Radio_ug = New System.Windows.Forms.RadioButton
-        Me.RadioDown2 = New System.Windows.Forms.RadioButton
+        Me.RadioHandleUd = New System.Windows.Forms.RadioButton
         Me.Radio_ul = New System.Windows.Forms.RadioButton
-        Me.HingeComboBox2 = New System.Windows.Forms.ComboBox
+        Me.HingeComboBox = New System.Windows.Forms.ComboBox
         Me.Radio_zp = New System.Windows.Forms.RadioButton
-        Me.RadioHingeZg2 = New System.Windows.Forms.RadioButton
+        Me.RadioHingeZg = New System.Windows.Forms.RadioButton
         Me.Radio_zd = New System.Windows.Forms.RadioButton
         Me.RadioHingeZl = New System.Windows.Forms.RadioButton
-        Me.NotesLabel2 = New System.Windows.Forms.Label
-        Me.NotesTextBox2 = New System.Windows.Forms.TextBox
-        Me.SpacingCheckBox2 = New System.Windows.Forms.CheckBox
+        Me.NotesLabel = New System.Windows.Forms.Label
+        Me.NotesTextBox = New System.Windows.Forms.TextBox
+        Me.SpacingCheckBox = New System.Windows.Forms.CheckBox
         Me.chkpodnos = New System.Windows.Forms.CheckBox
-        Me.SupportTextBox2 = New System.Windows.Forms.TextBox
-        Me.SupportLabel2 = New System.Windows.Forms.Label
-        Me.SideGroupBox = New System.Windows.Forms.GroupBox
-        Me.CheckUp2 = New System.Windows.Forms.CheckBox
-        Me.CheckUl22 = New System.Windows.Forms.CheckBox
-        Me.CheckDown22 = New System.Windows.Forms.CheckBox
-        Me.CheckUg2 = New System.Windows.Forms.CheckBox
-        Me.CheckDown1 = New System.Windows.Forms.CheckBox
-        Me.CheckUg12 = New System.Windows.Forms.CheckBox
-        Me.CheckUp12 = New System.Windows.Forms.CheckBox
-        Me.CheckUl1 = New System.Windows.Forms.CheckBox
+        Me.SupportTextBox = New System.Windows.Forms.TextBox
+        Me.SupportLabel = New System.Windows.Forms.Label
+        Me.DrillingGroupBox = New System.Windows.Forms.GroupBox
+        Me.CheckRight2 = New System.Windows.Forms.CheckBox
+        Me.CheckLeft2 = New System.Windows.Forms.CheckBox
+        Me.CheckBottom2 = New System.Windows.Forms.CheckBox
+        Me.CheckTop2 = New System.Windows.Forms.CheckBox
+        Me.CheckBottom1 = New System.Windows.Forms.CheckBox
+        Me.CheckTop1 = New System.Windows.Forms.CheckBox
+        Me.CheckRight1 = New System.Windows.Forms.CheckBox
+        Me.CheckLeft1 = New System.Windows.Forms.CheckBox
         Me.PictureBox2 = New System.Windows.Forms.PictureBox
-        Me.HingeGroupBox2 = New System.Windows.Forms.GroupBox
-        Me.CanLabel = New System.Windows.Forms.Label
-        Me.HingeLabel2 = New System.Windows.Forms.Label
+        Me.HingeGroupBox = New System.Windows.Forms.GroupBox
+        Me.CupLabel = New System.Windows.Forms.Label
+        Me.HingeLabel = New System.Windows.Forms.Label
         Me.UnitLabel = New System.Windows.Forms.Label
-        Me.DefaultHeightTextBox2 = New System.Windows.Forms.TextBox
-        Me.HingeImage2 = New System.Windows.Forms.PictureBox
-        Me.SideGroupBox.SuspendLayout()
+        Me.CupDiameterTextBox = New System.Windows.Forms.TextBox
+        Me.HingeImage = New System.Windows.Forms.PictureBox
+        Me.DrillingGroupBox.SuspendLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.HingeGroupBox2.SuspendLayout()
-        CType(Me.HingeImage2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.HingeGroupBox.SuspendLayout()
+        CType(Me.HingeImage, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'PrintButton2
+        'PrintButton
         '
-        Me.PrintButton2.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.PrintButton2.Location = New System.Drawing.Point(360, 354)
-        Me.PrintButton2.Name = "BTN_DRUKUJ"
-        Me.PrintButton2.Size = New System.Drawing.Size(75, 25)
-        Me.PrintButton2.TabIndex = 37
-        Me.PrintButton2.Text = "Drukuj"
-        Me.PrintButton2.UseVisualStyleBackColor = True
+        Me.PrintButton.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.PrintButton.Location = New System.Drawing.Point(360, 354)
+        Me.PrintButton.Name = "BTN_DRUKUJ"
+        Me.PrintButton.Size = New System.Drawing.Size(75, 25)
+        Me.PrintButton.TabIndex = 37
+        Me.PrintButton.Text = "Drukuj"
+        Me.PrintButton.UseVisualStyleBackColor = True
         '
         'BTN_ANULUJ
         '
@@ -106,15 +106,15 @@ Partial Class PrintSettingsForm
         Me.FrameMillingLabel.TabIndex = 41
         Me.FrameMillingLabel.Text = "Frezowanie ramki"
         '
-        'DrillingLabel2
+        'DrillingLabel
         '
-        Me.DrillingLabel2.AutoSize = True
-        Me.DrillingLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.DrillingLabel2.Location = New System.Drawing.Point(44, 19)
-        Me.DrillingLabel2.Name = "Label2"
-        Me.DrillingLabel2.Size = New System.Drawing.Size(106, 13)
-        Me.DrillingLabel2.TabIndex = 42
-        Me.DrillingLabel2.Text = "Wiercenie otworu"
+        Me.DrillingLabel.AutoSize = True
+        Me.DrillingLabel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.DrillingLabel.Location = New System.Drawing.Point(44, 19)
+        Me.DrillingLabel.Name = "Label2"
+        Me.DrillingLabel.Size = New System.Drawing.Size(106, 13)
+        Me.DrillingLabel.TabIndex = 42
+        Me.DrillingLabel.Text = "Wiercenie otworu"
         '
         'lblrozstaw
         '
@@ -157,16 +157,16 @@ Partial Class PrintSettingsForm
         Me.Radio_ug.TabStop = True
         Me.Radio_ug.UseVisualStyleBackColor = False
         '
-        'RadioDown2
+        'RadioHandleUd
         '
-        Me.RadioDown2.AutoSize = True
-        Me.RadioDown2.BackColor = System.Drawing.Color.DarkOrange
-        Me.RadioDown2.Location = New System.Drawing.Point(94, 250)
-        Me.RadioDown2.Name = "Radio_ud"
-        Me.RadioDown2.Size = New System.Drawing.Size(14, 13)
-        Me.RadioDown2.TabIndex = 1
-        Me.RadioDown2.TabStop = True
-        Me.RadioDown2.UseVisualStyleBackColor = False
+        Me.RadioHandleUd.AutoSize = True
+        Me.RadioHandleUd.BackColor = System.Drawing.Color.DarkOrange
+        Me.RadioHandleUd.Location = New System.Drawing.Point(94, 250)
+        Me.RadioHandleUd.Name = "Radio_ud"
+        Me.RadioHandleUd.Size = New System.Drawing.Size(14, 13)
+        Me.RadioHandleUd.TabIndex = 1
+        Me.RadioHandleUd.TabStop = True
+        Me.RadioHandleUd.UseVisualStyleBackColor = False
         '
         'Radio_ul
         '
@@ -179,16 +179,16 @@ Partial Class PrintSettingsForm
         Me.Radio_ul.TabStop = True
         Me.Radio_ul.UseVisualStyleBackColor = False
         '
-        'HingeComboBox2
+        'HingeComboBox
         '
-        Me.HingeComboBox2.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.HingeComboBox2.FormattingEnabled = True
-        Me.HingeComboBox2.Items.AddRange(New Object() {"BLUM", "FGV", "GRASS"})
-        Me.HingeComboBox2.Location = New System.Drawing.Point(111, 40)
-        Me.HingeComboBox2.Name = "cmbzawiasy"
-        Me.HingeComboBox2.Size = New System.Drawing.Size(67, 19)
-        Me.HingeComboBox2.TabIndex = 6
-        Me.HingeComboBox2.Text = "BLUM"
+        Me.HingeComboBox.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.HingeComboBox.FormattingEnabled = True
+        Me.HingeComboBox.Items.AddRange(New Object() {"BLUM", "FGV", "GRASS"})
+        Me.HingeComboBox.Location = New System.Drawing.Point(111, 40)
+        Me.HingeComboBox.Name = "cmbzawiasy"
+        Me.HingeComboBox.Size = New System.Drawing.Size(67, 19)
+        Me.HingeComboBox.TabIndex = 6
+        Me.HingeComboBox.Text = "BLUM"
         '
         'Radio_zp
         '
@@ -200,15 +200,15 @@ Partial Class PrintSettingsForm
         Me.Radio_zp.TabIndex = 3
         Me.Radio_zp.UseVisualStyleBackColor = False
         '
-        'RadioHingeZg2
+        'RadioHingeZg
         '
-        Me.RadioHingeZg2.AutoSize = True
-        Me.RadioHingeZg2.BackColor = System.Drawing.Color.DarkOrange
-        Me.RadioHingeZg2.Location = New System.Drawing.Point(99, 108)
-        Me.RadioHingeZg2.Name = "Radio_zg"
-        Me.RadioHingeZg2.Size = New System.Drawing.Size(14, 13)
-        Me.RadioHingeZg2.TabIndex = 2
-        Me.RadioHingeZg2.UseVisualStyleBackColor = False
+        Me.RadioHingeZg.AutoSize = True
+        Me.RadioHingeZg.BackColor = System.Drawing.Color.DarkOrange
+        Me.RadioHingeZg.Location = New System.Drawing.Point(99, 108)
+        Me.RadioHingeZg.Name = "Radio_zg"
+        Me.RadioHingeZg.Size = New System.Drawing.Size(14, 13)
+        Me.RadioHingeZg.TabIndex = 2
+        Me.RadioHingeZg.UseVisualStyleBackColor = False
         '
         'Radio_zd
         '
@@ -230,33 +230,33 @@ Partial Class PrintSettingsForm
         Me.RadioHingeZl.TabIndex = 0
         Me.RadioHingeZl.UseVisualStyleBackColor = False
         '
-        'NotesLabel2
+        'NotesLabel
         '
-        Me.NotesLabel2.AutoSize = True
-        Me.NotesLabel2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.NotesLabel2.Location = New System.Drawing.Point(20, 313)
-        Me.NotesLabel2.Name = "Label3"
-        Me.NotesLabel2.Size = New System.Drawing.Size(50, 13)
-        Me.NotesLabel2.TabIndex = 45
-        Me.NotesLabel2.Text = "UWAGI:"
+        Me.NotesLabel.AutoSize = True
+        Me.NotesLabel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.NotesLabel.Location = New System.Drawing.Point(20, 313)
+        Me.NotesLabel.Name = "Label3"
+        Me.NotesLabel.Size = New System.Drawing.Size(50, 13)
+        Me.NotesLabel.TabIndex = 45
+        Me.NotesLabel.Text = "UWAGI:"
         '
-        'NotesTextBox2
+        'NotesTextBox
         '
-        Me.NotesTextBox2.Location = New System.Drawing.Point(74, 310)
-        Me.NotesTextBox2.Multiline = True
-        Me.NotesTextBox2.Name = "TXTUWAGI"
-        Me.NotesTextBox2.Size = New System.Drawing.Size(370, 38)
-        Me.NotesTextBox2.TabIndex = 46
+        Me.NotesTextBox.Location = New System.Drawing.Point(74, 310)
+        Me.NotesTextBox.Multiline = True
+        Me.NotesTextBox.Name = "TXTUWAGI"
+        Me.NotesTextBox.Size = New System.Drawing.Size(370, 38)
+        Me.NotesTextBox.TabIndex = 46
         '
-        'SpacingCheckBox2
+        'SpacingCheckBox
         '
-        Me.SpacingCheckBox2.AutoSize = True
-        Me.SpacingCheckBox2.Location = New System.Drawing.Point(21, 43)
-        Me.SpacingCheckBox2.Name = "chkrozstaw"
-        Me.SpacingCheckBox2.Size = New System.Drawing.Size(81, 17)
-        Me.SpacingCheckBox2.TabIndex = 49
-        Me.SpacingCheckBox2.Text = "pod uchwyt"
-        Me.SpacingCheckBox2.UseVisualStyleBackColor = True
+        Me.SpacingCheckBox.AutoSize = True
+        Me.SpacingCheckBox.Location = New System.Drawing.Point(21, 43)
+        Me.SpacingCheckBox.Name = "chkrozstaw"
+        Me.SpacingCheckBox.Size = New System.Drawing.Size(81, 17)
+        Me.SpacingCheckBox.TabIndex = 49
+        Me.SpacingCheckBox.Text = "pod uchwyt"
+        Me.SpacingCheckBox.UseVisualStyleBackColor = True
         '
         'chkpodnos
         '
@@ -269,126 +269,126 @@ Partial Class PrintSettingsForm
         Me.chkpodnos.UseVisualStyleBackColor = True
         Me.chkpodnos.Visible = False
         '
-        'SupportTextBox2
+        'SupportTextBox
         '
-        Me.SupportTextBox2.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.SupportTextBox2.Location = New System.Drawing.Point(123, 64)
-        Me.SupportTextBox2.Name = "txtpodnos"
-        Me.SupportTextBox2.Size = New System.Drawing.Size(51, 18)
-        Me.SupportTextBox2.TabIndex = 51
-        Me.SupportTextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.SupportTextBox2.Visible = False
+        Me.SupportTextBox.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.SupportTextBox.Location = New System.Drawing.Point(123, 64)
+        Me.SupportTextBox.Name = "txtpodnos"
+        Me.SupportTextBox.Size = New System.Drawing.Size(51, 18)
+        Me.SupportTextBox.TabIndex = 51
+        Me.SupportTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.SupportTextBox.Visible = False
         '
-        'SupportLabel2
+        'SupportLabel
         '
-        Me.SupportLabel2.AutoSize = True
-        Me.SupportLabel2.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.SupportLabel2.Location = New System.Drawing.Point(176, 67)
-        Me.SupportLabel2.Name = "lblpodnos"
-        Me.SupportLabel2.Size = New System.Drawing.Size(12, 11)
-        Me.SupportLabel2.TabIndex = 52
-        Me.SupportLabel2.Text = "N"
-        Me.SupportLabel2.Visible = False
+        Me.SupportLabel.AutoSize = True
+        Me.SupportLabel.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.SupportLabel.Location = New System.Drawing.Point(176, 67)
+        Me.SupportLabel.Name = "lblpodnos"
+        Me.SupportLabel.Size = New System.Drawing.Size(12, 11)
+        Me.SupportLabel.TabIndex = 52
+        Me.SupportLabel.Text = "N"
+        Me.SupportLabel.Visible = False
         '
-        'SideGroupBox
+        'DrillingGroupBox
         '
-        Me.SideGroupBox.Controls.Add(Me.CheckUp2)
-        Me.SideGroupBox.Controls.Add(Me.CheckUl22)
-        Me.SideGroupBox.Controls.Add(Me.CheckDown22)
-        Me.SideGroupBox.Controls.Add(Me.CheckUg2)
-        Me.SideGroupBox.Controls.Add(Me.CheckDown1)
-        Me.SideGroupBox.Controls.Add(Me.CheckUg12)
-        Me.SideGroupBox.Controls.Add(Me.CheckUp12)
-        Me.SideGroupBox.Controls.Add(Me.CheckUl1)
-        Me.SideGroupBox.Controls.Add(Me.SupportLabel2)
-        Me.SideGroupBox.Controls.Add(Me.SupportTextBox2)
-        Me.SideGroupBox.Controls.Add(Me.chkpodnos)
-        Me.SideGroupBox.Controls.Add(Me.SpacingCheckBox2)
-        Me.SideGroupBox.Controls.Add(Me.lblrozstaw)
-        Me.SideGroupBox.Controls.Add(Me.SpacingTextBox)
-        Me.SideGroupBox.Controls.Add(Me.Radio_ug)
-        Me.SideGroupBox.Controls.Add(Me.Radio_up)
-        Me.SideGroupBox.Controls.Add(Me.Radio_ul)
-        Me.SideGroupBox.Controls.Add(Me.RadioDown2)
-        Me.SideGroupBox.Controls.Add(Me.DrillingLabel2)
-        Me.SideGroupBox.Controls.Add(Me.PictureBox2)
-        Me.SideGroupBox.Location = New System.Drawing.Point(232, 3)
-        Me.SideGroupBox.Name = "GroupBox1"
-        Me.SideGroupBox.Size = New System.Drawing.Size(210, 300)
-        Me.SideGroupBox.TabIndex = 53
-        Me.SideGroupBox.TabStop = False
+        Me.DrillingGroupBox.Controls.Add(Me.CheckRight2)
+        Me.DrillingGroupBox.Controls.Add(Me.CheckLeft2)
+        Me.DrillingGroupBox.Controls.Add(Me.CheckBottom2)
+        Me.DrillingGroupBox.Controls.Add(Me.CheckTop2)
+        Me.DrillingGroupBox.Controls.Add(Me.CheckBottom1)
+        Me.DrillingGroupBox.Controls.Add(Me.CheckTop1)
+        Me.DrillingGroupBox.Controls.Add(Me.CheckRight1)
+        Me.DrillingGroupBox.Controls.Add(Me.CheckLeft1)
+        Me.DrillingGroupBox.Controls.Add(Me.SupportLabel)
+        Me.DrillingGroupBox.Controls.Add(Me.SupportTextBox)
+        Me.DrillingGroupBox.Controls.Add(Me.chkpodnos)
+        Me.DrillingGroupBox.Controls.Add(Me.SpacingCheckBox)
+        Me.DrillingGroupBox.Controls.Add(Me.lblrozstaw)
+        Me.DrillingGroupBox.Controls.Add(Me.SpacingTextBox)
+        Me.DrillingGroupBox.Controls.Add(Me.Radio_ug)
+        Me.DrillingGroupBox.Controls.Add(Me.Radio_up)
+        Me.DrillingGroupBox.Controls.Add(Me.Radio_ul)
+        Me.DrillingGroupBox.Controls.Add(Me.RadioHandleUd)
+        Me.DrillingGroupBox.Controls.Add(Me.DrillingLabel)
+        Me.DrillingGroupBox.Controls.Add(Me.PictureBox2)
+        Me.DrillingGroupBox.Location = New System.Drawing.Point(232, 3)
+        Me.DrillingGroupBox.Name = "GroupBox1"
+        Me.DrillingGroupBox.Size = New System.Drawing.Size(210, 300)
+        Me.DrillingGroupBox.TabIndex = 53
+        Me.DrillingGroupBox.TabStop = False
         '
-        'CheckUp2
+        'CheckRight2
         '
-        Me.CheckUp2.AutoSize = True
-        Me.CheckUp2.Location = New System.Drawing.Point(166, 215)
-        Me.CheckUp2.Name = "chk_up2"
-        Me.CheckUp2.Size = New System.Drawing.Size(15, 14)
-        Me.CheckUp2.TabIndex = 60
-        Me.CheckUp2.UseVisualStyleBackColor = True
+        Me.CheckRight2.AutoSize = True
+        Me.CheckRight2.Location = New System.Drawing.Point(166, 215)
+        Me.CheckRight2.Name = "chk_up2"
+        Me.CheckRight2.Size = New System.Drawing.Size(15, 14)
+        Me.CheckRight2.TabIndex = 60
+        Me.CheckRight2.UseVisualStyleBackColor = True
         '
-        'CheckUl22
+        'CheckLeft2
         '
-        Me.CheckUl22.AutoSize = True
-        Me.CheckUl22.Location = New System.Drawing.Point(22, 215)
-        Me.CheckUl22.Name = "chk_ul2"
-        Me.CheckUl22.Size = New System.Drawing.Size(15, 14)
-        Me.CheckUl22.TabIndex = 59
-        Me.CheckUl22.UseVisualStyleBackColor = True
+        Me.CheckLeft2.AutoSize = True
+        Me.CheckLeft2.Location = New System.Drawing.Point(22, 215)
+        Me.CheckLeft2.Name = "chk_ul2"
+        Me.CheckLeft2.Size = New System.Drawing.Size(15, 14)
+        Me.CheckLeft2.TabIndex = 59
+        Me.CheckLeft2.UseVisualStyleBackColor = True
         '
-        'CheckDown22
+        'CheckBottom2
         '
-        Me.CheckDown22.AutoSize = True
-        Me.CheckDown22.Location = New System.Drawing.Point(131, 249)
-        Me.CheckDown22.Name = "chk_ud2"
-        Me.CheckDown22.Size = New System.Drawing.Size(15, 14)
-        Me.CheckDown22.TabIndex = 58
-        Me.CheckDown22.UseVisualStyleBackColor = True
+        Me.CheckBottom2.AutoSize = True
+        Me.CheckBottom2.Location = New System.Drawing.Point(131, 249)
+        Me.CheckBottom2.Name = "chk_ud2"
+        Me.CheckBottom2.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBottom2.TabIndex = 58
+        Me.CheckBottom2.UseVisualStyleBackColor = True
         '
-        'CheckUg2
+        'CheckTop2
         '
-        Me.CheckUg2.AutoSize = True
-        Me.CheckUg2.Location = New System.Drawing.Point(131, 109)
-        Me.CheckUg2.Name = "chk_ug2"
-        Me.CheckUg2.Size = New System.Drawing.Size(15, 14)
-        Me.CheckUg2.TabIndex = 57
-        Me.CheckUg2.UseVisualStyleBackColor = True
+        Me.CheckTop2.AutoSize = True
+        Me.CheckTop2.Location = New System.Drawing.Point(131, 109)
+        Me.CheckTop2.Name = "chk_ug2"
+        Me.CheckTop2.Size = New System.Drawing.Size(15, 14)
+        Me.CheckTop2.TabIndex = 57
+        Me.CheckTop2.UseVisualStyleBackColor = True
         '
-        'CheckDown1
+        'CheckBottom1
         '
-        Me.CheckDown1.AutoSize = True
-        Me.CheckDown1.Location = New System.Drawing.Point(59, 249)
-        Me.CheckDown1.Name = "chk_ud1"
-        Me.CheckDown1.Size = New System.Drawing.Size(15, 14)
-        Me.CheckDown1.TabIndex = 56
-        Me.CheckDown1.UseVisualStyleBackColor = True
+        Me.CheckBottom1.AutoSize = True
+        Me.CheckBottom1.Location = New System.Drawing.Point(59, 249)
+        Me.CheckBottom1.Name = "chk_ud1"
+        Me.CheckBottom1.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBottom1.TabIndex = 56
+        Me.CheckBottom1.UseVisualStyleBackColor = True
         '
-        'CheckUg12
+        'CheckTop1
         '
-        Me.CheckUg12.AutoSize = True
-        Me.CheckUg12.Location = New System.Drawing.Point(59, 109)
-        Me.CheckUg12.Name = "chk_ug1"
-        Me.CheckUg12.Size = New System.Drawing.Size(15, 14)
-        Me.CheckUg12.TabIndex = 55
-        Me.CheckUg12.UseVisualStyleBackColor = True
+        Me.CheckTop1.AutoSize = True
+        Me.CheckTop1.Location = New System.Drawing.Point(59, 109)
+        Me.CheckTop1.Name = "chk_ug1"
+        Me.CheckTop1.Size = New System.Drawing.Size(15, 14)
+        Me.CheckTop1.TabIndex = 55
+        Me.CheckTop1.UseVisualStyleBackColor = True
         '
-        'CheckUp12
+        'CheckRight1
         '
-        Me.CheckUp12.AutoSize = True
-        Me.CheckUp12.Location = New System.Drawing.Point(166, 144)
-        Me.CheckUp12.Name = "chk_up1"
-        Me.CheckUp12.Size = New System.Drawing.Size(15, 14)
-        Me.CheckUp12.TabIndex = 54
-        Me.CheckUp12.UseVisualStyleBackColor = True
+        Me.CheckRight1.AutoSize = True
+        Me.CheckRight1.Location = New System.Drawing.Point(166, 144)
+        Me.CheckRight1.Name = "chk_up1"
+        Me.CheckRight1.Size = New System.Drawing.Size(15, 14)
+        Me.CheckRight1.TabIndex = 54
+        Me.CheckRight1.UseVisualStyleBackColor = True
         '
-        'CheckUl1
+        'CheckLeft1
         '
-        Me.CheckUl1.AutoSize = True
-        Me.CheckUl1.Location = New System.Drawing.Point(22, 144)
-        Me.CheckUl1.Name = "chk_ul1"
-        Me.CheckUl1.Size = New System.Drawing.Size(15, 14)
-        Me.CheckUl1.TabIndex = 53
-        Me.CheckUl1.UseVisualStyleBackColor = True
+        Me.CheckLeft1.AutoSize = True
+        Me.CheckLeft1.Location = New System.Drawing.Point(22, 144)
+        Me.CheckLeft1.Name = "chk_ul1"
+        Me.CheckLeft1.Size = New System.Drawing.Size(15, 14)
+        Me.CheckLeft1.TabIndex = 53
+        Me.CheckLeft1.UseVisualStyleBackColor = True
         '
         'PictureBox2
         '
@@ -399,42 +399,42 @@ Partial Class PrintSettingsForm
         Me.PictureBox2.TabIndex = 48
         Me.PictureBox2.TabStop = False
         '
-        'HingeGroupBox2
+        'HingeGroupBox
         '
-        Me.HingeGroupBox2.Controls.Add(Me.CanLabel)
-        Me.HingeGroupBox2.Controls.Add(Me.HingeLabel2)
-        Me.HingeGroupBox2.Controls.Add(Me.UnitLabel)
-        Me.HingeGroupBox2.Controls.Add(Me.DefaultHeightTextBox2)
-        Me.HingeGroupBox2.Controls.Add(Me.HingeComboBox2)
-        Me.HingeGroupBox2.Controls.Add(Me.RadioHingeZg2)
-        Me.HingeGroupBox2.Controls.Add(Me.Radio_zp)
-        Me.HingeGroupBox2.Controls.Add(Me.RadioHingeZl)
-        Me.HingeGroupBox2.Controls.Add(Me.Radio_zd)
-        Me.HingeGroupBox2.Controls.Add(Me.FrameMillingLabel)
-        Me.HingeGroupBox2.Controls.Add(Me.HingeImage2)
-        Me.HingeGroupBox2.Location = New System.Drawing.Point(16, 4)
-        Me.HingeGroupBox2.Name = "GroupBox2"
-        Me.HingeGroupBox2.Size = New System.Drawing.Size(210, 300)
-        Me.HingeGroupBox2.TabIndex = 54
-        Me.HingeGroupBox2.TabStop = False
+        Me.HingeGroupBox.Controls.Add(Me.CupLabel)
+        Me.HingeGroupBox.Controls.Add(Me.HingeLabel)
+        Me.HingeGroupBox.Controls.Add(Me.UnitLabel)
+        Me.HingeGroupBox.Controls.Add(Me.CupDiameterTextBox)
+        Me.HingeGroupBox.Controls.Add(Me.HingeComboBox)
+        Me.HingeGroupBox.Controls.Add(Me.RadioHingeZg)
+        Me.HingeGroupBox.Controls.Add(Me.Radio_zp)
+        Me.HingeGroupBox.Controls.Add(Me.RadioHingeZl)
+        Me.HingeGroupBox.Controls.Add(Me.Radio_zd)
+        Me.HingeGroupBox.Controls.Add(Me.FrameMillingLabel)
+        Me.HingeGroupBox.Controls.Add(Me.HingeImage)
+        Me.HingeGroupBox.Location = New System.Drawing.Point(16, 4)
+        Me.HingeGroupBox.Name = "GroupBox2"
+        Me.HingeGroupBox.Size = New System.Drawing.Size(210, 300)
+        Me.HingeGroupBox.TabIndex = 54
+        Me.HingeGroupBox.TabStop = False
         '
-        'CanLabel
+        'CupLabel
         '
-        Me.CanLabel.AutoSize = True
-        Me.CanLabel.Location = New System.Drawing.Point(38, 63)
-        Me.CanLabel.Name = "lblzawias2"
-        Me.CanLabel.Size = New System.Drawing.Size(41, 13)
-        Me.CanLabel.TabIndex = 59
-        Me.CanLabel.Text = "puszka"
+        Me.CupLabel.AutoSize = True
+        Me.CupLabel.Location = New System.Drawing.Point(38, 63)
+        Me.CupLabel.Name = "lblzawias2"
+        Me.CupLabel.Size = New System.Drawing.Size(41, 13)
+        Me.CupLabel.TabIndex = 59
+        Me.CupLabel.Text = "puszka"
         '
-        'HingeLabel2
+        'HingeLabel
         '
-        Me.HingeLabel2.AutoSize = True
-        Me.HingeLabel2.Location = New System.Drawing.Point(38, 41)
-        Me.HingeLabel2.Name = "lblzawias1"
-        Me.HingeLabel2.Size = New System.Drawing.Size(60, 13)
-        Me.HingeLabel2.TabIndex = 58
-        Me.HingeLabel2.Text = "pod zawias"
+        Me.HingeLabel.AutoSize = True
+        Me.HingeLabel.Location = New System.Drawing.Point(38, 41)
+        Me.HingeLabel.Name = "lblzawias1"
+        Me.HingeLabel.Size = New System.Drawing.Size(60, 13)
+        Me.HingeLabel.TabIndex = 58
+        Me.HingeLabel.Text = "pod zawias"
         '
         'UnitLabel
         '
@@ -446,25 +446,25 @@ Partial Class PrintSettingsForm
         Me.UnitLabel.TabIndex = 57
         Me.UnitLabel.Text = "mm"
         '
-        'DefaultHeightTextBox2
+        'CupDiameterTextBox
         '
-        Me.DefaultHeightTextBox2.Enabled = False
-        Me.DefaultHeightTextBox2.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.DefaultHeightTextBox2.Location = New System.Drawing.Point(111, 62)
-        Me.DefaultHeightTextBox2.Name = "TextBox1"
-        Me.DefaultHeightTextBox2.Size = New System.Drawing.Size(51, 18)
-        Me.DefaultHeightTextBox2.TabIndex = 57
-        Me.DefaultHeightTextBox2.Text = "35"
-        Me.DefaultHeightTextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.CupDiameterTextBox.Enabled = False
+        Me.CupDiameterTextBox.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CupDiameterTextBox.Location = New System.Drawing.Point(111, 62)
+        Me.CupDiameterTextBox.Name = "TextBox1"
+        Me.CupDiameterTextBox.Size = New System.Drawing.Size(51, 18)
+        Me.CupDiameterTextBox.TabIndex = 57
+        Me.CupDiameterTextBox.Text = "35"
+        Me.CupDiameterTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'HingeImage2
+        'HingeImage
         '
-        Me.HingeImage2.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
-        Me.HingeImage2.Location = New System.Drawing.Point(25, 105)
-        Me.HingeImage2.Name = "PictureBox1"
-        Me.HingeImage2.Size = New System.Drawing.Size(160, 160)
-        Me.HingeImage2.TabIndex = 47
-        Me.HingeImage2.TabStop = False
+        Me.HingeImage.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.HingeImage.Location = New System.Drawing.Point(25, 105)
+        Me.HingeImage.Name = "PictureBox1"
+        Me.HingeImage.Size = New System.Drawing.Size(160, 160)
+        Me.HingeImage.TabIndex = 47
+        Me.HingeImage.TabStop = False
         '
         'PrintSettingsForm
         '
@@ -472,65 +472,65 @@ Partial Class PrintSettingsForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(459, 390)
         Me.ControlBox = False
-        Me.Controls.Add(Me.HingeGroupBox2)
-        Me.Controls.Add(Me.SideGroupBox)
-        Me.Controls.Add(Me.NotesTextBox2)
-        Me.Controls.Add(Me.NotesLabel2)
+        Me.Controls.Add(Me.HingeGroupBox)
+        Me.Controls.Add(Me.DrillingGroupBox)
+        Me.Controls.Add(Me.NotesTextBox)
+        Me.Controls.Add(Me.NotesLabel)
         Me.Controls.Add(Me.BTN_ANULUJ)
-        Me.Controls.Add(Me.PrintButton2)
+        Me.Controls.Add(Me.PrintButton)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximumSize = New System.Drawing.Size(475, 428)
         Me.MinimumSize = New System.Drawing.Size(475, 428)
         Me.Name = "F_03DRUKUJ"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Ustawienia wydruku"
-        Me.SideGroupBox.ResumeLayout(False)
-        Me.SideGroupBox.PerformLayout()
+        Me.DrillingGroupBox.ResumeLayout(False)
+        Me.DrillingGroupBox.PerformLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.HingeGroupBox2.ResumeLayout(False)
-        Me.HingeGroupBox2.PerformLayout()
-        CType(Me.HingeImage2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.HingeGroupBox.ResumeLayout(False)
+        Me.HingeGroupBox.PerformLayout()
+        CType(Me.HingeImage, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents PrintButton2 As System.Windows.Forms.Button
+    Friend WithEvents PrintButton As System.Windows.Forms.Button
     Friend WithEvents BTN_ANULUJ As System.Windows.Forms.Button
     Friend WithEvents DocumentToPrint As System.Drawing.Printing.PrintDocument
     Friend WithEvents PrintSetupDialog As System.Windows.Forms.PrintDialog
     Friend WithEvents FrameMillingLabel As System.Windows.Forms.Label
-    Friend WithEvents DrillingLabel2 As System.Windows.Forms.Label
+    Friend WithEvents DrillingLabel As System.Windows.Forms.Label
     Friend WithEvents Radio_up As System.Windows.Forms.RadioButton
     Friend WithEvents Radio_ug As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioDown2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioHandleUd As System.Windows.Forms.RadioButton
     Friend WithEvents lblrozstaw As System.Windows.Forms.Label
     Friend WithEvents SpacingTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Radio_ul As System.Windows.Forms.RadioButton
-    Friend WithEvents HingeComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents HingeComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents Radio_zp As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioHingeZg2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioHingeZg As System.Windows.Forms.RadioButton
     Friend WithEvents Radio_zd As System.Windows.Forms.RadioButton
     Friend WithEvents RadioHingeZl As System.Windows.Forms.RadioButton
-    Friend WithEvents NotesLabel2 As System.Windows.Forms.Label
-    Friend WithEvents NotesTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents HingeImage2 As System.Windows.Forms.PictureBox
+    Friend WithEvents NotesLabel As System.Windows.Forms.Label
+    Friend WithEvents NotesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HingeImage As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
-    Friend WithEvents SpacingCheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents SpacingCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents chkpodnos As System.Windows.Forms.CheckBox
-    Friend WithEvents SupportTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents SupportLabel2 As System.Windows.Forms.Label
-    Friend WithEvents SideGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents HingeGroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents CheckUg12 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckUp12 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckUl1 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckUg2 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckDown1 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckDown22 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckUp2 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckUl22 As System.Windows.Forms.CheckBox
+    Friend WithEvents SupportTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SupportLabel As System.Windows.Forms.Label
+    Friend WithEvents DrillingGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents HingeGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckTop1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckRight1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckLeft1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckTop2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBottom1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBottom2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckRight2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckLeft2 As System.Windows.Forms.CheckBox
     Friend WithEvents UnitLabel As System.Windows.Forms.Label
-    Friend WithEvents DefaultHeightTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents CanLabel As System.Windows.Forms.Label
-    Friend WithEvents HingeLabel2 As System.Windows.Forms.Label
+    Friend WithEvents CupDiameterTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CupLabel As System.Windows.Forms.Label
+    Friend WithEvents HingeLabel As System.Windows.Forms.Label
 End Class

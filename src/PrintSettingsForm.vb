@@ -6,14 +6,14 @@ Public Class PrintSettingsForm
     ''' Handle spacing in millimetres as parsed from SpacingTextBox. It is 0 until a number is
     ''' typed.
     ''' </summary>
-    Dim x As Integer
+    Dim handleSpacing As Integer
     Dim y As Integer
     Dim i As Integer
     ''' <summary>
     ''' The brand printed under the hinge caption. It starts as "BLUM", matching the combo box's
     ''' initial text, because SelectedIndexChanged does not fire for that initial text.
     ''' </summary>
-    Dim z As String = "BLUM"
+    Dim hingeBrand As String = "BLUM"
     Dim tabW As Integer = 910
     ''' <summary>
     ''' Counts CheckedChanged events from the four hinge radio buttons and is reset to 0 in Load.
@@ -45,7 +45,7 @@ Public Class PrintSettingsForm
     ''' not seen by this window. Convert.ToDecimal throws if either text is empty or not a number,
     ''' so constructing the form throws in that case.
     ''' </summary>
-    Dim hardware As Decimal = Convert.ToDecimal(My.Forms.CalculatorForm.VerticalBarCountTextBox.Text) + Convert.ToDecimal(My.Forms.CalculatorForm.HorizontalBarCountTextBox.Text)
+    Dim barCount As Decimal = Convert.ToDecimal(My.Forms.CalculatorForm.VerticalBarCountTextBox.Text) + Convert.ToDecimal(My.Forms.CalculatorForm.HorizontalBarCountTextBox.Text)
 
 
     Sub New()
@@ -101,7 +101,7 @@ Public Class PrintSettingsForm
 
         e.Graphics.DrawRectangle(Pens.Black, New Rectangle(304, 239, 220, 220))
 
-        ' The same driver values gate the frame section: 1, 2 and 4 print frame details. Glass
+        ' The CalculationMode values gate the frame section: 1, 2 and 4 print frame details. Glass
         ' details print for 1, 3 and 4. The inner rectangle is the outline inset by 19 on each
         ' side: 304 + 19 = 323 and 220 - 38 = 182.
         If My.Forms.CalculatorForm.CalculationMode = 1 Or My.Forms.CalculatorForm.CalculationMode = 2 Or My.Forms.CalculatorForm.CalculationMode = 4 Then
@@ -110,8 +110,8 @@ Public Class PrintSettingsForm
 
         End If
 
-        ' For driver 3 the sketch is dimensioned with the glass size (dh and glassWidth) instead
-        ' of the frame size (dd and dc).
+        ' For CalculationMode 3 the sketch is dimensioned with the glass size (GlassHeightMm and GlassWidthMm) instead
+        ' of the frame size (FrameHeightMm and FrameWidthMm).
         If My.Forms.CalculatorForm.CalculationMode = 3 Then
 
             '--------------------------
@@ -213,7 +213,7 @@ Public Class PrintSettingsForm
             e.Graphics.DrawString("nawierty pod zawias", f, Brushes.Black, 600, 339)
             ' The brand name is centred under the caption: x = 600 + caption width / 2 - brand
             ' width / 2.
-            e.Graphics.DrawString(z, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(z, f).Width / 2), 355)
+            e.Graphics.DrawString(hingeBrand, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(hingeBrand, f).Width / 2), 355)
 
             '-------------------------
             'GORA
@@ -252,7 +252,7 @@ Public Class PrintSettingsForm
 
             e.Graphics.DrawRectangle(Pens.Black, New Rectangle(531, 199, 30, 300))
             e.Graphics.DrawString("nawierty pod zawias", f, Brushes.Black, 600, 339)
-            e.Graphics.DrawString(z, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(z, f).Width / 2), 355)
+            e.Graphics.DrawString(hingeBrand, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(hingeBrand, f).Width / 2), 355)
 
             '-------------------------
             'GORA
@@ -279,7 +279,7 @@ Public Class PrintSettingsForm
 
         End If
 
-        If RadioHingeZg2.Checked = True Then
+        If RadioHingeZg.Checked = True Then
 
             ' The top hinge strip (202 to 232) occupies the band above the outline. That is why
             ' this block moves the width dimension below it (473 to 510).
@@ -291,7 +291,7 @@ Public Class PrintSettingsForm
 
             e.Graphics.DrawRectangle(Pens.Black, New Rectangle(264, 202, 294, 30))
             e.Graphics.DrawString("nawierty pod zawias", f, Brushes.Black, 600, 339)
-            e.Graphics.DrawString(z, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(z, f).Width / 2), 355)
+            e.Graphics.DrawString(hingeBrand, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(hingeBrand, f).Width / 2), 355)
 
             e.Graphics.DrawLine(Pens.Black, 304, 473, 304, 510)
             e.Graphics.DrawLine(Pens.Black, 524, 473, 524, 510)
@@ -325,7 +325,7 @@ Public Class PrintSettingsForm
 
             e.Graphics.DrawRectangle(Pens.Black, New Rectangle(264, 466, 294, 30))
             e.Graphics.DrawString("nawierty pod zawias", f, Brushes.Black, 600, 339)
-            e.Graphics.DrawString(z, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(z, f).Width / 2), 355)
+            e.Graphics.DrawString(hingeBrand, f, Brushes.Black, 600 + (e.Graphics.MeasureString("nawierty pod zawias", f).Width / 2) - (e.Graphics.MeasureString(hingeBrand, f).Width / 2), 355)
 
             '-------------------------
             'GORA
@@ -356,7 +356,7 @@ Public Class PrintSettingsForm
         If Radio_ul.Checked = True Then
 
             ' The handle holes are two 8-unit circles 55 units apart with a slot between them. The
-            ' label shows the entered spacing x, not the drawn distance.
+            ' label shows the entered spacing handleSpacing, not the drawn distance.
             e.Graphics.DrawEllipse(Pens.Black, New Rectangle(309, 315, 8, 8))
             e.Graphics.DrawEllipse(Pens.Black, New Rectangle(309, 370, 8, 8))
             e.Graphics.DrawRectangle(Pens.Black, New Rectangle(309, 315, 8, 63))
@@ -365,9 +365,9 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 285, 321, 285, 372)
             e.Graphics.ResetTransform()
             ' Same centring rule as the other 270 degree labels, applied to the spacing value.
-            e.Graphics.TranslateTransform(268, 347 + (e.Graphics.MeasureString(x, f).Width / 2))
+            e.Graphics.TranslateTransform(268, 347 + (e.Graphics.MeasureString(handleSpacing, f).Width / 2))
             e.Graphics.RotateTransform(270)
-            e.Graphics.DrawString(x, f, Brushes.Black, 0, 0)
+            e.Graphics.DrawString(handleSpacing, f, Brushes.Black, 0, 0)
             e.Graphics.ResetTransform()
 
 
@@ -384,9 +384,9 @@ Public Class PrintSettingsForm
 
             e.Graphics.ResetTransform()
             ' Same 90 degree centring as the right-hand height label.
-            e.Graphics.TranslateTransform(560, 347 - (e.Graphics.MeasureString(x, f).Width / 2))
+            e.Graphics.TranslateTransform(560, 347 - (e.Graphics.MeasureString(handleSpacing, f).Width / 2))
             e.Graphics.RotateTransform(90)
-            e.Graphics.DrawString(x, f, Brushes.Black, 0, 0)
+            e.Graphics.DrawString(handleSpacing, f, Brushes.Black, 0, 0)
             e.Graphics.ResetTransform()
 
         End If
@@ -400,11 +400,11 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 441, 210, 441, 230)
             e.Graphics.DrawLine(Pens.Black, 388, 220, 439, 220)
             ' Centres the spacing on x = 413, between the two hole centres at 386 and 441.
-            e.Graphics.DrawString(x, f, Brushes.Black, 413 - (e.Graphics.MeasureString(x, f).Width / 2), 203)
+            e.Graphics.DrawString(handleSpacing, f, Brushes.Black, 413 - (e.Graphics.MeasureString(handleSpacing, f).Width / 2), 203)
 
         End If
 
-        If RadioDown2.Checked = True Then
+        If RadioHandleUd.Checked = True Then
 
             e.Graphics.DrawEllipse(Pens.Black, New Rectangle(382, 446, 8, 8))
             e.Graphics.DrawEllipse(Pens.Black, New Rectangle(437, 446, 8, 8))
@@ -412,7 +412,7 @@ Public Class PrintSettingsForm
             e.Graphics.DrawLine(Pens.Black, 386, 468, 386, 488)
             e.Graphics.DrawLine(Pens.Black, 441, 468, 441, 488)
             e.Graphics.DrawLine(Pens.Black, 388, 478, 439, 478)
-            e.Graphics.DrawString(x, f, Brushes.Black, 413 - (e.Graphics.MeasureString(x, f).Width / 2), 480)
+            e.Graphics.DrawString(handleSpacing, f, Brushes.Black, 413 - (e.Graphics.MeasureString(handleSpacing, f).Width / 2), 480)
 
         End If
 
@@ -489,7 +489,7 @@ Public Class PrintSettingsForm
         e.Graphics.DrawString("Ilość: ", f, Brushes.Black, 220, 652)
 
         ' Zero bars per frame prints blank lines instead of the bar type and counts.
-        If hardware > 0 Then
+        If barCount > 0 Then
 
             e.Graphics.DrawString(My.Forms.CalculatorForm.BarComboBox.Text, f, Brushes.Black, 310, 638)
             e.Graphics.DrawString("Pionowy: " & My.Forms.CalculatorForm.VerticalBarCountTextBox.Text & " szt., Poziomy: " & My.Forms.CalculatorForm.HorizontalBarCountTextBox.Text & " szt. (w jednej ramce)", f, Brushes.Black, 310, 652)
@@ -647,7 +647,7 @@ Public Class PrintSettingsForm
         f = New Font("Tahoma", 9)
         ' Notes are drawn from a single point with no wrapping width, so long lines can run past
         ' the page edge.
-        e.Graphics.DrawString(NotesTextBox2.Text, f, Brushes.Black, 220, 835)
+        e.Graphics.DrawString(NotesTextBox.Text, f, Brushes.Black, 220, 835)
 
         '////// ELEMENTY WYCENY (TABELA)
 
@@ -704,14 +704,14 @@ Public Class PrintSettingsForm
         e.Graphics.DrawString("SZPROS", f, Brushes.Black, 63, tabW + 59)
         ' The bar quantity covers all frames: bars per frame times frame count. Example: 2
         ' vertical plus 1 horizontal bars with de = 4 give 12.
-        e.Graphics.DrawString(hardware * My.Forms.CalculatorForm.FrameQuantity, f, Brushes.Black, 179 - e.Graphics.MeasureString(hardware * My.Forms.CalculatorForm.FrameQuantity, f).Width, tabW + 59)
+        e.Graphics.DrawString(barCount * My.Forms.CalculatorForm.FrameQuantity, f, Brushes.Black, 179 - e.Graphics.MeasureString(barCount * My.Forms.CalculatorForm.FrameQuantity, f).Width, tabW + 59)
         e.Graphics.DrawString("szt.", f, Brushes.Black, 219 - (e.Graphics.MeasureString("j.m.", f).Width / 2), tabW + 59)
         e.Graphics.DrawString("- - -", f, Brushes.Black, 278 - (e.Graphics.MeasureString("- - -", f).Width / 2), tabW + 59)
-        e.Graphics.DrawString("- - -", f, Brushes.Black, 346 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountFour, f).Width, tabW + 59)
-        e.Graphics.DrawString("- - -", f, Brushes.Black, 470 - e.Graphics.MeasureString(My.Forms.CalculatorForm.AmountFour * hardware, f).Width, tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 346 - e.Graphics.MeasureString(My.Forms.CalculatorForm.BarUnitPrice, f).Width, tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 470 - e.Graphics.MeasureString(My.Forms.CalculatorForm.BarUnitPrice * barCount, f).Width, tabW + 59)
         e.Graphics.DrawString("- - -", f, Brushes.Black, 530 - (e.Graphics.MeasureString("23%", f).Width / 2), tabW + 59)
-        e.Graphics.DrawString("- - -", f, Brushes.Black, 598 - (e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.AmountFour * 1.23, 2), f).Width), tabW + 59)
-        e.Graphics.DrawString("- - -", f, Brushes.Black, 722 - (e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.AmountFour * 1.23 * hardware * My.Forms.CalculatorForm.FrameQuantity, 2), f).Width), tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 598 - (e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.BarUnitPrice * 1.23, 2), f).Width), tabW + 59)
+        e.Graphics.DrawString("- - -", f, Brushes.Black, 722 - (e.Graphics.MeasureString(Math.Round(My.Forms.CalculatorForm.BarUnitPrice * 1.23 * barCount * My.Forms.CalculatorForm.FrameQuantity, 2), f).Width), tabW + 59)
 
         e.Graphics.DrawRectangles(Pens.Black, tabServe2)
         e.Graphics.DrawString("USŁUGI", f, Brushes.Black, 63, tabW + 78)
@@ -762,7 +762,7 @@ Public Class PrintSettingsForm
 
     End Sub
 
-    Private Sub PrintButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton2.Click
+    Private Sub PrintButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
 
         ' The dialog edits the document's own settings. Copying them back before Print keeps the
         ' chosen printer and copies.
@@ -796,10 +796,10 @@ Public Class PrintSettingsForm
         ' the same edge as the hinges. It unchecks and locks the handle radio on that edge, then
         ' unlocks it when the hinge moves away.
         If Radio_zd.Checked = True Then
-            RadioDown2.Checked = False
-            RadioDown2.Enabled = False
+            RadioHandleUd.Checked = False
+            RadioHandleUd.Enabled = False
         Else
-            RadioDown2.Enabled = True
+            RadioHandleUd.Enabled = True
         End If
     End Sub
 
@@ -827,11 +827,11 @@ Public Class PrintSettingsForm
         End If
     End Sub
 
-    Private Sub RadioHingeZg2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioHingeZg2.CheckedChanged
+    Private Sub RadioHingeZg_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioHingeZg.CheckedChanged
 
         reczne = reczne + 1
 
-        If RadioHingeZg2.Checked = True Then
+        If RadioHingeZg.Checked = True Then
             Radio_ug.Checked = False
             Radio_ug.Enabled = False
         Else
@@ -854,29 +854,29 @@ Public Class PrintSettingsForm
 
     Private Sub SpacingTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpacingTextBox.TextChanged
 
-        ' TryParse leaves x at 0 when the text is empty or not an Integer, so a cleared box prints
+        ' TryParse leaves handleSpacing at 0 when the text is empty or not an Integer, so a cleared box prints
         ' a spacing of 0 on the sketch.
-        Integer.TryParse(Me.SpacingTextBox.Text, x)
+        Integer.TryParse(Me.SpacingTextBox.Text, handleSpacing)
 
     End Sub
 
-    Private Sub HingeComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HingeComboBox2.SelectedIndexChanged
+    Private Sub HingeComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HingeComboBox.SelectedIndexChanged
 
-        ' SelectedIndex is -1 when typed text matches no item. In that case no Case matches and z
+        ' SelectedIndex is -1 when typed text matches no item. In that case no Case matches and hingeBrand
         ' keeps the last brand chosen.
-        Select Case HingeComboBox2.SelectedIndex
+        Select Case HingeComboBox.SelectedIndex
 
             Case 0
 
-                z = "BLUM"
+                hingeBrand = "BLUM"
 
             Case 1
 
-                z = "FGV"
+                hingeBrand = "FGV"
 
             Case 2
 
-                z = "GRASS"
+                hingeBrand = "GRASS"
 
         End Select
 
@@ -890,95 +890,95 @@ Public Class PrintSettingsForm
         ' path must do the same.
         My.Forms.CalculatorForm.Enabled = False
 
-        ' The handle side radios stay hidden until SpacingCheckBox2 is ticked. The support check
+        ' The handle side radios stay hidden until SpacingCheckBox is ticked. The support check
         ' boxes stay hidden until chkpodnos is ticked.
-        RadioDown2.Visible = False
+        RadioHandleUd.Visible = False
         Radio_up.Visible = False
         Radio_ug.Visible = False
         Radio_ul.Visible = False
 
-        CheckUg12.Visible = False
-        CheckUp12.Visible = False
-        CheckDown1.Visible = False
-        CheckUl1.Visible = False
-        CheckUg2.Visible = False
-        CheckUp2.Visible = False
-        CheckDown22.Visible = False
-        CheckUl22.Visible = False
+        CheckTop1.Visible = False
+        CheckRight1.Visible = False
+        CheckBottom1.Visible = False
+        CheckLeft1.Visible = False
+        CheckTop2.Visible = False
+        CheckRight2.Visible = False
+        CheckBottom2.Visible = False
+        CheckLeft2.Visible = False
 
-        ' sf (drilling in the profile) enables the handle controls, and se (frame milling for
+        ' ProfileHoleCheckBox (drilling in the profile) enables the handle controls, and HingeMillingCheckBox (frame milling for
         ' hinges) enables the hinge controls. The four branches cover every combination of the
         ' two. The spacing box always starts disabled until the handle checkbox is ticked.
         If Not My.Forms.CalculatorForm.ProfileHoleCheckBox.Checked And Not My.Forms.CalculatorForm.HingeMillingCheckBox.Checked Then
             '(frez i wierc-off)
             Radio_zp.Enabled = False
             RadioHingeZl.Enabled = False
-            RadioHingeZg2.Enabled = False
+            RadioHingeZg.Enabled = False
             Radio_zd.Enabled = False
-            HingeComboBox2.Enabled = False
+            HingeComboBox.Enabled = False
             Radio_up.Enabled = False
             Radio_ul.Enabled = False
             Radio_ug.Enabled = False
-            RadioDown2.Enabled = False
+            RadioHandleUd.Enabled = False
             lblrozstaw.Enabled = False
             Me.SpacingTextBox.Enabled = False
-            SupportTextBox2.Enabled = False
-            SupportLabel2.Enabled = False
+            SupportTextBox.Enabled = False
+            SupportLabel.Enabled = False
             chkpodnos.Enabled = False
-            SpacingCheckBox2.Enabled = False
+            SpacingCheckBox.Enabled = False
 
         ElseIf My.Forms.CalculatorForm.ProfileHoleCheckBox.Checked And Not My.Forms.CalculatorForm.HingeMillingCheckBox.Checked Then '(frez-off wierc-on)
             Radio_zp.Enabled = False
             RadioHingeZl.Enabled = False
-            RadioHingeZg2.Enabled = False
+            RadioHingeZg.Enabled = False
             Radio_zd.Enabled = False
-            HingeComboBox2.Enabled = False
+            HingeComboBox.Enabled = False
             Radio_up.Enabled = True
             Radio_ul.Enabled = True
             Radio_ug.Enabled = True
-            RadioDown2.Enabled = True
+            RadioHandleUd.Enabled = True
             lblrozstaw.Enabled = False
             Me.SpacingTextBox.Enabled = False
-            SupportTextBox2.Enabled = False
-            SupportLabel2.Enabled = False
+            SupportTextBox.Enabled = False
+            SupportLabel.Enabled = False
             chkpodnos.Enabled = True
-            SpacingCheckBox2.Enabled = True
+            SpacingCheckBox.Enabled = True
 
         ElseIf Not My.Forms.CalculatorForm.ProfileHoleCheckBox.Checked And My.Forms.CalculatorForm.HingeMillingCheckBox.Checked Then '(frez-on wierc-off)
 
             Radio_zp.Enabled = True
             RadioHingeZl.Enabled = True
-            RadioHingeZg2.Enabled = True
+            RadioHingeZg.Enabled = True
             Radio_zd.Enabled = True
-            HingeComboBox2.Enabled = True
+            HingeComboBox.Enabled = True
             Radio_up.Enabled = False
             Radio_ul.Enabled = False
             Radio_ug.Enabled = False
-            RadioDown2.Enabled = False
+            RadioHandleUd.Enabled = False
             lblrozstaw.Enabled = False
             Me.SpacingTextBox.Enabled = False
-            SupportTextBox2.Enabled = False
-            SupportLabel2.Enabled = False
+            SupportTextBox.Enabled = False
+            SupportLabel.Enabled = False
             chkpodnos.Enabled = False
-            SpacingCheckBox2.Enabled = False
+            SpacingCheckBox.Enabled = False
 
         ElseIf My.Forms.CalculatorForm.ProfileHoleCheckBox.Checked And My.Forms.CalculatorForm.HingeMillingCheckBox.Checked Then '(frez-on wierc-on)
 
             Radio_zp.Enabled = True
             RadioHingeZl.Enabled = True
-            RadioHingeZg2.Enabled = True
+            RadioHingeZg.Enabled = True
             Radio_zd.Enabled = True
             Radio_up.Enabled = True
             Radio_ul.Enabled = True
             Radio_ug.Enabled = True
-            RadioDown2.Enabled = True
+            RadioHandleUd.Enabled = True
             lblrozstaw.Enabled = False
             Me.SpacingTextBox.Enabled = False
-            SupportTextBox2.Enabled = False
-            SupportLabel2.Enabled = False
-            SupportTextBox2.Enabled = False
+            SupportTextBox.Enabled = False
+            SupportLabel.Enabled = False
+            SupportTextBox.Enabled = False
             chkpodnos.Enabled = True
-            SpacingCheckBox2.Enabled = True
+            SpacingCheckBox.Enabled = True
 
             My.Forms.CalculatorForm.Enabled = False
 
@@ -986,14 +986,14 @@ Public Class PrintSettingsForm
 
     End Sub
 
-    Private Sub SpacingCheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpacingCheckBox2.CheckedChanged
+    Private Sub SpacingCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpacingCheckBox.CheckedChanged
 
-        If SpacingCheckBox2.Checked Then
+        If SpacingCheckBox.Checked Then
 
             SpacingTextBox.Enabled = True
             Me.lblrozstaw.Enabled = True
             Radio_ug.Visible = True
-            RadioDown2.Visible = True
+            RadioHandleUd.Visible = True
             Radio_ul.Visible = True
             Radio_up.Visible = True
 
@@ -1002,7 +1002,7 @@ Public Class PrintSettingsForm
             SpacingTextBox.Enabled = False
             Me.lblrozstaw.Enabled = False
             Radio_ug.Visible = False
-            RadioDown2.Visible = False
+            RadioHandleUd.Visible = False
             Radio_ul.Visible = False
             Radio_up.Visible = False
 
@@ -1014,112 +1014,112 @@ Public Class PrintSettingsForm
 
         If chkpodnos.Checked Then
 
-            Me.SupportTextBox2.Enabled = True
-            Me.SupportLabel2.Enabled = True
-            CheckUg12.Visible = True
-            CheckDown1.Visible = True
-            CheckDown22.Visible = True
-            CheckUg2.Visible = True
-            CheckUl1.Visible = True
-            CheckUl22.Visible = True
-            CheckUp12.Visible = True
-            CheckUp2.Visible = True
+            Me.SupportTextBox.Enabled = True
+            Me.SupportLabel.Enabled = True
+            CheckTop1.Visible = True
+            CheckBottom1.Visible = True
+            CheckBottom2.Visible = True
+            CheckTop2.Visible = True
+            CheckLeft1.Visible = True
+            CheckLeft2.Visible = True
+            CheckRight1.Visible = True
+            CheckRight2.Visible = True
 
         Else
 
-            Me.SupportTextBox2.Enabled = False
-            Me.SupportLabel2.Enabled = False
-            CheckUg12.Visible = False
-            CheckDown1.Visible = False
-            CheckDown22.Visible = False
-            CheckUg2.Visible = False
-            CheckUl1.Visible = False
-            CheckUl22.Visible = False
-            CheckUp12.Visible = False
-            CheckUp2.Visible = False
+            Me.SupportTextBox.Enabled = False
+            Me.SupportLabel.Enabled = False
+            CheckTop1.Visible = False
+            CheckBottom1.Visible = False
+            CheckBottom2.Visible = False
+            CheckTop2.Visible = False
+            CheckLeft1.Visible = False
+            CheckLeft2.Visible = False
+            CheckRight1.Visible = False
+            CheckRight2.Visible = False
 
         End If
 
     End Sub
 
-    Private Sub CheckDown1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckDown1.CheckedChanged
+    Private Sub CheckBottom1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBottom1.CheckedChanged
 
         ' Top and bottom are linked. Checking either one checks the other and locks the left and
         ' right pair. Setting the partner to a value it already has raises no new CheckedChanged,
         ' so the two handlers do not loop.
-        If CheckDown1.Checked Then
+        If CheckBottom1.Checked Then
 
-            CheckUg12.Checked = True
-            CheckUp12.Enabled = False
-            CheckUl1.Enabled = False
+            CheckTop1.Checked = True
+            CheckRight1.Enabled = False
+            CheckLeft1.Enabled = False
 
         Else
 
-            CheckUg12.Checked = False
-            CheckUp12.Enabled = True
-            CheckUl1.Enabled = True
+            CheckTop1.Checked = False
+            CheckRight1.Enabled = True
+            CheckLeft1.Enabled = True
 
         End If
 
     End Sub
 
-    Private Sub CheckUg12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUg12.CheckedChanged
+    Private Sub CheckTop1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckTop1.CheckedChanged
 
-        If CheckUg12.Checked Then
+        If CheckTop1.Checked Then
 
-            CheckDown1.Checked = True
-            CheckUp12.Enabled = False
-            CheckUl1.Enabled = False
+            CheckBottom1.Checked = True
+            CheckRight1.Enabled = False
+            CheckLeft1.Enabled = False
 
         Else
 
-            CheckDown1.Checked = False
-            CheckUp12.Enabled = True
-            CheckUl1.Enabled = True
+            CheckBottom1.Checked = False
+            CheckRight1.Enabled = True
+            CheckLeft1.Enabled = True
 
         End If
 
     End Sub
 
-    Private Sub CheckUl1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUl1.CheckedChanged
+    Private Sub CheckLeft1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckLeft1.CheckedChanged
 
         ' Left and right follow the same linked rule as top and bottom. This keeps one opposing
         ' pair in use at a time.
-        If CheckUl1.Checked Then
+        If CheckLeft1.Checked Then
 
-            CheckUp12.Checked = True
-            CheckUg12.Enabled = False
-            CheckDown1.Enabled = False
+            CheckRight1.Checked = True
+            CheckTop1.Enabled = False
+            CheckBottom1.Enabled = False
 
         Else
 
-            CheckUp12.Checked = False
-            CheckUg12.Enabled = True
-            CheckDown1.Enabled = True
+            CheckRight1.Checked = False
+            CheckTop1.Enabled = True
+            CheckBottom1.Enabled = True
 
         End If
 
     End Sub
 
-    Private Sub CheckUp12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUp12.CheckedChanged
+    Private Sub CheckRight1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckRight1.CheckedChanged
 
-        If CheckUp12.Checked Then
+        If CheckRight1.Checked Then
 
-            CheckUl1.Checked = True
-            CheckUg12.Enabled = False
-            CheckDown1.Enabled = False
+            CheckLeft1.Checked = True
+            CheckTop1.Enabled = False
+            CheckBottom1.Enabled = False
 
         Else
 
-            CheckUl1.Checked = False
-            CheckUg12.Enabled = True
-            CheckDown1.Enabled = True
+            CheckLeft1.Checked = False
+            CheckTop1.Enabled = True
+            CheckBottom1.Enabled = True
 
         End If
 
     End Sub
 
-    Private Sub SupportTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SupportTextBox2.KeyPress
+    Private Sub SupportTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SupportTextBox.KeyPress
 
         ' Same key rule as the spacing box: Enter, Backspace and digits only.
         If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not IsNumeric(e.KeyChar) Then

@@ -31,7 +31,7 @@ Public Class PrintWindowTests
     Public Sub ServicesEnableTheHingeAndHandleChoices()
         Dim calculator = OpenCalculator()
         Dim window = OpenPrintWindow(calculator)
-        Assert.False(window.RadioHingeZl.Enabled Or window.Radio_ul.Enabled Or window.HingeComboBox2.Enabled)
+        Assert.False(window.RadioHingeZl.Enabled Or window.Radio_ul.Enabled Or window.HingeComboBox.Enabled)
         window.BTN_ANULUJ.PerformClick()
 
         calculator.HingeMillingCheckBox.Checked = True
@@ -39,7 +39,7 @@ Public Class PrintWindowTests
         calculator.ProfileHoleCheckBox.Checked = True
         Enter(calculator.ProfileHoleCountTextBox, "1")
         window = OpenPrintWindow(calculator)
-        Assert.True(window.RadioHingeZl.Enabled And window.Radio_ul.Enabled And window.HingeComboBox2.Enabled)
+        Assert.True(window.RadioHingeZl.Enabled And window.Radio_ul.Enabled And window.HingeComboBox.Enabled)
         window.RadioHingeZl.Checked = True
         Assert.False(window.Radio_ul.Enabled)
         window.Radio_zp.Checked = True
@@ -55,7 +55,7 @@ Public Class PrintWindowTests
         Dim window = OpenPrintWindow(calculator)
         Dim preview As New PreviewPrintController()
         window.DocumentToPrint.PrintController = preview
-        Answering(Sub() window.PrintButton2.PerformClick(), DialogResult.OK)
+        Answering(Sub() window.PrintButton.PerformClick(), DialogResult.OK)
         Assert.True(window.IsDisposed)
         Assert.True(calculator.Enabled)
         Dim page = Assert.Single(preview.GetPreviewPageInfo()).Image
@@ -76,7 +76,7 @@ Public Class PrintWindowTests
         Dim window = OpenPrintWindow(calculator)
         Dim printed = False
         AddHandler window.DocumentToPrint.BeginPrint, Sub() printed = True
-        Answering(Sub() window.PrintButton2.PerformClick(), DialogResult.Cancel)
+        Answering(Sub() window.PrintButton.PerformClick(), DialogResult.Cancel)
         Assert.False(printed)
         Assert.True(window.IsDisposed)
         Assert.True(calculator.Enabled)
