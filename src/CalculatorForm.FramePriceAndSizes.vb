@@ -194,7 +194,6 @@ Partial Public Class CalculatorForm
 
     Public Function DefaultAmount(ByVal selector As Byte, ByVal baseValue As Decimal, ByVal frameHeight As Decimal, ByVal verticalBars As Decimal) As Decimal
         Dim result As Decimal
-        Dim selected As Byte = selector
         Return result
     End Function
 

@@ -37,14 +37,9 @@ Partial Public Class CalculatorForm
     ''' passes the check. Empty text and text that is not a number are ignored.
     ''' </summary>
     Private Sub OnFrameDiscountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrameDiscountTextBox.TextChanged
-        Dim enteredValue As Double
-
-
         If IsNumeric(FrameDiscountTextBox.Text) Then
 
-            enteredValue = CDbl(FrameDiscountTextBox.Text)
-
-            If enteredValue > 30 Then
+            If CDbl(FrameDiscountTextBox.Text) > 30 Then
 
                 FrameDiscountTextBox.Text = 30
 
@@ -254,7 +249,7 @@ Partial Public Class CalculatorForm
         End If
 
         ' With no category selected, the position stored is -1.
-        ProfileIndex = Math.Round(Convert.ToDecimal(ComboProfil.SelectedIndex), 0)
+        ProfileIndex = ComboProfil.SelectedIndex
         ProfileName = ComboProfil.Text
 
         ' Focus is moved before recalculating, so the user can type the amount straight away.

@@ -297,7 +297,7 @@ Partial Public Class CalculatorForm
         ' A single character is left alone, so "0" stays "0"; longer text loses its leading zeros,
         ' so "007" becomes "7", and text of zeros alone is padded back to "0".
         If HorizontalBarCountTextBox.TextLength = 1 Then
-        Else : HorizontalBarCountTextBox.Text = HorizontalBarCountTextBox.Text.TrimStart(CChar("0")).PadLeft(1, CChar("0"))
+        Else : HorizontalBarCountTextBox.Text = HorizontalBarCountTextBox.Text.TrimStart("0"c).PadLeft(1, "0"c)
 
         End If
         CalculateButton.PerformClick()

@@ -68,29 +68,6 @@ Public Class PrintSettingsForm
         Dim numer As String = "ul. Przykładowa 1, 00-000 Miasto"
         Dim telefony As String = "tel. +48 00 000 00-00, fax. +48 00 000 00-01"
 
-        Dim margins As Margins = DocumentToPrint.DefaultPageSettings.Margins
-        Dim xMargin As Integer = margins.Left
-        Dim yMargin As Integer = margins.Top
-        Dim rightMargin As Integer = margins.Right
-        Dim bottomMargin As Integer = margins.Bottom
-        Dim paper As PaperSize = DocumentToPrint.DefaultPageSettings.PaperSize
-        Dim printAreaWidth As Integer = paper.Width - xMargin - rightMargin
-        Dim printAreaHeight As Integer = paper.Height - yMargin - bottomMargin
-        Dim physicalWidth As Integer = paper.Width
-        Dim physicalHeight As Integer = paper.Height
-
-        ' Values computed here are not used. The layout below uses fixed coordinates, in
-        ' hundredths of an inch for a printer page, regardless of margins or orientation.
-        If DocumentToPrint.DefaultPageSettings.Landscape Then
-
-            Dim paperLD As PaperSize = DocumentToPrint.DefaultPageSettings.PaperSize
-            Dim printAreaLDHeight As Integer = paperLD.Height - yMargin - bottomMargin
-            Dim printAreaLDWidth As Integer = paperLD.Width - rightMargin - xMargin
-            Dim physicalLDWidth As Integer = paperLD.Height
-            Dim physicalLDHeight As Integer = paperLD.Width
-
-        End If
-
         '&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&&
         '
         '                                   RYSOWANIE RYSUNKU POGLĄDOWEGO
