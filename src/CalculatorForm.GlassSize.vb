@@ -1,10 +1,10 @@
 Partial Public Class CalculatorForm
     Inherits Form
 
-    Public SelectedDetailsText As String
+    Public SelectedBarsText As String
 
-    Private Sub ApplyDetailsSelection(ByVal sender As Object, ByVal e As System.EventArgs)
-        SelectedDetailsText = BarsGroupBox.Text
+    Private Sub ApplyBarsSelection(ByVal sender As Object, ByVal e As System.EventArgs)
+        SelectedBarsText = BarsGroupBox.Text
         VerticalBarCountTextBox.Select()
     End Sub
 

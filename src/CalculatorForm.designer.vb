@@ -1534,7 +1534,7 @@ Partial Class CalculatorForm
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.Image = Global.My.Resources.Resources.Bitmap07
+        Me.LogoPictureBox.Image = Global.My.Resources.Resources.CalculatorLogo
         Me.LogoPictureBox.Location = New System.Drawing.Point(13, 6)
         Me.LogoPictureBox.Name = "PictureBox1"
         Me.LogoPictureBox.Size = New System.Drawing.Size(834, 82)

@@ -84,7 +84,7 @@ Partial Class StartForm
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.BackgroundImage = My.Resources.Bitmap01
+        Me.LogoPictureBox.BackgroundImage = My.Resources.StartLogo
         Me.LogoPictureBox.Location = New System.Drawing.Point(83, 12)
         Me.LogoPictureBox.Name = "PictureBox1"
         Me.LogoPictureBox.Size = New System.Drawing.Size(273, 195)

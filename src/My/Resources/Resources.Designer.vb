@@ -30,7 +30,7 @@ Namespace My.Resources
             End Set
         End Property
         
-        Friend ReadOnly Property Bitmap01() As Global.System.Drawing.Bitmap
+        Friend ReadOnly Property StartLogo() As Global.System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("。れ", resourceCulture), Global.System.Drawing.Bitmap)
             End Get
@@ -66,7 +66,7 @@ Namespace My.Resources
             End Get
         End Property
         
-        Friend ReadOnly Property Bitmap07() As Global.System.Drawing.Bitmap
+        Friend ReadOnly Property CalculatorLogo() As Global.System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("しく硯", resourceCulture), Global.System.Drawing.Bitmap)
             End Get
